@@ -1,0 +1,64 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ZipCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TownTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Adres2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool1ValTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool1NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool4NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool3ValTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool3NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool2ValTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool2NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool6ValTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool6NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool5ValTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool5NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool4ValTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DelStrainBtn As System.Windows.Forms.Button
+    Friend WithEvents AddStrainBtn As System.Windows.Forms.Button
+    Friend WithEvents NewStrainTxt As System.Windows.Forms.TextBox
+    Friend WithEvents DelColourBtn As System.Windows.Forms.Button
+    Friend WithEvents AddColourBtn As System.Windows.Forms.Button
+    Friend WithEvents NewBirdColourTxt As System.Windows.Forms.TextBox
+    Friend WithEvents DelTeamBtn As System.Windows.Forms.Button
+    Friend WithEvents AddTeamBtn As System.Windows.Forms.Button
+    Friend WithEvents NewTeamTxt As System.Windows.Forms.TextBox
+    Friend WithEvents DelEyeColourBtn As System.Windows.Forms.Button
+    Friend WithEvents AddEyeColourBtn As System.Windows.Forms.Button
+    Friend WithEvents NewEyeColourTxt As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BirdsBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents BirdsTableAdapter As FensaVex.DataSet1TableAdapters.BirdsTableAdapter
+    Friend WithEvents TableAdapterManager As FensaVex.DataSet1TableAdapters.TableAdapterManager
+    Friend WithEvents BirdColourTableAdapter As FensaVex.DataSet1TableAdapters.BirdColourTableAdapter
+    Friend WithEvents BirdColourBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents BirdStrainTableAdapter As FensaVex.DataSet1TableAdapters.BirdStrainTableAdapter
+    Friend WithEvents BirdStrainBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents EyeColourTableAdapter As FensaVex.DataSet1TableAdapters.EyeColourTableAdapter
+    Friend WithEvents EyeColourBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents RaceTeamTableAdapter As FensaVex.DataSet1TableAdapters.RaceTeamTableAdapter
+    Friend WithEvents RaceTeamBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents FancierInfoTableAdapter1 As FensaVex.DataSet1TableAdapters.FancierInfoTableAdapter
+    Friend WithEvents FancierInfoBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents EyeColourComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents StrainComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents TeamComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents BirdColourDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StrainDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TeamNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EyeColourDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents RacesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RacesTableAdapter As FensaVex.DataSet1TableAdapters.RacesTableAdapter
+    Friend WithEvents RacesDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents FancierRaceRatingTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FancierStockRatingTextBox As System.Windows.Forms.TextBox
+
+End Class

@@ -1,0 +1,65 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents RaceDistanceLabel2 As System.Windows.Forms.Label
+    Friend WithEvents RaceDateLabel2 As System.Windows.Forms.Label
+    Friend WithEvents RaceNameLabel2 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents SearchForEntryBtn As System.Windows.Forms.Button
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Pool6CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Pool5CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Pool3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Pool4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Pool2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Pool1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents NomCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SexTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents BirdColourTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BandNoTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Pool1NameLabel2 As System.Windows.Forms.Label
+    Friend WithEvents TeamTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SpecialTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool3NameLabel2 As System.Windows.Forms.Label
+    Friend WithEvents Pool2NameLabel2 As System.Windows.Forms.Label
+    Friend WithEvents Pool6NameLabel1 As System.Windows.Forms.Label
+    Friend WithEvents Pool5NameLabel2 As System.Windows.Forms.Label
+    Friend WithEvents Pool4NameLabel2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents TotBirdsEnteredTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn35 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents RacesFlownDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TemperatureTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RaceDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RaceNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RaceDistanceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents NormalRatingsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents PickYear1ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents NotInLoftRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents RaceBirdRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents StockBirdRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents RecalculateBtn As System.Windows.Forms.Button
+    Friend WithEvents RacesFlownBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents VelocityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DistanceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RaceDateTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UnionPosTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FedPosTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ClubPosTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LoftPosTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WeatherTextBox1 As System.Windows.Forms.TextBox
+
+End Class

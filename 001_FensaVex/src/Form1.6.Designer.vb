@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SelectStocCockBtn As System.Windows.Forms.Button
+    Friend WithEvents SDDBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SDSBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SSDBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SSSBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SDBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SSBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StockCockComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents SelectStockHenBtn As System.Windows.Forms.Button
+    Friend WithEvents DDDBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DDSBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StockHenComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents DSDBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DSSBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DDBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DSBandNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Chart3 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents Chart4 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents Chart5 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents HenRingNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PairNotesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PairedDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CockRingNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FancierPairRatingTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DeletePairBtn As System.Windows.Forms.Button
+    Friend WithEvents StockCockRatingsTempBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StockHenRatingsTempBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RacersRatingsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PairsPairRatingsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents HiddenPairNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HiddenPairIdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chart2 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents BirdsRacersRatingsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GenNotesTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents SpecialNoteTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents FancierRaceRatingTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents StrainTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents PrintM1HistoryRprtBtn As System.Windows.Forms.Button
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ActivationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintRaceRprtBtn As System.Windows.Forms.Button
+    Friend WithEvents PrintBirdRaceRecordBtn As System.Windows.Forms.Button
+    Friend WithEvents PrintAllBirdRatingsBtn As System.Windows.Forms.Button
+    Friend WithEvents HiddenRatingsUpdatedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HiddenRaceNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HiddenRaceDateTextBox As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents UseDisgardingCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents ToGetPointsComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RatingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RaceBirdsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StockCocksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StockHensToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PairsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserDefinedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowRaceRecordBtn As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents TeamToPrintComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OpenFileDialog3 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents CompactDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportDataFromEldaVexPreviousPlatformToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangePairNameBtn As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WeatherComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents SelectionOnPredictionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NestboxCardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents BirdsInRaceTxt As System.Windows.Forms.TextBox
+    Friend WithEvents CreateChipringFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn42 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn43 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn4 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn5 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn6 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn7 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn8 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn9 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn10 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn55 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn47 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn50 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn51 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn53 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn54 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn57 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox35 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+End Class

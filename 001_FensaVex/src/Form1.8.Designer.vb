@@ -1,0 +1,69 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EventNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ChangeBandNoBtn As System.Windows.Forms.Button
+    Friend WithEvents RecalculateAllRatingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox36 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
+    Friend WithEvents EmailPedBtn As System.Windows.Forms.Button
+    Friend WithEvents PrintRemarksCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox37 As System.Windows.Forms.GroupBox
+    Friend WithEvents RaceDistanceTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents LiveIdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents LiveTokenTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UpdateFromLiveButton As System.Windows.Forms.Button
+    Friend WithEvents BradedexLiveDataBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ExportBirdButton As System.Windows.Forms.Button
+    Friend WithEvents ImportBirdButton As System.Windows.Forms.Button
+    Friend WithEvents AddFomLiveButton As System.Windows.Forms.Button
+    Friend WithEvents BradedexBasketingDataBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents RaceNoNumericUpDown As System.Windows.Forms.NumericUpDown
+    Private WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Private WithEvents LineShape20 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents LineShape19 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents LineShape15 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents LineShape14 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents LineShape13 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents LineShape4 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Private WithEvents LineShape11 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents LineShape10 As Microsoft.VisualBasic.PowerPacks.LineShape
+
+End Class
