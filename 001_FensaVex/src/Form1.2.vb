@@ -112,7 +112,7 @@ Partial Public Class Form1
         ' season.
         Me.DataSet1.RacesFlownTemp.Clear()
 
-        Dim FlownRow = From FR In DataSet1.RacesFlown Where FR.SeasonYear = Yr Select FR
+        Dim FlownRow = From FR In DataSet1.RacesFlown Where FR.RaceDate.Year = Yr Select FR
 
         ' Count runs the query once here, and the copy runs it again.
         If FlownRow.Count > 0 Then

@@ -9,7 +9,7 @@ Partial Public Class Form1
         If TemperatureTextBox.Text = "" Then Exit Sub
 
         ' The query is deferred, so Count and For Each each run it.
-        Dim query = From Data In DataSet1.RacesFlown Where Data.BirdNo = BandNoTextBox.Text
+        Dim query = From Data In DataSet1.RacesFlown Where Data.BandNo = BandNoTextBox.Text
                          Select Data
         Dim count As Integer = query.Count
         If count = 0 Then

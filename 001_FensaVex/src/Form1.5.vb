@@ -373,7 +373,7 @@ Partial Public Class Form1
         Dim rows = From row As DataSet1.BradedexBasketingDataRow In DataSet1.BradedexBasketingData.AsEnumerable
 
 
-        For Each data In rows
+        For Each data As DataSet1.BradedexBasketingDataRow In rows
 
             Dim RingData = From row As DataSet1.BirdsRow In DataSet1.Birds Where row.LettersAbrev = data.BandNo.Substring(data.BandNo.Length - 4) _
            And row.RingYear = data.RingYear And row.BandNo = data.Bandno.Substring(0, 3)

@@ -1,0 +1,3 @@
+Public Class Offspring
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Photo
+
+End Class

@@ -1,0 +1,3 @@
+Public Class SearchBird
+
+End Class

@@ -1,0 +1,3 @@
+Public Class SpecialContactInfo
+
+End Class

@@ -1,0 +1,7 @@
+#!/bin/bash
+# Builds everything and runs every test under Mono and Xvfb.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build 001_FensaVex/tests/FensaVex.Tests.vbproj -nologo -v q
+RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
+MONO_IOMAP=all xvfb-run -a mono "$RUNNER" 001_FensaVex/tests/bin/Debug/net48/FensaVex.Tests.dll -noshadow -parallel none
