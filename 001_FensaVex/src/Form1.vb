@@ -78,4 +78,251 @@ Partial Public Class Form1
     ''' </summary>
     Private RatingsHasChanged As Boolean
 
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowNullsAsEmpty(Me)
+
+        ' Lists first, so the birds' combo boxes find their values when the birds arrive.
+        Me.BirdColourTableAdapter.Fill(Me.DataSet1.BirdColour)
+        Me.EyeColourTableAdapter.Fill(Me.DataSet1.EyeColour)
+        Me.BirdStrainTableAdapter.Fill(Me.DataSet1.BirdStrain)
+        Me.RaceTeamTableAdapter.Fill(Me.DataSet1.RaceTeam)
+        Me.FancierInfoTableAdapter1.Fill(Me.DataSet1.FancierInfo)
+        Me.RacesTableAdapter.Fill(Me.DataSet1.Races)
+        Me.BirdsTableAdapter.Fill(Me.DataSet1.Birds)
+        Me.RacesFlownTableAdapter.Fill(Me.DataSet1.RacesFlown)
+        Me.RacersRatingsTableAdapter.Fill(Me.DataSet1.RacersRatings)
+        Me.StockBirdRatingsTableAdapter.Fill(Me.DataSet1.StockBirdRatings)
+        Me.PairsTableAdapter.Fill(Me.DataSet1.Pairs)
+        Me.PairRatingsTableAdapter.Fill(Me.DataSet1.PairRatings)
+        Me.M1RacesFlownTableAdapter.Fill(Me.DataSet1.M1RacesFlown)
+        Me.M1RaceInfoTableAdapter.Fill(Me.DataSet1.M1RaceInfo)
+
+        If DataSet1.FancierInfo.Count > 0 AndAlso Not DataSet1.FancierInfo(0).IsFancierNameNull Then
+            LoftName = DataSet1.FancierInfo(0).FancierName
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono's bindings cannot show DBNull, so each bound control shows an empty value of its own
+    ''' type instead (a date shows today).
+    ''' </summary>
+    Private Sub ShowNullsAsEmpty(ByVal Parent As Control)
+        For Each Ctl As Control In Parent.Controls
+            For Each Bound As Binding In Ctl.DataBindings
+                AddHandler Bound.Format, AddressOf ShowNullAsEmpty
+            Next
+            ShowNullsAsEmpty(Ctl)
+        Next
+    End Sub
+
+    Private Sub ShowNullAsEmpty(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value Is DBNull.Value Then
+            If e.DesiredType Is GetType(Date) Then
+                e.Value = Date.Today
+            ElseIf e.DesiredType.IsValueType Then
+                e.Value = Activator.CreateInstance(e.DesiredType)
+            ElseIf e.DesiredType Is GetType(String) Then
+                e.Value = ""
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes the current bird's pending edits to the database; a refused save is shown, not thrown.
+    ''' </summary>
+    Private Sub SaveBird()
+        Try
+            Me.BirdsBindingSource1.EndEdit()
+            Me.BirdsTableAdapter.Update(Me.DataSet1.Birds)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub BirdGroupBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox1.Validated, GroupBox2.Validated, GroupBox3.Validated, GroupBox5.Validated, GroupBox6.Validated, GroupBox8.Validated, TabPage1.Leave, Button2.Click, SexTextBox.Validated, StrainComboBox.Validated
+        ' A strain typed that the list lacks joins the list.
+        If sender Is StrainComboBox AndAlso StrainComboBox.Text <> "" AndAlso DataSet1.BirdStrain.FindByStrain(StrainComboBox.Text) Is Nothing Then
+            DataSet1.BirdStrain.AddBirdStrainRow(StrainComboBox.Text)
+            BirdStrainTableAdapter.Update(DataSet1.BirdStrain)
+        End If
+        SaveBird()
+    End Sub
+
+    ''' <summary>
+    ''' Reads a band typed as letters, year and number ("ZA 24 1234") into the bird's ring columns.
+    ''' Returns False, with a message, when the text has not that form.
+    ''' </summary>
+    Private Function SetRing(ByVal Bird As DataSet1.BirdsRow, ByVal Band As String) As Boolean
+        Dim Parts = Band.Trim.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+        If Parts.Length <> 3 OrElse Parts(1).Length > 3 OrElse Not IsNumeric(Parts(2)) Then
+            MsgBox("Enter the band as letters, year and number, e.g. ZA 24 1234 !")
+            Return False
+        End If
+        Bird.RingLetters = Parts(0).ToUpper
+        Bird.RingYear = Parts(1)
+        Bird.RingNo = Parts(2)
+        Bird.RingNoVal = CInt(Val(Parts(2)))
+        Bird.BandNo = Bird.RingLetters & " " & Bird.RingYear & " " & Bird.RingNo
+        Return True
+    End Function
+
+    Private Sub AddBirdBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddBirdBtn.Click
+        Dim Band = InputBox("Band of the new bird (letters, year and number, e.g. ZA 24 1234):", "Add Bird")
+        If Band = "" Then Exit Sub
+        Dim Bird = DataSet1.Birds.NewBirdsRow
+        If Not SetRing(Bird, Band) Then Exit Sub
+        Bird.StockBird = False
+        Bird.RaceBird = True
+        Bird.NotInLoft = False
+        Try
+            DataSet1.Birds.AddBirdsRow(Bird)
+        Catch ex As ConstraintException
+            MsgBox("Bird Already Exists !")
+            Exit Sub
+        End Try
+        SaveBird()
+        BirdsBindingSource1.Position = BirdsBindingSource1.Find("BandNo", Bird.BandNo)
+        BirdNameTextBox.Focus()
+    End Sub
+
+    Private Sub DeleteBirdBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteBirdBtn.Click
+        If BirdsBindingSource1.Current Is Nothing Then Exit Sub
+        If MsgBox("Are You Sure you want to permanently delete Bird " & BandNoTextBox.Text & " ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            BirdsBindingSource1.RemoveCurrent()
+            SaveBird()
+        End If
+    End Sub
+
+    Private Sub NextBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextBtn.Click
+        BirdsBindingSource1.MoveNext()
+    End Sub
+
+    Private Sub PreviousBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviousBtn.Click
+        BirdsBindingSource1.MovePrevious()
+    End Sub
+
+    ''' <summary>
+    ''' The photo and the eye photo of the bird shown, from its FotoBird and FotoEye.
+    ''' </summary>
+    Private Sub BirdsBindingSource1_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BirdsBindingSource1.CurrentChanged, BirdsBindingSource1.CurrentItemChanged
+        Dim Bird = TryCast(BirdsBindingSource1.Current, DataRowView)
+        PictureBox1.Image = If(Bird Is Nothing, Nothing, PhotoOf(Bird("FotoBird")))
+        PictureBox2.Image = If(Bird Is Nothing, Nothing, PhotoOf(Bird("FotoEye")))
+    End Sub
+
+    Private Function PhotoOf(ByVal Data As Object) As Image
+        If TypeOf Data IsNot Byte() Then Return Nothing
+        Return Image.FromStream(New IO.MemoryStream(CType(Data, Byte())))
+    End Function
+
+    Private Sub LoadPhoto(ByVal Dialog As OpenFileDialog, ByVal Column As String)
+        If BirdsBindingSource1.Current Is Nothing OrElse Dialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+        CType(BirdsBindingSource1.Current, DataRowView).Row(Column) = IO.File.ReadAllBytes(Dialog.FileName)
+        SaveBird()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        LoadPhoto(OpenFileDialog1, "FotoBird")
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        LoadPhoto(OpenFileDialog2, "FotoEye")
+    End Sub
+
+    Private Sub DeletePhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletePhoto1Btn.Click, DeletePhoto2Btn.Click
+        If BirdsBindingSource1.Current Is Nothing Then Exit Sub
+        CType(BirdsBindingSource1.Current, DataRowView).Row(If(sender Is DeletePhoto1Btn, "FotoBird", "FotoEye")) = DBNull.Value
+        SaveBird()
+    End Sub
+
+    Private Sub BirdColourComboBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles BirdColourComboBox.Validating
+        If BirdColourComboBox.Text <> "" AndAlso DataSet1.BirdColour.FindByBirdColour(BirdColourComboBox.Text) Is Nothing Then
+            MsgBox("Bird Colour not in the list ! Add it under Settings first.")
+            e.Cancel = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A parent must be a bird of the loft of the given sex, and not the bird itself.
+    ''' </summary>
+    Private Function ParentRefused(ByVal Band As String, ByVal Sex As String) As Boolean
+        If Band = "" Then Return False
+        Return Band = BandNoTextBox.Text OrElse Not DataSet1.Birds.Any(Function(b) b("BandNo").ToString = Band AndAlso b("Sex").ToString = Sex)
+    End Function
+
+    ''' <summary>
+    ''' The sire list holds the loft's cocks and the dam list its hens, as they are when it opens.
+    ''' </summary>
+    Private Sub ParentComboBox_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles CocksComboBox.DropDown, HensComboBox.DropDown
+        Dim List = CType(sender, ComboBox)
+        Dim Sex = If(List Is CocksComboBox, "C", "H")
+        List.Items.Clear()
+        List.Items.AddRange((From b In DataSet1.Birds Where b.RowState <> DataRowState.Deleted AndAlso b("Sex").ToString = Sex AndAlso b("BandNo").ToString <> BandNoTextBox.Text
+                             Select Band = b("BandNo").ToString Order By Band).ToArray)
+    End Sub
+
+    Private Sub CocksComboBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CocksComboBox.Validating
+        If ParentRefused(CocksComboBox.Text, "C") Then
+            MsgBox("The Sire must be a Cock of the Loft !")
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub HensComboBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles HensComboBox.Validating
+        If ParentRefused(HensComboBox.Text, "H") Then
+            MsgBox("The Dam must be a Hen of the Loft !")
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub SexTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SexTextBox.Leave
+        SexTextBox.Text = SexTextBox.Text.Trim.ToUpper
+    End Sub
+
+    Private Sub TeamComboBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TeamComboBox.Validating
+        If TeamComboBox.Text = "" Then Exit Sub
+        If Not RaceBirdRadioButton.Checked Then
+            MsgBox("Only a Race Bird can be in a Team !")
+            e.Cancel = True
+        ElseIf DataSet1.RaceTeam.FindByTeamName(TeamComboBox.Text) Is Nothing Then
+            MsgBox("Team not in the list ! Add it under Settings first.")
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub ChangeBandNoBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeBandNoBtn.Click
+        If BirdsBindingSource1.Current Is Nothing Then Exit Sub
+        Dim Bird = CType(CType(BirdsBindingSource1.Current, DataRowView).Row, DataSet1.BirdsRow)
+        Dim OldBand = Bird.BandNo
+        Dim Band = InputBox("New band (letters, year and number, e.g. ZA 24 1234):", "Change Band No", OldBand)
+        If Band = "" OrElse Band = OldBand Then Exit Sub
+        Try
+            If Not SetRing(Bird, Band) Then Exit Sub
+        Catch ex As ConstraintException
+            Bird.RejectChanges()
+            MsgBox("Bird Already Exists !")
+            Exit Sub
+        End Try
+        ' The bird's young and races follow it to its new band.
+        For Each Young In DataSet1.Birds
+            If Young.RowState = DataRowState.Deleted Then Continue For
+            If Young("Sire").ToString = OldBand Then Young.Sire = Bird.BandNo
+            If Young("Dam").ToString = OldBand Then Young.Dam = Bird.BandNo
+        Next
+        For Each Flown In DataSet1.RacesFlown.Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso r.BandNo = OldBand).ToList
+            Flown.BandNo = Bird.BandNo
+        Next
+        SaveBird()
+        Try
+            RacesFlownTableAdapter.Update(DataSet1.RacesFlown)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub SearchParentBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchSireBtn.Click, SearchDamBtn.Click
+        SearchBird.SearchFor = If(sender Is SearchSireBtn, "Sire", "Dam")
+        SearchBird.ShowDialog()
+    End Sub
+
 End Class

@@ -13,6 +13,14 @@ Partial Class SearchBird
             MyBase.Dispose(disposing)
         End Try
     End Sub
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents BandNoColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BirdNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BirdColourColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SexColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TeamColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SelectBtn As System.Windows.Forms.Button
+    Friend WithEvents CancelBtn As System.Windows.Forms.Button
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -22,15 +30,96 @@ Partial Class SearchBird
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.BandNoColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BirdNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BirdColourColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SexColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TeamColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SelectBtn = New System.Windows.Forms.Button()
+        Me.CancelBtn = New System.Windows.Forms.Button()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.BandNoColumn, Me.BirdNameColumn, Me.BirdColourColumn, Me.SexColumn, Me.TeamColumn})
+        Me.DataGridView1.Location = New System.Drawing.Point(8, 8)
+        Me.DataGridView1.MultiSelect = False
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.Size = New System.Drawing.Size(504, 320)
+        Me.DataGridView1.TabIndex = 0
+        '
+        'BandNoColumn
+        '
+        Me.BandNoColumn.DataPropertyName = "BandNo"
+        Me.BandNoColumn.HeaderText = "Band No"
+        Me.BandNoColumn.Name = "BandNoColumn"
+        '
+        'BirdNameColumn
+        '
+        Me.BirdNameColumn.DataPropertyName = "BirdName"
+        Me.BirdNameColumn.HeaderText = "Name"
+        Me.BirdNameColumn.Name = "BirdNameColumn"
+        '
+        'BirdColourColumn
+        '
+        Me.BirdColourColumn.DataPropertyName = "BirdColour"
+        Me.BirdColourColumn.HeaderText = "Colour"
+        Me.BirdColourColumn.Name = "BirdColourColumn"
+        Me.BirdColourColumn.Width = 60
+        '
+        'SexColumn
+        '
+        Me.SexColumn.DataPropertyName = "Sex"
+        Me.SexColumn.HeaderText = "Sex"
+        Me.SexColumn.Name = "SexColumn"
+        Me.SexColumn.Width = 40
+        '
+        'TeamColumn
+        '
+        Me.TeamColumn.DataPropertyName = "Team"
+        Me.TeamColumn.HeaderText = "Team"
+        Me.TeamColumn.Name = "TeamColumn"
+        '
+        'SelectBtn
+        '
+        Me.SelectBtn.Location = New System.Drawing.Point(356, 336)
+        Me.SelectBtn.Name = "SelectBtn"
+        Me.SelectBtn.Size = New System.Drawing.Size(75, 23)
+        Me.SelectBtn.TabIndex = 1
+        Me.SelectBtn.Text = "Select"
+        Me.SelectBtn.UseVisualStyleBackColor = True
+        '
+        'CancelBtn
+        '
+        Me.CancelBtn.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.CancelBtn.Location = New System.Drawing.Point(437, 336)
+        Me.CancelBtn.Name = "CancelBtn"
+        Me.CancelBtn.Size = New System.Drawing.Size(75, 23)
+        Me.CancelBtn.TabIndex = 2
+        Me.CancelBtn.Text = "Cancel"
+        Me.CancelBtn.UseVisualStyleBackColor = True
         '
         'SearchBird
         '
+        Me.AcceptButton = Me.SelectBtn
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.CancelButton = Me.CancelBtn
+        Me.ClientSize = New System.Drawing.Size(520, 367)
+        Me.Controls.Add(Me.CancelBtn)
+        Me.Controls.Add(Me.SelectBtn)
+        Me.Controls.Add(Me.DataGridView1)
         Me.Name = "SearchBird"
-        Me.Text = "SearchBird"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Search Bird"
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
