@@ -104,13 +104,19 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Mono's bindings cannot show DBNull, so each bound control shows an empty value of its own
-    ''' type instead (a date shows today).
+    ''' type instead (a date shows today). They also handle Validating after the form and overwrite
+    ''' its e.Cancel, so each bound control is handed to its field again, which puts the form's
+    ''' handlers after them.
     ''' </summary>
     Private Sub ShowNullsAsEmpty(ByVal Parent As Control)
         For Each Ctl As Control In Parent.Controls
             For Each Bound As Binding In Ctl.DataBindings
                 AddHandler Bound.Format, AddressOf ShowNullAsEmpty
             Next
+            If Ctl.DataBindings.Count > 0 Then
+                Dim Field = GetType(Form1).GetProperty(Ctl.Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+                If Field IsNot Nothing Then Field.SetValue(Me, Ctl)
+            End If
             ShowNullsAsEmpty(Ctl)
         Next
     End Sub
@@ -218,6 +224,7 @@ Partial Public Class Form1
     Private Sub LoadPhoto(ByVal Dialog As OpenFileDialog, ByVal Column As String)
         If BirdsBindingSource1.Current Is Nothing OrElse Dialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         CType(BirdsBindingSource1.Current, DataRowView).Row(Column) = IO.File.ReadAllBytes(Dialog.FileName)
+        BirdsBindingSource1_CurrentChanged(BirdsBindingSource1, EventArgs.Empty)
         SaveBird()
     End Sub
 
@@ -232,6 +239,7 @@ Partial Public Class Form1
     Private Sub DeletePhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletePhoto1Btn.Click, DeletePhoto2Btn.Click
         If BirdsBindingSource1.Current Is Nothing Then Exit Sub
         CType(BirdsBindingSource1.Current, DataRowView).Row(If(sender Is DeletePhoto1Btn, "FotoBird", "FotoEye")) = DBNull.Value
+        BirdsBindingSource1_CurrentChanged(BirdsBindingSource1, EventArgs.Empty)
         SaveBird()
     End Sub
 

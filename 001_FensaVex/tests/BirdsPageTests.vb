@@ -7,12 +7,16 @@ Public Class BirdsPageTests
     Private Form As FensaVex.Form1
 
     Public Sub New()
-        Dim Folder = TestLoft.NewDataDirectory()
+        TestLoft.NewDataDirectory()
         Dim Data As New FensaVex.DataSet1
         TestLoft.AddBird(Data, "ZA 24 1", "", "", "C")
         TestLoft.AddBird(Data, "ZA 24 2", "", "", "H")
-        TestLoft.AddBird(Data, "ZA 24 3", "ZA 24 1", "ZA 24 2", "C")
+        TestLoft.AddBird(Data, "ZA 24 3", "", "", "C")
+        Data.BirdColour.AddBirdColourRow("BC")
+        Data.RaceTeam.AddRaceTeamRow("Widowhood")
         Call New BirdsTableAdapter().Update(Data.Birds)
+        Call New BirdColourTableAdapter().Update(Data.BirdColour)
+        Call New RaceTeamTableAdapter().Update(Data.RaceTeam)
         Form = FensaVex.My.MyProject.Forms.Form1
         Form.Show()
         Application.DoEvents()
@@ -22,8 +26,160 @@ Public Class BirdsPageTests
         FensaVex.My.MyProject.Forms.Form1 = Nothing
     End Sub
 
+    Private Shared Function Saved() As FensaVex.DataSet1.BirdsDataTable
+        Dim Data As New FensaVex.DataSet1
+        Call New BirdsTableAdapter().Fill(Data.Birds)
+        Return Data.Birds
+    End Function
+
     <Fact>
-    Public Sub ShowsTheFirstBird()
+    Public Sub ShowsTheFirstBirdAndMovesThroughTheLoft()
         Assert.Equal("ZA 24 1", Form.BandNoTextBox.Text)
+        Form.NextBtn.PerformClick()
+        Assert.Equal("ZA 24 2", Form.BandNoTextBox.Text)
+        Form.PreviousBtn.PerformClick()
+        Assert.Equal("ZA 24 1", Form.BandNoTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AddedBirdIsSavedAndABadBandIsRefused()
+        Using Answer As New DialogAnswerer(DialogResult.OK, "ZA 25 7", "nonsense")
+            Form.AddBirdBtn.PerformClick()
+            Form.AddBirdBtn.PerformClick()
+            Assert.Contains(Answer.Messages, Function(m) m.Contains("letters, year and number, e.g."))
+        End Using
+        Assert.Equal("ZA 25 7", Form.BandNoTextBox.Text)
+        Form.BirdNameTextBox.Text = "Rocket"
+        Form.ValidateChildren()
+        Form.TabControl1.SelectedIndex = 1
+        Application.DoEvents()
+        Dim Bird = Saved().Single(Function(b) b.BandNo = "ZA 25 7")
+        Assert.Equal("Rocket", Bird.BirdName)
+        Assert.Equal(7, Bird.RingNoVal)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAsksFirst()
+        Using New DialogAnswerer(DialogResult.No)
+            Form.DeleteBirdBtn.PerformClick()
+        End Using
+        Assert.Equal(3, Saved.Count)
+        Using New DialogAnswerer(DialogResult.Yes)
+            Form.DeleteBirdBtn.PerformClick()
+        End Using
+        Assert.False(Saved.Any(Function(b) b.BandNo = "ZA 24 1"))
+    End Sub
+
+    <Fact>
+    Public Sub SearchesSetSireAndDamAndTheListsHoldCocksAndHens()
+        Form.BirdsBindingSource1.Position = 2
+        Using New FormDriver(GetType(FensaVex.SearchBird), Sub(f)
+                                                             Dim Search = CType(f, FensaVex.SearchBird)
+                                                             Search.DataGridView1.CurrentCell = Search.DataGridView1.Rows(0).Cells(0)
+                                                             Search.SelectBtn.PerformClick()
+                                                         End Sub)
+            Form.SearchSireBtn.PerformClick()
+        End Using
+        Using New FormDriver(GetType(FensaVex.SearchBird), Sub(f) CType(f, FensaVex.SearchBird).SelectBtn.PerformClick())
+            Form.SearchDamBtn.PerformClick()
+        End Using
+        Dim Bird = Saved().Single(Function(b) b.BandNo = "ZA 24 3")
+        Assert.Equal("ZA 24 1", Bird.Sire)
+        Assert.Equal("ZA 24 2", Bird.Dam)
+
+        Raise.Event(Form.CocksComboBox, "DropDown")
+        Assert.Equal({"ZA 24 1"}, Form.CocksComboBox.Items.Cast(Of String).ToArray)
+        Raise.Event(Form.HensComboBox, "DropDown")
+        Assert.Equal({"ZA 24 2"}, Form.HensComboBox.Items.Cast(Of String).ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub PhotoLoadsEnlargesAndDeletes()
+        Dim Picture = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".png")
+        Using Bitmap As New Drawing.Bitmap(40, 30)
+            Bitmap.Save(Picture, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Using New DialogAnswerer(DialogResult.OK, Picture)
+            Form.Button1.PerformClick()
+        End Using
+        Assert.Equal(40, Form.PictureBox1.Image.Width)
+        Assert.NotNull(Saved().Single(Function(b) b.BandNo = "ZA 24 1").FotoBird)
+
+        Dim Enlarged As Drawing.Image = Nothing
+        Using New FormDriver(GetType(FensaVex.Photo), Sub(f)
+                                                        Enlarged = CType(f, FensaVex.Photo).PictureBox1.Image
+                                                        f.Close()
+                                                    End Sub)
+            Raise.Event(Form.PictureBox1, "Click")
+        End Using
+        Assert.Same(Form.PictureBox1.Image, Enlarged)
+
+        Form.DeletePhoto1Btn.PerformClick()
+        Assert.Null(Form.PictureBox1.Image)
+        Assert.True(Saved().Single(Function(b) b.BandNo = "ZA 24 1").IsFotoBirdNull)
+    End Sub
+
+    <Fact>
+    Public Sub StockBirdClearsTeamAndLocksReasonOutOfLoftUnlocksIt()
+        Form.TeamComboBox.Text = "Widowhood"
+        Form.StockBirdRadioButton.Checked = True
+        Assert.Equal("", Form.TeamComboBox.Text)
+        Assert.True(Form.NotInLoftReasonTextBox.ReadOnly)
+        Form.NotInLoftRadioButton.Checked = True
+        Assert.False(Form.NotInLoftReasonTextBox.ReadOnly)
+    End Sub
+
+    <Fact>
+    Public Sub ValidatingRefusesWithAMessage()
+        Using Answer As New DialogAnswerer(DialogResult.OK)
+            Form.BirdColourComboBox.Text = "PINK"
+            Assert.True(Raise.Validating(Form.BirdColourComboBox))
+            Form.BirdColourComboBox.Text = "BC"
+            Assert.False(Raise.Validating(Form.BirdColourComboBox))
+
+            Form.CocksComboBox.Text = "ZA 24 2"
+            Assert.True(Raise.Validating(Form.CocksComboBox))
+            Form.CocksComboBox.Text = "ZA 24 3"
+            Assert.False(Raise.Validating(Form.CocksComboBox))
+            Form.HensComboBox.Text = "ZA 24 3"
+            Assert.True(Raise.Validating(Form.HensComboBox))
+
+            Form.RaceBirdRadioButton.Checked = True
+            Form.TeamComboBox.Text = "Nobody"
+            Assert.True(Raise.Validating(Form.TeamComboBox))
+            Form.TeamComboBox.Text = "Widowhood"
+            Assert.False(Raise.Validating(Form.TeamComboBox))
+            Form.StockBirdRadioButton.Checked = True
+            Form.TeamComboBox.Text = "Widowhood"
+            Assert.True(Raise.Validating(Form.TeamComboBox))
+            Assert.Equal(5, Answer.Messages.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SexIsUpperCasedAndANewStrainJoinsTheList()
+        Form.SexTextBox.Text = " h"
+        Raise.Event(Form.SexTextBox, "Leave")
+        Assert.Equal("H", Form.SexTextBox.Text)
+        Form.StrainComboBox.Text = "Janssen"
+        Form.ValidateChildren()
+        Raise.Event(Form.StrainComboBox, "Validated")
+        Dim Strains As New FensaVex.DataSet1
+        Call New BirdStrainTableAdapter().Fill(Strains.BirdStrain)
+        Assert.NotNull(Strains.BirdStrain.FindByStrain("Janssen"))
+        Assert.Equal("H", Saved().Single(Function(b) b.BandNo = "ZA 24 1").Sex)
+    End Sub
+
+    <Fact>
+    Public Sub ChangedBandIsFollowedByYoungAndRaces()
+        Form.BirdsBindingSource1.Position = 2
+        CType(Form.BirdsBindingSource1.Current, DataRowView)("Sire") = "ZA 24 1"
+        Form.BirdsBindingSource1.Position = 0
+        Using New DialogAnswerer(DialogResult.OK, "ZA 20 11")
+            Form.ChangeBandNoBtn.PerformClick()
+        End Using
+        Dim Birds = Saved()
+        Assert.Equal("ZA 20 11", Birds.Single(Function(b) b.BandNo = "ZA 24 3").Sire)
+        Assert.Equal(11, Birds.Single(Function(b) b.BandNo = "ZA 20 11").RingNoVal)
     End Sub
 End Class
