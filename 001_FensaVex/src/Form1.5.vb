@@ -225,7 +225,7 @@ Partial Public Class Form1
         Try
 
 
-            Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://mypigeons.bradedex.live/api/calculators/v2/?api_key=YOUR_API_KEY&token=" & token & "&format=winspeed&date_from=" & dFrom & "&date_to=" & dTo & "&loft_id=" & LoftID & "&country=za"), HttpWebRequest)
+            Dim request As HttpWebRequest = DirectCast(WebRequest.Create(Settings1.Default.LiveURL & "/api/calculators/v2/?api_key=YOUR_API_KEY&token=" & token & "&format=winspeed&date_from=" & dFrom & "&date_to=" & dTo & "&loft_id=" & LoftID & "&country=za"), HttpWebRequest)
 
             response = DirectCast(request.GetResponse(), HttpWebResponse)
 
@@ -363,7 +363,7 @@ Partial Public Class Form1
 
         ' Matching relies on LettersAbrev, so one bird without an abbreviation blocks the whole
         ' entry.
-        Dim notes = (From row As DataSet1.BirdsRow In DataSet1.Birds Where row.LettersAbrev.Length = 0 Select row.RingLetters).Distinct
+        Dim notes = (From row As DataSet1.BirdsRow In DataSet1.Birds Where row.LettersAbrev = "" Select row.RingLetters).Distinct
 
         If notes.Count > 0 Then
             MsgBox("All Ring Letter Abbreviations have not been set." & vbCrLf & "Go to  'Tools > Settings > Bradedex Ring Letter Settings'" & vbCrLf & "to update Abbreviated Letter Codes.")
@@ -375,8 +375,8 @@ Partial Public Class Form1
 
         For Each data As DataSet1.BradedexBasketingDataRow In rows
 
-            Dim RingData = From row As DataSet1.BirdsRow In DataSet1.Birds Where row.LettersAbrev = data.BandNo.Substring(data.BandNo.Length - 4) _
-           And row.RingYear = data.RingYear And row.BandNo = data.Bandno.Substring(0, 3)
+            Dim RingData = From row As DataSet1.BirdsRow In DataSet1.Birds Where row.LettersAbrev = data.LettersAbrev _
+           And row.RingYear = data.RingYear And row.RingNo = data.Bandno.Split(" ")(0)
 
 
             ' Basketed birds with no matching loft bird are skipped without a message.

@@ -48,6 +48,79 @@ Partial Class Form1
         Me.TabPage3 = New System.Windows.Forms.TabPage()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
         Me.TabPage5 = New System.Windows.Forms.TabPage()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.RacesDataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn52 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn39 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn41 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RaceNameLabel2 = New System.Windows.Forms.Label()
+        Me.RaceDateLabel2 = New System.Windows.Forms.Label()
+        Me.RaceDistanceLabel2 = New System.Windows.Forms.Label()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.SearchForEntryBtn = New System.Windows.Forms.Button()
+        Me.BirdsDataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.BandNoDataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BirdColourDataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SexDataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.HiddenBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.EnterInRaceBtn = New System.Windows.Forms.Button()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.Button15 = New System.Windows.Forms.Button()
+        Me.Button16 = New System.Windows.Forms.Button()
+        Me.Button17 = New System.Windows.Forms.Button()
+        Me.Button19 = New System.Windows.Forms.Button()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn36 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn42 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn43 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn4 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn5 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn6 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn7 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn8 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn9 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn10 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.GroupBox23 = New System.Windows.Forms.GroupBox()
+        Me.EntryBandCaptionLabel = New System.Windows.Forms.Label()
+        Me.BandNoTextBox1 = New System.Windows.Forms.TextBox()
+        Me.EntryColourCaptionLabel = New System.Windows.Forms.Label()
+        Me.BirdColourTextBox = New System.Windows.Forms.TextBox()
+        Me.EntrySexCaptionLabel = New System.Windows.Forms.Label()
+        Me.SexTextBox1 = New System.Windows.Forms.TextBox()
+        Me.EntryTeamCaptionLabel = New System.Windows.Forms.Label()
+        Me.TeamTextBox = New System.Windows.Forms.TextBox()
+        Me.EntrySpecialCaptionLabel = New System.Windows.Forms.Label()
+        Me.SpecialTextBox = New System.Windows.Forms.TextBox()
+        Me.NomCheckBox = New System.Windows.Forms.CheckBox()
+        Me.Pool1CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Pool1NameLabel2 = New System.Windows.Forms.Label()
+        Me.Pool2CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Pool2NameLabel2 = New System.Windows.Forms.Label()
+        Me.Pool3CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Pool3NameLabel2 = New System.Windows.Forms.Label()
+        Me.Pool4CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Pool4NameLabel2 = New System.Windows.Forms.Label()
+        Me.Pool5CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Pool5NameLabel2 = New System.Windows.Forms.Label()
+        Me.Pool6CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Pool6NameLabel1 = New System.Windows.Forms.Label()
+        Me.Button12 = New System.Windows.Forms.Button()
+        Me.Button13 = New System.Windows.Forms.Button()
+        Me.GroupBox24 = New System.Windows.Forms.GroupBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.TotBirdsEnteredTxt = New System.Windows.Forms.TextBox()
+        Me.Button14 = New System.Windows.Forms.Button()
+        Me.BirdsInRaceCaptionLabel = New System.Windows.Forms.Label()
+        Me.BirdsInRaceTxt = New System.Windows.Forms.TextBox()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.RaceNoNumericUpDown = New System.Windows.Forms.NumericUpDown()
+        Me.AddFomLiveButton = New System.Windows.Forms.Button()
+        Me.GroupBox25 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
+        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn34 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn35 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TabPage6 = New System.Windows.Forms.TabPage()
         Me.TabPage7 = New System.Windows.Forms.TabPage()
         Me.TabPage8 = New System.Windows.Forms.TabPage()
@@ -189,6 +262,14 @@ Partial Class Form1
         Me.TabPage3.SuspendLayout()
         Me.TabPage4.SuspendLayout()
         Me.TabPage5.SuspendLayout()
+        CType(Me.RacesDataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BirdsDataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox23.SuspendLayout()
+        Me.GroupBox24.SuspendLayout()
+        CType(Me.RaceNoNumericUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox25.SuspendLayout()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage6.SuspendLayout()
         Me.TabPage7.SuspendLayout()
         Me.TabPage8.SuspendLayout()
@@ -742,6 +823,31 @@ Partial Class Form1
         '
         'TabPage5
         '
+        Me.TabPage5.Controls.Add(Me.Label13)
+        Me.TabPage5.Controls.Add(Me.RacesDataGridView1)
+        Me.TabPage5.Controls.Add(Me.RaceNameLabel2)
+        Me.TabPage5.Controls.Add(Me.RaceDateLabel2)
+        Me.TabPage5.Controls.Add(Me.RaceDistanceLabel2)
+        Me.TabPage5.Controls.Add(Me.CheckBox2)
+        Me.TabPage5.Controls.Add(Me.SearchForEntryBtn)
+        Me.TabPage5.Controls.Add(Me.BirdsDataGridView1)
+        Me.TabPage5.Controls.Add(Me.HiddenBandNoTextBox)
+        Me.TabPage5.Controls.Add(Me.EnterInRaceBtn)
+        Me.TabPage5.Controls.Add(Me.TextBox2)
+        Me.TabPage5.Controls.Add(Me.Button15)
+        Me.TabPage5.Controls.Add(Me.Button16)
+        Me.TabPage5.Controls.Add(Me.Button17)
+        Me.TabPage5.Controls.Add(Me.Button19)
+        Me.TabPage5.Controls.Add(Me.DataGridView1)
+        Me.TabPage5.Controls.Add(Me.GroupBox23)
+        Me.TabPage5.Controls.Add(Me.GroupBox24)
+        Me.TabPage5.Controls.Add(Me.BirdsInRaceCaptionLabel)
+        Me.TabPage5.Controls.Add(Me.BirdsInRaceTxt)
+        Me.TabPage5.Controls.Add(Me.Button11)
+        Me.TabPage5.Controls.Add(Me.Label33)
+        Me.TabPage5.Controls.Add(Me.RaceNoNumericUpDown)
+        Me.TabPage5.Controls.Add(Me.AddFomLiveButton)
+        Me.TabPage5.Controls.Add(Me.GroupBox25)
         Me.TabPage5.Location = New System.Drawing.Point(4, 22)
         Me.TabPage5.Name = "TabPage5"
         Me.TabPage5.Padding = New System.Windows.Forms.Padding(3)
@@ -749,6 +855,694 @@ Partial Class Form1
         Me.TabPage5.TabIndex = 4
         Me.TabPage5.Text = "Race Entry"
         Me.TabPage5.UseVisualStyleBackColor = True
+        ' Mono drops a relation's DataMember set before its DataSource; it takes it set again.
+        Me.RacesRacesFlownBindingSource.DataMember = "Races_RacesFlown"
+        Me.RacesFlownBindingSource.DataMember = "FK_Birds_RacesFlown"
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Location = New System.Drawing.Point(8, 8)
+        Me.Label13.Name = "Label13"
+        Me.Label13.TabIndex = 0
+        Me.Label13.Text = "Races"
+        '
+        'RacesDataGridView1
+        '
+        Me.RacesDataGridView1.AllowUserToAddRows = False
+        Me.RacesDataGridView1.AllowUserToDeleteRows = False
+        Me.RacesDataGridView1.AutoGenerateColumns = False
+        Me.RacesDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn52, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn41})
+        Me.RacesDataGridView1.DataSource = Me.RacesBindingSource
+        Me.RacesDataGridView1.MultiSelect = False
+        Me.RacesDataGridView1.ReadOnly = True
+        Me.RacesDataGridView1.RowHeadersVisible = False
+        Me.RacesDataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.RacesDataGridView1.Location = New System.Drawing.Point(8, 26)
+        Me.RacesDataGridView1.Name = "RacesDataGridView1"
+        Me.RacesDataGridView1.Size = New System.Drawing.Size(330, 140)
+        Me.RacesDataGridView1.TabIndex = 1
+        '
+        'DataGridViewTextBoxColumn52
+        '
+        Me.DataGridViewTextBoxColumn52.DataPropertyName = "RaceName"
+        Me.DataGridViewTextBoxColumn52.HeaderText = "Race"
+        Me.DataGridViewTextBoxColumn52.Name = "DataGridViewTextBoxColumn52"
+        Me.DataGridViewTextBoxColumn52.ReadOnly = True
+        Me.DataGridViewTextBoxColumn52.Width = 120
+        '
+        'DataGridViewTextBoxColumn39
+        '
+        Me.DataGridViewTextBoxColumn39.DataPropertyName = "RaceDate"
+        Me.DataGridViewTextBoxColumn39.HeaderText = "Date"
+        Me.DataGridViewTextBoxColumn39.Name = "DataGridViewTextBoxColumn39"
+        Me.DataGridViewTextBoxColumn39.ReadOnly = True
+        Me.DataGridViewTextBoxColumn39.Width = 100
+        '
+        'DataGridViewTextBoxColumn41
+        '
+        Me.DataGridViewTextBoxColumn41.DataPropertyName = "RaceDistance"
+        Me.DataGridViewTextBoxColumn41.HeaderText = "Distance"
+        Me.DataGridViewTextBoxColumn41.Name = "DataGridViewTextBoxColumn41"
+        Me.DataGridViewTextBoxColumn41.ReadOnly = True
+        Me.DataGridViewTextBoxColumn41.Width = 70
+        '
+        'RaceNameLabel2
+        '
+        Me.RaceNameLabel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.RaceNameLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.RaceNameLabel2.Location = New System.Drawing.Point(8, 172)
+        Me.RaceNameLabel2.Name = "RaceNameLabel2"
+        Me.RaceNameLabel2.Size = New System.Drawing.Size(150, 20)
+        Me.RaceNameLabel2.TabIndex = 2
+        '
+        'RaceDateLabel2
+        '
+        Me.RaceDateLabel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.RaceDateLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.RaceDateLabel2.Location = New System.Drawing.Point(162, 172)
+        Me.RaceDateLabel2.Name = "RaceDateLabel2"
+        Me.RaceDateLabel2.Size = New System.Drawing.Size(90, 20)
+        Me.RaceDateLabel2.TabIndex = 3
+        '
+        'RaceDistanceLabel2
+        '
+        Me.RaceDistanceLabel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.RaceDistanceLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.RaceDistanceLabel2.Location = New System.Drawing.Point(256, 172)
+        Me.RaceDistanceLabel2.Name = "RaceDistanceLabel2"
+        Me.RaceDistanceLabel2.Size = New System.Drawing.Size(82, 20)
+        Me.RaceDistanceLabel2.TabIndex = 4
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        Me.CheckBox2.Location = New System.Drawing.Point(8, 200)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.TabIndex = 5
+        Me.CheckBox2.Text = "Race Birds Only"
+        '
+        'SearchForEntryBtn
+        '
+        Me.SearchForEntryBtn.UseVisualStyleBackColor = True
+        Me.SearchForEntryBtn.Location = New System.Drawing.Point(218, 196)
+        Me.SearchForEntryBtn.Name = "SearchForEntryBtn"
+        Me.SearchForEntryBtn.Size = New System.Drawing.Size(120, 23)
+        Me.SearchForEntryBtn.TabIndex = 6
+        Me.SearchForEntryBtn.Text = "Search Bird"
+        '
+        'BirdsDataGridView1
+        '
+        Me.BirdsDataGridView1.AllowUserToAddRows = False
+        Me.BirdsDataGridView1.AllowUserToDeleteRows = False
+        Me.BirdsDataGridView1.AutoGenerateColumns = False
+        Me.BirdsDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.BandNoDataGridViewTextBoxColumn2, Me.BirdColourDataGridViewTextBoxColumn3, Me.SexDataGridViewTextBoxColumn2})
+        Me.BirdsDataGridView1.DataSource = Me.BirdsBindingSource1
+        Me.BirdsDataGridView1.MultiSelect = False
+        Me.BirdsDataGridView1.ReadOnly = True
+        Me.BirdsDataGridView1.RowHeadersVisible = False
+        Me.BirdsDataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.BirdsDataGridView1.Location = New System.Drawing.Point(8, 224)
+        Me.BirdsDataGridView1.Name = "BirdsDataGridView1"
+        Me.BirdsDataGridView1.Size = New System.Drawing.Size(330, 290)
+        Me.BirdsDataGridView1.TabIndex = 7
+        '
+        'BandNoDataGridViewTextBoxColumn2
+        '
+        Me.BandNoDataGridViewTextBoxColumn2.DataPropertyName = "BandNo"
+        Me.BandNoDataGridViewTextBoxColumn2.HeaderText = "Band No"
+        Me.BandNoDataGridViewTextBoxColumn2.Name = "BandNoDataGridViewTextBoxColumn2"
+        Me.BandNoDataGridViewTextBoxColumn2.ReadOnly = True
+        Me.BandNoDataGridViewTextBoxColumn2.Width = 150
+        '
+        'BirdColourDataGridViewTextBoxColumn3
+        '
+        Me.BirdColourDataGridViewTextBoxColumn3.DataPropertyName = "BirdColour"
+        Me.BirdColourDataGridViewTextBoxColumn3.HeaderText = "Colour"
+        Me.BirdColourDataGridViewTextBoxColumn3.Name = "BirdColourDataGridViewTextBoxColumn3"
+        Me.BirdColourDataGridViewTextBoxColumn3.ReadOnly = True
+        Me.BirdColourDataGridViewTextBoxColumn3.Width = 80
+        '
+        'SexDataGridViewTextBoxColumn2
+        '
+        Me.SexDataGridViewTextBoxColumn2.DataPropertyName = "Sex"
+        Me.SexDataGridViewTextBoxColumn2.HeaderText = "Sex"
+        Me.SexDataGridViewTextBoxColumn2.Name = "SexDataGridViewTextBoxColumn2"
+        Me.SexDataGridViewTextBoxColumn2.ReadOnly = True
+        Me.SexDataGridViewTextBoxColumn2.Width = 60
+        '
+        'HiddenBandNoTextBox
+        '
+        Me.HiddenBandNoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "BandNo", True))
+        Me.HiddenBandNoTextBox.Visible = False
+        Me.HiddenBandNoTextBox.Location = New System.Drawing.Point(8, 520)
+        Me.HiddenBandNoTextBox.Name = "HiddenBandNoTextBox"
+        Me.HiddenBandNoTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.HiddenBandNoTextBox.TabIndex = 8
+        '
+        'EnterInRaceBtn
+        '
+        Me.EnterInRaceBtn.UseVisualStyleBackColor = True
+        Me.EnterInRaceBtn.Location = New System.Drawing.Point(8, 520)
+        Me.EnterInRaceBtn.Name = "EnterInRaceBtn"
+        Me.EnterInRaceBtn.Size = New System.Drawing.Size(330, 25)
+        Me.EnterInRaceBtn.TabIndex = 9
+        Me.EnterInRaceBtn.Text = "Enter In Race"
+        '
+        'TextBox2
+        '
+        Me.TextBox2.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.TextBox2.Location = New System.Drawing.Point(8, 553)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(150, 20)
+        Me.TextBox2.TabIndex = 10
+        '
+        'Button15
+        '
+        Me.Button15.UseVisualStyleBackColor = True
+        Me.Button15.Location = New System.Drawing.Point(164, 551)
+        Me.Button15.Name = "Button15"
+        Me.Button15.Size = New System.Drawing.Size(80, 23)
+        Me.Button15.TabIndex = 11
+        Me.Button15.Text = "Find"
+        '
+        'Button16
+        '
+        Me.Button16.UseVisualStyleBackColor = True
+        Me.Button16.Location = New System.Drawing.Point(250, 551)
+        Me.Button16.Name = "Button16"
+        Me.Button16.Size = New System.Drawing.Size(88, 23)
+        Me.Button16.TabIndex = 12
+        Me.Button16.Text = "Find && Enter"
+        '
+        'Button17
+        '
+        Me.Button17.UseVisualStyleBackColor = True
+        Me.Button17.Location = New System.Drawing.Point(8, 581)
+        Me.Button17.Name = "Button17"
+        Me.Button17.Size = New System.Drawing.Size(160, 23)
+        Me.Button17.TabIndex = 13
+        Me.Button17.Text = "Enter All Race Birds"
+        '
+        'Button19
+        '
+        Me.Button19.UseVisualStyleBackColor = True
+        Me.Button19.Location = New System.Drawing.Point(178, 581)
+        Me.Button19.Name = "Button19"
+        Me.Button19.Size = New System.Drawing.Size(160, 23)
+        Me.Button19.TabIndex = 14
+        Me.Button19.Text = "Remove All Entries"
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewCheckBoxColumn4, Me.DataGridViewCheckBoxColumn5, Me.DataGridViewCheckBoxColumn6, Me.DataGridViewCheckBoxColumn7, Me.DataGridViewCheckBoxColumn8, Me.DataGridViewCheckBoxColumn9, Me.DataGridViewCheckBoxColumn10})
+        Me.DataGridView1.DataSource = Me.RacesRacesFlownBindingSource
+        Me.DataGridView1.MultiSelect = False
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.Location = New System.Drawing.Point(346, 8)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.Size = New System.Drawing.Size(622, 250)
+        Me.DataGridView1.TabIndex = 15
+        '
+        'DataGridViewTextBoxColumn36
+        '
+        Me.DataGridViewTextBoxColumn36.DataPropertyName = "BandNo"
+        Me.DataGridViewTextBoxColumn36.HeaderText = "Band No"
+        Me.DataGridViewTextBoxColumn36.Name = "DataGridViewTextBoxColumn36"
+        Me.DataGridViewTextBoxColumn36.ReadOnly = True
+        Me.DataGridViewTextBoxColumn36.Width = 120
+        '
+        'DataGridViewTextBoxColumn42
+        '
+        Me.DataGridViewTextBoxColumn42.DataPropertyName = "BirdColour"
+        Me.DataGridViewTextBoxColumn42.HeaderText = "Colour"
+        Me.DataGridViewTextBoxColumn42.Name = "DataGridViewTextBoxColumn42"
+        Me.DataGridViewTextBoxColumn42.ReadOnly = True
+        Me.DataGridViewTextBoxColumn42.Width = 60
+        '
+        'DataGridViewTextBoxColumn43
+        '
+        Me.DataGridViewTextBoxColumn43.DataPropertyName = "Sex"
+        Me.DataGridViewTextBoxColumn43.HeaderText = "Sex"
+        Me.DataGridViewTextBoxColumn43.Name = "DataGridViewTextBoxColumn43"
+        Me.DataGridViewTextBoxColumn43.ReadOnly = True
+        Me.DataGridViewTextBoxColumn43.Width = 40
+        '
+        'DataGridViewCheckBoxColumn4
+        '
+        Me.DataGridViewCheckBoxColumn4.DataPropertyName = "Nom"
+        Me.DataGridViewCheckBoxColumn4.HeaderText = "Nom"
+        Me.DataGridViewCheckBoxColumn4.Name = "DataGridViewCheckBoxColumn4"
+        Me.DataGridViewCheckBoxColumn4.ReadOnly = True
+        Me.DataGridViewCheckBoxColumn4.Width = 50
+        '
+        'DataGridViewCheckBoxColumn5
+        '
+        Me.DataGridViewCheckBoxColumn5.DataPropertyName = "Pool1"
+        Me.DataGridViewCheckBoxColumn5.HeaderText = "Pool 1"
+        Me.DataGridViewCheckBoxColumn5.Name = "DataGridViewCheckBoxColumn5"
+        Me.DataGridViewCheckBoxColumn5.ReadOnly = True
+        Me.DataGridViewCheckBoxColumn5.Width = 50
+        '
+        'DataGridViewCheckBoxColumn6
+        '
+        Me.DataGridViewCheckBoxColumn6.DataPropertyName = "Pool2"
+        Me.DataGridViewCheckBoxColumn6.HeaderText = "Pool 2"
+        Me.DataGridViewCheckBoxColumn6.Name = "DataGridViewCheckBoxColumn6"
+        Me.DataGridViewCheckBoxColumn6.ReadOnly = True
+        Me.DataGridViewCheckBoxColumn6.Width = 50
+        '
+        'DataGridViewCheckBoxColumn7
+        '
+        Me.DataGridViewCheckBoxColumn7.DataPropertyName = "Pool3"
+        Me.DataGridViewCheckBoxColumn7.HeaderText = "Pool 3"
+        Me.DataGridViewCheckBoxColumn7.Name = "DataGridViewCheckBoxColumn7"
+        Me.DataGridViewCheckBoxColumn7.ReadOnly = True
+        Me.DataGridViewCheckBoxColumn7.Width = 50
+        '
+        'DataGridViewCheckBoxColumn8
+        '
+        Me.DataGridViewCheckBoxColumn8.DataPropertyName = "Pool4"
+        Me.DataGridViewCheckBoxColumn8.HeaderText = "Pool 4"
+        Me.DataGridViewCheckBoxColumn8.Name = "DataGridViewCheckBoxColumn8"
+        Me.DataGridViewCheckBoxColumn8.ReadOnly = True
+        Me.DataGridViewCheckBoxColumn8.Width = 50
+        '
+        'DataGridViewCheckBoxColumn9
+        '
+        Me.DataGridViewCheckBoxColumn9.DataPropertyName = "Pool5"
+        Me.DataGridViewCheckBoxColumn9.HeaderText = "Pool 5"
+        Me.DataGridViewCheckBoxColumn9.Name = "DataGridViewCheckBoxColumn9"
+        Me.DataGridViewCheckBoxColumn9.ReadOnly = True
+        Me.DataGridViewCheckBoxColumn9.Width = 50
+        '
+        'DataGridViewCheckBoxColumn10
+        '
+        Me.DataGridViewCheckBoxColumn10.DataPropertyName = "Pool6"
+        Me.DataGridViewCheckBoxColumn10.HeaderText = "Pool 6"
+        Me.DataGridViewCheckBoxColumn10.Name = "DataGridViewCheckBoxColumn10"
+        Me.DataGridViewCheckBoxColumn10.ReadOnly = True
+        Me.DataGridViewCheckBoxColumn10.Width = 50
+        '
+        'GroupBox23
+        '
+        Me.GroupBox23.Controls.Add(Me.Button13)
+        Me.GroupBox23.Controls.Add(Me.Button12)
+        Me.GroupBox23.Controls.Add(Me.Pool6NameLabel1)
+        Me.GroupBox23.Controls.Add(Me.Pool6CheckBox)
+        Me.GroupBox23.Controls.Add(Me.Pool5NameLabel2)
+        Me.GroupBox23.Controls.Add(Me.Pool5CheckBox)
+        Me.GroupBox23.Controls.Add(Me.Pool4NameLabel2)
+        Me.GroupBox23.Controls.Add(Me.Pool4CheckBox)
+        Me.GroupBox23.Controls.Add(Me.Pool3NameLabel2)
+        Me.GroupBox23.Controls.Add(Me.Pool3CheckBox)
+        Me.GroupBox23.Controls.Add(Me.Pool2NameLabel2)
+        Me.GroupBox23.Controls.Add(Me.Pool2CheckBox)
+        Me.GroupBox23.Controls.Add(Me.Pool1NameLabel2)
+        Me.GroupBox23.Controls.Add(Me.Pool1CheckBox)
+        Me.GroupBox23.Controls.Add(Me.NomCheckBox)
+        Me.GroupBox23.Controls.Add(Me.SpecialTextBox)
+        Me.GroupBox23.Controls.Add(Me.EntrySpecialCaptionLabel)
+        Me.GroupBox23.Controls.Add(Me.TeamTextBox)
+        Me.GroupBox23.Controls.Add(Me.EntryTeamCaptionLabel)
+        Me.GroupBox23.Controls.Add(Me.SexTextBox1)
+        Me.GroupBox23.Controls.Add(Me.EntrySexCaptionLabel)
+        Me.GroupBox23.Controls.Add(Me.BirdColourTextBox)
+        Me.GroupBox23.Controls.Add(Me.EntryColourCaptionLabel)
+        Me.GroupBox23.Controls.Add(Me.BandNoTextBox1)
+        Me.GroupBox23.Controls.Add(Me.EntryBandCaptionLabel)
+        Me.GroupBox23.Location = New System.Drawing.Point(346, 264)
+        Me.GroupBox23.Name = "GroupBox23"
+        Me.GroupBox23.Size = New System.Drawing.Size(400, 220)
+        Me.GroupBox23.TabIndex = 16
+        Me.GroupBox23.Text = "Entry"
+        '
+        'EntryBandCaptionLabel
+        '
+        Me.EntryBandCaptionLabel.AutoSize = True
+        Me.EntryBandCaptionLabel.Location = New System.Drawing.Point(8, 23)
+        Me.EntryBandCaptionLabel.Name = "EntryBandCaptionLabel"
+        Me.EntryBandCaptionLabel.TabIndex = 0
+        Me.EntryBandCaptionLabel.Text = "Band"
+        '
+        'BandNoTextBox1
+        '
+        Me.BandNoTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesRacesFlownBindingSource, "BandNo", True))
+        Me.BandNoTextBox1.ReadOnly = True
+        Me.BandNoTextBox1.Location = New System.Drawing.Point(60, 20)
+        Me.BandNoTextBox1.Name = "BandNoTextBox1"
+        Me.BandNoTextBox1.Size = New System.Drawing.Size(130, 20)
+        Me.BandNoTextBox1.TabIndex = 1
+        '
+        'EntryColourCaptionLabel
+        '
+        Me.EntryColourCaptionLabel.AutoSize = True
+        Me.EntryColourCaptionLabel.Location = New System.Drawing.Point(200, 23)
+        Me.EntryColourCaptionLabel.Name = "EntryColourCaptionLabel"
+        Me.EntryColourCaptionLabel.TabIndex = 2
+        Me.EntryColourCaptionLabel.Text = "Colour"
+        '
+        'BirdColourTextBox
+        '
+        Me.BirdColourTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesRacesFlownBindingSource, "BirdColour", True))
+        Me.BirdColourTextBox.ReadOnly = True
+        Me.BirdColourTextBox.Location = New System.Drawing.Point(245, 20)
+        Me.BirdColourTextBox.Name = "BirdColourTextBox"
+        Me.BirdColourTextBox.Size = New System.Drawing.Size(50, 20)
+        Me.BirdColourTextBox.TabIndex = 3
+        '
+        'EntrySexCaptionLabel
+        '
+        Me.EntrySexCaptionLabel.AutoSize = True
+        Me.EntrySexCaptionLabel.Location = New System.Drawing.Point(305, 23)
+        Me.EntrySexCaptionLabel.Name = "EntrySexCaptionLabel"
+        Me.EntrySexCaptionLabel.TabIndex = 4
+        Me.EntrySexCaptionLabel.Text = "Sex"
+        '
+        'SexTextBox1
+        '
+        Me.SexTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesRacesFlownBindingSource, "Sex", True))
+        Me.SexTextBox1.ReadOnly = True
+        Me.SexTextBox1.Location = New System.Drawing.Point(335, 20)
+        Me.SexTextBox1.Name = "SexTextBox1"
+        Me.SexTextBox1.Size = New System.Drawing.Size(55, 20)
+        Me.SexTextBox1.TabIndex = 5
+        '
+        'EntryTeamCaptionLabel
+        '
+        Me.EntryTeamCaptionLabel.AutoSize = True
+        Me.EntryTeamCaptionLabel.Location = New System.Drawing.Point(8, 49)
+        Me.EntryTeamCaptionLabel.Name = "EntryTeamCaptionLabel"
+        Me.EntryTeamCaptionLabel.TabIndex = 6
+        Me.EntryTeamCaptionLabel.Text = "Team"
+        '
+        'TeamTextBox
+        '
+        Me.TeamTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesRacesFlownBindingSource, "Team", True))
+        Me.TeamTextBox.MaxLength = 30
+        Me.TeamTextBox.Location = New System.Drawing.Point(60, 46)
+        Me.TeamTextBox.Name = "TeamTextBox"
+        Me.TeamTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.TeamTextBox.TabIndex = 7
+        '
+        'EntrySpecialCaptionLabel
+        '
+        Me.EntrySpecialCaptionLabel.AutoSize = True
+        Me.EntrySpecialCaptionLabel.Location = New System.Drawing.Point(200, 49)
+        Me.EntrySpecialCaptionLabel.Name = "EntrySpecialCaptionLabel"
+        Me.EntrySpecialCaptionLabel.TabIndex = 8
+        Me.EntrySpecialCaptionLabel.Text = "Special"
+        '
+        'SpecialTextBox
+        '
+        Me.SpecialTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesRacesFlownBindingSource, "Special", True))
+        Me.SpecialTextBox.MaxLength = 30
+        Me.SpecialTextBox.Location = New System.Drawing.Point(245, 46)
+        Me.SpecialTextBox.Name = "SpecialTextBox"
+        Me.SpecialTextBox.Size = New System.Drawing.Size(145, 20)
+        Me.SpecialTextBox.TabIndex = 9
+        '
+        'NomCheckBox
+        '
+        Me.NomCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RacesRacesFlownBindingSource, "Nom", True))
+        Me.NomCheckBox.AutoSize = True
+        Me.NomCheckBox.UseVisualStyleBackColor = True
+        Me.NomCheckBox.Location = New System.Drawing.Point(8, 76)
+        Me.NomCheckBox.Name = "NomCheckBox"
+        Me.NomCheckBox.TabIndex = 10
+        Me.NomCheckBox.Text = "Nominated"
+        '
+        'Pool1CheckBox
+        '
+        Me.Pool1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RacesRacesFlownBindingSource, "Pool1", True))
+        Me.Pool1CheckBox.AutoSize = True
+        Me.Pool1CheckBox.UseVisualStyleBackColor = True
+        Me.Pool1CheckBox.Location = New System.Drawing.Point(8, 102)
+        Me.Pool1CheckBox.Name = "Pool1CheckBox"
+        Me.Pool1CheckBox.TabIndex = 11
+        Me.Pool1CheckBox.Text = "Pool 1"
+        '
+        'Pool1NameLabel2
+        '
+        Me.Pool1NameLabel2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool1Name", True))
+        Me.Pool1NameLabel2.AutoSize = True
+        Me.Pool1NameLabel2.Location = New System.Drawing.Point(75, 103)
+        Me.Pool1NameLabel2.Name = "Pool1NameLabel2"
+        Me.Pool1NameLabel2.TabIndex = 12
+        '
+        'Pool2CheckBox
+        '
+        Me.Pool2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RacesRacesFlownBindingSource, "Pool2", True))
+        Me.Pool2CheckBox.AutoSize = True
+        Me.Pool2CheckBox.UseVisualStyleBackColor = True
+        Me.Pool2CheckBox.Location = New System.Drawing.Point(8, 126)
+        Me.Pool2CheckBox.Name = "Pool2CheckBox"
+        Me.Pool2CheckBox.TabIndex = 13
+        Me.Pool2CheckBox.Text = "Pool 2"
+        '
+        'Pool2NameLabel2
+        '
+        Me.Pool2NameLabel2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool2Name", True))
+        Me.Pool2NameLabel2.AutoSize = True
+        Me.Pool2NameLabel2.Location = New System.Drawing.Point(75, 127)
+        Me.Pool2NameLabel2.Name = "Pool2NameLabel2"
+        Me.Pool2NameLabel2.TabIndex = 14
+        '
+        'Pool3CheckBox
+        '
+        Me.Pool3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RacesRacesFlownBindingSource, "Pool3", True))
+        Me.Pool3CheckBox.AutoSize = True
+        Me.Pool3CheckBox.UseVisualStyleBackColor = True
+        Me.Pool3CheckBox.Location = New System.Drawing.Point(8, 150)
+        Me.Pool3CheckBox.Name = "Pool3CheckBox"
+        Me.Pool3CheckBox.TabIndex = 15
+        Me.Pool3CheckBox.Text = "Pool 3"
+        '
+        'Pool3NameLabel2
+        '
+        Me.Pool3NameLabel2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool3Name", True))
+        Me.Pool3NameLabel2.AutoSize = True
+        Me.Pool3NameLabel2.Location = New System.Drawing.Point(75, 151)
+        Me.Pool3NameLabel2.Name = "Pool3NameLabel2"
+        Me.Pool3NameLabel2.TabIndex = 16
+        '
+        'Pool4CheckBox
+        '
+        Me.Pool4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RacesRacesFlownBindingSource, "Pool4", True))
+        Me.Pool4CheckBox.AutoSize = True
+        Me.Pool4CheckBox.UseVisualStyleBackColor = True
+        Me.Pool4CheckBox.Location = New System.Drawing.Point(200, 102)
+        Me.Pool4CheckBox.Name = "Pool4CheckBox"
+        Me.Pool4CheckBox.TabIndex = 17
+        Me.Pool4CheckBox.Text = "Pool 4"
+        '
+        'Pool4NameLabel2
+        '
+        Me.Pool4NameLabel2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool4Name", True))
+        Me.Pool4NameLabel2.AutoSize = True
+        Me.Pool4NameLabel2.Location = New System.Drawing.Point(267, 103)
+        Me.Pool4NameLabel2.Name = "Pool4NameLabel2"
+        Me.Pool4NameLabel2.TabIndex = 18
+        '
+        'Pool5CheckBox
+        '
+        Me.Pool5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RacesRacesFlownBindingSource, "Pool5", True))
+        Me.Pool5CheckBox.AutoSize = True
+        Me.Pool5CheckBox.UseVisualStyleBackColor = True
+        Me.Pool5CheckBox.Location = New System.Drawing.Point(200, 126)
+        Me.Pool5CheckBox.Name = "Pool5CheckBox"
+        Me.Pool5CheckBox.TabIndex = 19
+        Me.Pool5CheckBox.Text = "Pool 5"
+        '
+        'Pool5NameLabel2
+        '
+        Me.Pool5NameLabel2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool5Name", True))
+        Me.Pool5NameLabel2.AutoSize = True
+        Me.Pool5NameLabel2.Location = New System.Drawing.Point(267, 127)
+        Me.Pool5NameLabel2.Name = "Pool5NameLabel2"
+        Me.Pool5NameLabel2.TabIndex = 20
+        '
+        'Pool6CheckBox
+        '
+        Me.Pool6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RacesRacesFlownBindingSource, "Pool6", True))
+        Me.Pool6CheckBox.AutoSize = True
+        Me.Pool6CheckBox.UseVisualStyleBackColor = True
+        Me.Pool6CheckBox.Location = New System.Drawing.Point(200, 150)
+        Me.Pool6CheckBox.Name = "Pool6CheckBox"
+        Me.Pool6CheckBox.TabIndex = 21
+        Me.Pool6CheckBox.Text = "Pool 6"
+        '
+        'Pool6NameLabel1
+        '
+        Me.Pool6NameLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool6Name", True))
+        Me.Pool6NameLabel1.AutoSize = True
+        Me.Pool6NameLabel1.Location = New System.Drawing.Point(267, 151)
+        Me.Pool6NameLabel1.Name = "Pool6NameLabel1"
+        Me.Pool6NameLabel1.TabIndex = 22
+        '
+        'Button12
+        '
+        Me.Button12.UseVisualStyleBackColor = True
+        Me.Button12.Location = New System.Drawing.Point(8, 186)
+        Me.Button12.Name = "Button12"
+        Me.Button12.Size = New System.Drawing.Size(110, 25)
+        Me.Button12.TabIndex = 23
+        Me.Button12.Text = "Remove Entry"
+        '
+        'Button13
+        '
+        Me.Button13.UseVisualStyleBackColor = True
+        Me.Button13.Location = New System.Drawing.Point(280, 186)
+        Me.Button13.Name = "Button13"
+        Me.Button13.Size = New System.Drawing.Size(110, 25)
+        Me.Button13.TabIndex = 24
+        Me.Button13.Text = "Save Entry"
+        '
+        'GroupBox24
+        '
+        Me.GroupBox24.Controls.Add(Me.Button14)
+        Me.GroupBox24.Controls.Add(Me.TotBirdsEnteredTxt)
+        Me.GroupBox24.Controls.Add(Me.Label14)
+        Me.GroupBox24.Location = New System.Drawing.Point(754, 264)
+        Me.GroupBox24.Name = "GroupBox24"
+        Me.GroupBox24.Size = New System.Drawing.Size(214, 96)
+        Me.GroupBox24.TabIndex = 17
+        Me.GroupBox24.Text = "Entered"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(8, 23)
+        Me.Label14.Name = "Label14"
+        Me.Label14.TabIndex = 0
+        Me.Label14.Text = "Birds Entered"
+        '
+        'TotBirdsEnteredTxt
+        '
+        Me.TotBirdsEnteredTxt.ReadOnly = True
+        Me.TotBirdsEnteredTxt.Location = New System.Drawing.Point(110, 20)
+        Me.TotBirdsEnteredTxt.Name = "TotBirdsEnteredTxt"
+        Me.TotBirdsEnteredTxt.Size = New System.Drawing.Size(96, 20)
+        Me.TotBirdsEnteredTxt.TabIndex = 1
+        '
+        'Button14
+        '
+        Me.Button14.UseVisualStyleBackColor = True
+        Me.Button14.Location = New System.Drawing.Point(8, 56)
+        Me.Button14.Name = "Button14"
+        Me.Button14.Size = New System.Drawing.Size(198, 25)
+        Me.Button14.TabIndex = 2
+        Me.Button14.Text = "Print Entry Form"
+        '
+        'BirdsInRaceCaptionLabel
+        '
+        Me.BirdsInRaceCaptionLabel.AutoSize = True
+        Me.BirdsInRaceCaptionLabel.Location = New System.Drawing.Point(754, 373)
+        Me.BirdsInRaceCaptionLabel.Name = "BirdsInRaceCaptionLabel"
+        Me.BirdsInRaceCaptionLabel.TabIndex = 18
+        Me.BirdsInRaceCaptionLabel.Text = "Birds In Race"
+        '
+        'BirdsInRaceTxt
+        '
+        Me.BirdsInRaceTxt.Location = New System.Drawing.Point(840, 370)
+        Me.BirdsInRaceTxt.Name = "BirdsInRaceTxt"
+        Me.BirdsInRaceTxt.Size = New System.Drawing.Size(60, 20)
+        Me.BirdsInRaceTxt.TabIndex = 19
+        '
+        'Button11
+        '
+        Me.Button11.UseVisualStyleBackColor = True
+        Me.Button11.Location = New System.Drawing.Point(906, 368)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(62, 23)
+        Me.Button11.TabIndex = 20
+        Me.Button11.Text = "Save"
+        '
+        'Label33
+        '
+        Me.Label33.AutoSize = True
+        Me.Label33.Location = New System.Drawing.Point(754, 405)
+        Me.Label33.Name = "Label33"
+        Me.Label33.TabIndex = 21
+        Me.Label33.Text = "Flight No"
+        '
+        'RaceNoNumericUpDown
+        '
+        Me.RaceNoNumericUpDown.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.RaceNoNumericUpDown.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.RaceNoNumericUpDown.Location = New System.Drawing.Point(840, 402)
+        Me.RaceNoNumericUpDown.Name = "RaceNoNumericUpDown"
+        Me.RaceNoNumericUpDown.Size = New System.Drawing.Size(60, 20)
+        Me.RaceNoNumericUpDown.TabIndex = 22
+        '
+        'AddFomLiveButton
+        '
+        Me.AddFomLiveButton.UseVisualStyleBackColor = True
+        Me.AddFomLiveButton.Location = New System.Drawing.Point(754, 430)
+        Me.AddFomLiveButton.Name = "AddFomLiveButton"
+        Me.AddFomLiveButton.Size = New System.Drawing.Size(214, 25)
+        Me.AddFomLiveButton.TabIndex = 23
+        Me.AddFomLiveButton.Text = "Add From Live"
+        '
+        'GroupBox25
+        '
+        Me.GroupBox25.Controls.Add(Me.DataGridView2)
+        Me.GroupBox25.Controls.Add(Me.CheckBox3)
+        Me.GroupBox25.Location = New System.Drawing.Point(346, 490)
+        Me.GroupBox25.Name = "GroupBox25"
+        Me.GroupBox25.Size = New System.Drawing.Size(622, 116)
+        Me.GroupBox25.TabIndex = 24
+        Me.GroupBox25.Text = "Bird's Races"
+        '
+        'CheckBox3
+        '
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Checked = True
+        Me.CheckBox3.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox3.UseVisualStyleBackColor = True
+        Me.CheckBox3.Location = New System.Drawing.Point(8, 18)
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.TabIndex = 0
+        Me.CheckBox3.Text = "Show"
+        '
+        'DataGridView2
+        '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.AllowUserToDeleteRows = False
+        Me.DataGridView2.AutoGenerateColumns = False
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35})
+        Me.DataGridView2.DataSource = Me.RacesFlownBindingSource
+        Me.DataGridView2.MultiSelect = False
+        Me.DataGridView2.ReadOnly = True
+        Me.DataGridView2.RowHeadersVisible = False
+        Me.DataGridView2.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView2.Location = New System.Drawing.Point(8, 40)
+        Me.DataGridView2.Name = "DataGridView2"
+        Me.DataGridView2.Size = New System.Drawing.Size(606, 70)
+        Me.DataGridView2.TabIndex = 1
+        '
+        'DataGridViewTextBoxColumn34
+        '
+        Me.DataGridViewTextBoxColumn34.DataPropertyName = "RaceName"
+        Me.DataGridViewTextBoxColumn34.HeaderText = "Race"
+        Me.DataGridViewTextBoxColumn34.Name = "DataGridViewTextBoxColumn34"
+        Me.DataGridViewTextBoxColumn34.ReadOnly = True
+        Me.DataGridViewTextBoxColumn34.Width = 300
+        '
+        'DataGridViewTextBoxColumn35
+        '
+        Me.DataGridViewTextBoxColumn35.DataPropertyName = "RaceDate"
+        Me.DataGridViewTextBoxColumn35.HeaderText = "Date"
+        Me.DataGridViewTextBoxColumn35.Name = "DataGridViewTextBoxColumn35"
+        Me.DataGridViewTextBoxColumn35.ReadOnly = True
+        Me.DataGridViewTextBoxColumn35.Width = 150
+        Me.ToolTip1.SetToolTip(Me.TextBox2, "Band No of a bird to find")
         '
         'TabPage6
         '
@@ -1415,6 +2209,17 @@ Partial Class Form1
         Me.TabPage3.ResumeLayout(False)
         Me.TabPage4.ResumeLayout(False)
         Me.TabPage5.ResumeLayout(False)
+        CType(Me.RacesDataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BirdsDataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox23.ResumeLayout(False)
+        Me.GroupBox23.PerformLayout()
+        Me.GroupBox24.ResumeLayout(False)
+        Me.GroupBox24.PerformLayout()
+        CType(Me.RaceNoNumericUpDown, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox25.ResumeLayout(False)
+        Me.GroupBox25.PerformLayout()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage6.ResumeLayout(False)
         Me.TabPage7.ResumeLayout(False)
         Me.TabPage8.ResumeLayout(False)

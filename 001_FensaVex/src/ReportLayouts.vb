@@ -24,6 +24,15 @@ Public Class RaceEntryFormLayout
         AddField("Sex1", "RacesFlown.Sex")
         AddField("RaceName1", "RacesFlown.RaceName")
         AddField("RaceDate1", "RacesFlown.RaceDate")
+        AddField("Team1", "RacesFlown.Team")
+        AddField("Special1", "RacesFlown.Special")
+        AddField("Nom1", "RacesFlown.Nom")
+        AddField("Pool1", "RacesFlown.Pool1")
+        AddField("Pool2", "RacesFlown.Pool2")
+        AddField("Pool3", "RacesFlown.Pool3")
+        AddField("Pool4", "RacesFlown.Pool4")
+        AddField("Pool5", "RacesFlown.Pool5")
+        AddField("Pool6", "RacesFlown.Pool6")
     End Sub
 End Class
 

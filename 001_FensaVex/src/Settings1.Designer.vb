@@ -123,4 +123,16 @@ Partial Friend NotInheritable Class Settings1
             Me("LiveToken") = value
         End Set
     End Property
+    
+    <Global.System.Configuration.UserScopedSettingAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Configuration.DefaultSettingValueAttribute("https://mypigeons.bradedex.live")>  _
+    Public Property LiveURL() As String
+        Get
+            Return CType(Me("LiveURL"),String)
+        End Get
+        Set
+            Me("LiveURL") = value
+        End Set
+    End Property
 End Class
