@@ -5,3 +5,6 @@ cd "$(dirname "$0")"
 dotnet build 001_FensaVex/tests/FensaVex.Tests.vbproj -nologo -v q
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
 MONO_IOMAP=all xvfb-run -a mono "$RUNNER" 001_FensaVex/tests/bin/Debug/net48/FensaVex.Tests.dll -noshadow -parallel none
+dotnet build 002_BRADEDEXWinUSB/tests/BRADEDEXWinUSB.Tests.csproj -nologo -v q
+dotnet build 002_BRADEDEXWinUSB/example/Example.csproj -nologo -v q
+xvfb-run -a mono "$RUNNER" 002_BRADEDEXWinUSB/tests/bin/Debug/net48/BRADEDEXWinUSB.Tests.dll -noshadow -parallel none
