@@ -683,8 +683,7 @@ Partial Public Class Form1
         End If
 
         ' This is the three-generation layout. The steps match the branch above, with 14 slots,
-        ' LoftNameFont2 for the loft text, and only the body colour on Box32. The special contact
-        ' fields are not set here.
+        ' LoftNameFont2 for the loft text, and only the body colour on Box32.
         If Settings2.Default.Pedigree = 1 Then
 
             Dim BoxText As TextObject = PedigreeReport.ReportDefinition.ReportObjects("LoftText")
@@ -1037,6 +1036,10 @@ Partial Public Class Form1
             ' Data is assigned after the layout changes and before the formula fields and
             ' selection are set.
             PedigreeReport.SetDataSource(DataSet1)
+            If Settings2.Default.SpecialContact <> "" Then
+                PedigreeReport.DataDefinition.FormulaFields("FancierAdress").Text = "'" & Replace(Settings2.Default.SpecialContact, "'", "''") & "'"
+                PedigreeReport.DataDefinition.FormulaFields("FancierContact").Text = "'" & Replace(Settings2.Default.SpecialEmail, "'", "''") & "'"
+            End If
             ' Values are quoted as Crystal string literals, with embedded single quotes doubled.
             PedigreeReport.DataDefinition.FormulaFields("LoftName").Text = "'" & Replace(LoftName, "'", "''") & "'"
             PedigreeReport.DataDefinition.FormulaFields("Slogan").Text = "'" & Replace(Settings2.Default.Slogan, "'", "''") & "'"

@@ -44,6 +44,10 @@ Partial Class Form1
         Me.CreateChipringFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.PrintPedBtn = New System.Windows.Forms.Button()
+        Me.EmailPedBtn = New System.Windows.Forms.Button()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
@@ -689,6 +693,10 @@ Partial Class Form1
         '
         'TabPage1
         '
+        Me.TabPage1.Controls.Add(Me.EmailPedBtn)
+        Me.TabPage1.Controls.Add(Me.PrintPedBtn)
+        Me.TabPage1.Controls.Add(Me.Button7)
+        Me.TabPage1.Controls.Add(Me.Button5)
         Me.TabPage1.Controls.Add(Me.Button2)
         Me.TabPage1.Controls.Add(Me.DeleteBirdBtn)
         Me.TabPage1.Controls.Add(Me.AddBirdBtn)
@@ -709,6 +717,42 @@ Partial Class Form1
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "Birds"
         Me.TabPage1.UseVisualStyleBackColor = True
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(8, 570)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(100, 25)
+        Me.Button5.TabIndex = 13
+        Me.Button5.Text = "Pedigree"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Button7
+        '
+        Me.Button7.Location = New System.Drawing.Point(114, 570)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(100, 25)
+        Me.Button7.TabIndex = 14
+        Me.Button7.Text = "Offspring"
+        Me.Button7.UseVisualStyleBackColor = True
+        '
+        'PrintPedBtn
+        '
+        Me.PrintPedBtn.Location = New System.Drawing.Point(220, 570)
+        Me.PrintPedBtn.Name = "PrintPedBtn"
+        Me.PrintPedBtn.Size = New System.Drawing.Size(100, 25)
+        Me.PrintPedBtn.TabIndex = 15
+        Me.PrintPedBtn.Text = "Print Pedigree"
+        Me.PrintPedBtn.UseVisualStyleBackColor = True
+        '
+        'EmailPedBtn
+        '
+        Me.EmailPedBtn.Location = New System.Drawing.Point(326, 570)
+        Me.EmailPedBtn.Name = "EmailPedBtn"
+        Me.EmailPedBtn.Size = New System.Drawing.Size(100, 25)
+        Me.EmailPedBtn.TabIndex = 16
+        Me.EmailPedBtn.Text = "Email Pedigree"
+        Me.EmailPedBtn.UseVisualStyleBackColor = True
         '
         'TabPage2
         '
