@@ -3,6 +3,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build 001_FensaVex/tests/FensaVex.Tests.vbproj -nologo -v q
+# Mono's file dialog opens the last folder it saw; a crowded one stalls it.
+rm -f ~/.mono/mwf_config
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
 MONO_IOMAP=all xvfb-run -a mono "$RUNNER" 001_FensaVex/tests/bin/Debug/net48/FensaVex.Tests.dll -noshadow -parallel none
 dotnet build 002_BRADEDEXWinUSB/tests/BRADEDEXWinUSB.Tests.csproj -nologo -v q

@@ -5,9 +5,10 @@ Public Class BirdsPageTests
     Implements IDisposable
 
     Private Form As FensaVex.Form1
+    Private Folder As String
 
     Public Sub New()
-        TestLoft.NewDataDirectory()
+        Folder = TestLoft.NewDataDirectory()
         Dim Data As New FensaVex.DataSet1
         TestLoft.AddBird(Data, "ZA 24 1", "", "", "C")
         TestLoft.AddBird(Data, "ZA 24 2", "", "", "H")
@@ -95,7 +96,7 @@ Public Class BirdsPageTests
 
     <Fact>
     Public Sub PhotoLoadsEnlargesAndDeletes()
-        Dim Picture = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".png")
+        Dim Picture = Path.Combine(Folder, "bird.png")
         Using Bitmap As New Drawing.Bitmap(40, 30)
             Bitmap.Save(Picture, Drawing.Imaging.ImageFormat.Png)
         End Using

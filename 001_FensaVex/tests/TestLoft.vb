@@ -2,7 +2,7 @@
 ' EldaVexData.sdf there from its schema script on the first connection.
 Public Class TestLoft
     Public Shared Function NewDataDirectory() As String
-        Dim Folder = Path.Combine(Path.GetTempPath(), "FensaVexTest" & Guid.NewGuid.ToString("N"))
+        Dim Folder = Path.Combine(Path.GetTempPath(), "FensaVexTests", Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(Folder)
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
         Return Folder
