@@ -46,6 +46,44 @@ Partial Class Form1
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.GroupBox16 = New System.Windows.Forms.GroupBox()
+        Me.RacesDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GroupBox18 = New System.Windows.Forms.GroupBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.RaceNameTxt = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.RaceDateTimePicker = New System.Windows.Forms.DateTimePicker()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.DistanceTxt = New System.Windows.Forms.TextBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.NomFeeTxt = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.AmountPerBirdTxt = New System.Windows.Forms.TextBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.UnderSchemeTxt = New System.Windows.Forms.TextBox()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.GroupBox19 = New System.Windows.Forms.GroupBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.WeatherCaptionLabel = New System.Windows.Forms.Label()
+        Me.WeatherComboBox = New System.Windows.Forms.ComboBox()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.GroupBox20 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.DeleteRaceBtn = New System.Windows.Forms.Button()
+        Me.PrintRaceRprtBtn = New System.Windows.Forms.Button()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
         Me.TabPage5 = New System.Windows.Forms.TabPage()
         Me.TabPage6 = New System.Windows.Forms.TabPage()
@@ -187,6 +225,11 @@ Partial Class Form1
         Me.TabPage1.SuspendLayout()
         Me.TabPage2.SuspendLayout()
         Me.TabPage3.SuspendLayout()
+        Me.GroupBox16.SuspendLayout()
+        CType(Me.RacesDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox18.SuspendLayout()
+        Me.GroupBox19.SuspendLayout()
+        Me.GroupBox20.SuspendLayout()
         Me.TabPage4.SuspendLayout()
         Me.TabPage5.SuspendLayout()
         Me.TabPage6.SuspendLayout()
@@ -722,6 +765,10 @@ Partial Class Form1
         '
         'TabPage3
         '
+        Me.TabPage3.Controls.Add(Me.GroupBox20)
+        Me.TabPage3.Controls.Add(Me.GroupBox19)
+        Me.TabPage3.Controls.Add(Me.GroupBox18)
+        Me.TabPage3.Controls.Add(Me.GroupBox16)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
@@ -729,6 +776,351 @@ Partial Class Form1
         Me.TabPage3.TabIndex = 2
         Me.TabPage3.Text = "Races"
         Me.TabPage3.UseVisualStyleBackColor = True
+        '
+        'GroupBox16
+        '
+        Me.GroupBox16.Controls.Add(Me.RacesDataGridView)
+        Me.GroupBox16.Text = "Races"
+        Me.GroupBox16.Location = New System.Drawing.Point(8, 8)
+        Me.GroupBox16.Name = "GroupBox16"
+        Me.GroupBox16.Size = New System.Drawing.Size(600, 596)
+        Me.GroupBox16.TabIndex = 0
+        '
+        'RacesDataGridView
+        '
+        Me.RacesDataGridView.AllowUserToAddRows = False
+        Me.RacesDataGridView.AllowUserToDeleteRows = False
+        Me.RacesDataGridView.AutoGenerateColumns = False
+        Me.RacesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.RacesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10})
+        Me.RacesDataGridView.DataSource = Me.RacesBindingSource
+        Me.RacesDataGridView.MultiSelect = False
+        Me.RacesDataGridView.ReadOnly = True
+        Me.RacesDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.RacesDataGridView.Location = New System.Drawing.Point(6, 19)
+        Me.RacesDataGridView.Name = "RacesDataGridView"
+        Me.RacesDataGridView.Size = New System.Drawing.Size(588, 571)
+        Me.RacesDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "RaceName"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Race"
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.ReadOnly = True
+        Me.DataGridViewTextBoxColumn5.Width = 150
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "RaceDate"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Date"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.ReadOnly = True
+        Me.DataGridViewTextBoxColumn6.DefaultCellStyle.Format = "d"
+        Me.DataGridViewTextBoxColumn6.Width = 80
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "RaceDistance"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "Distance"
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.ReadOnly = True
+        Me.DataGridViewTextBoxColumn7.Width = 70
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "BirdsUnderScheme"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Under Scheme"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.ReadOnly = True
+        Me.DataGridViewTextBoxColumn8.Width = 80
+        '
+        'DataGridViewTextBoxColumn9
+        '
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "AmountPerBird"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "Per Bird"
+        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.ReadOnly = True
+        Me.DataGridViewTextBoxColumn9.Width = 70
+        '
+        'DataGridViewTextBoxColumn10
+        '
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "NomFee"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "Nom Fee"
+        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.ReadOnly = True
+        Me.DataGridViewTextBoxColumn10.Width = 70
+        '
+        'GroupBox18
+        '
+        Me.GroupBox18.Controls.Add(Me.Button9)
+        Me.GroupBox18.Controls.Add(Me.UnderSchemeTxt)
+        Me.GroupBox18.Controls.Add(Me.Label8)
+        Me.GroupBox18.Controls.Add(Me.AmountPerBirdTxt)
+        Me.GroupBox18.Controls.Add(Me.Label7)
+        Me.GroupBox18.Controls.Add(Me.NomFeeTxt)
+        Me.GroupBox18.Controls.Add(Me.Label6)
+        Me.GroupBox18.Controls.Add(Me.DistanceTxt)
+        Me.GroupBox18.Controls.Add(Me.Label5)
+        Me.GroupBox18.Controls.Add(Me.RaceDateTimePicker)
+        Me.GroupBox18.Controls.Add(Me.Label4)
+        Me.GroupBox18.Controls.Add(Me.RaceNameTxt)
+        Me.GroupBox18.Controls.Add(Me.Label3)
+        Me.GroupBox18.Text = "New Race"
+        Me.GroupBox18.Location = New System.Drawing.Point(616, 8)
+        Me.GroupBox18.Name = "GroupBox18"
+        Me.GroupBox18.Size = New System.Drawing.Size(352, 216)
+        Me.GroupBox18.TabIndex = 1
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Text = "Race Name"
+        Me.Label3.Location = New System.Drawing.Point(8, 23)
+        Me.Label3.Name = "Label3"
+        Me.Label3.TabIndex = 0
+        '
+        'RaceNameTxt
+        '
+        Me.RaceNameTxt.MaxLength = 30
+        Me.RaceNameTxt.Location = New System.Drawing.Point(130, 20)
+        Me.RaceNameTxt.Name = "RaceNameTxt"
+        Me.RaceNameTxt.Size = New System.Drawing.Size(210, 20)
+        Me.RaceNameTxt.TabIndex = 1
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Text = "Race Date"
+        Me.Label4.Location = New System.Drawing.Point(8, 49)
+        Me.Label4.Name = "Label4"
+        Me.Label4.TabIndex = 2
+        '
+        'RaceDateTimePicker
+        '
+        Me.RaceDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.RaceDateTimePicker.Location = New System.Drawing.Point(130, 46)
+        Me.RaceDateTimePicker.Name = "RaceDateTimePicker"
+        Me.RaceDateTimePicker.Size = New System.Drawing.Size(120, 20)
+        Me.RaceDateTimePicker.TabIndex = 3
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Text = "Distance (km)"
+        Me.Label5.Location = New System.Drawing.Point(8, 75)
+        Me.Label5.Name = "Label5"
+        Me.Label5.TabIndex = 4
+        '
+        'DistanceTxt
+        '
+        Me.DistanceTxt.Location = New System.Drawing.Point(130, 72)
+        Me.DistanceTxt.Name = "DistanceTxt"
+        Me.DistanceTxt.Size = New System.Drawing.Size(80, 20)
+        Me.DistanceTxt.TabIndex = 5
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Text = "Nom Fee"
+        Me.Label6.Location = New System.Drawing.Point(8, 101)
+        Me.Label6.Name = "Label6"
+        Me.Label6.TabIndex = 6
+        '
+        'NomFeeTxt
+        '
+        Me.NomFeeTxt.Location = New System.Drawing.Point(130, 98)
+        Me.NomFeeTxt.Name = "NomFeeTxt"
+        Me.NomFeeTxt.Size = New System.Drawing.Size(80, 20)
+        Me.NomFeeTxt.TabIndex = 7
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Text = "Amount per Bird"
+        Me.Label7.Location = New System.Drawing.Point(8, 127)
+        Me.Label7.Name = "Label7"
+        Me.Label7.TabIndex = 8
+        '
+        'AmountPerBirdTxt
+        '
+        Me.AmountPerBirdTxt.Location = New System.Drawing.Point(130, 124)
+        Me.AmountPerBirdTxt.Name = "AmountPerBirdTxt"
+        Me.AmountPerBirdTxt.Size = New System.Drawing.Size(80, 20)
+        Me.AmountPerBirdTxt.TabIndex = 9
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Text = "Birds under Scheme"
+        Me.Label8.Location = New System.Drawing.Point(8, 153)
+        Me.Label8.Name = "Label8"
+        Me.Label8.TabIndex = 10
+        '
+        'UnderSchemeTxt
+        '
+        Me.UnderSchemeTxt.Location = New System.Drawing.Point(130, 150)
+        Me.UnderSchemeTxt.Name = "UnderSchemeTxt"
+        Me.UnderSchemeTxt.Size = New System.Drawing.Size(80, 20)
+        Me.UnderSchemeTxt.TabIndex = 11
+        '
+        'Button9
+        '
+        Me.Button9.Text = "Add Race"
+        Me.Button9.UseVisualStyleBackColor = True
+        Me.Button9.Location = New System.Drawing.Point(130, 180)
+        Me.Button9.Name = "Button9"
+        Me.Button9.Size = New System.Drawing.Size(90, 25)
+        Me.Button9.TabIndex = 12
+        '
+        'GroupBox19
+        '
+        Me.GroupBox19.Controls.Add(Me.Button10)
+        Me.GroupBox19.Controls.Add(Me.WeatherComboBox)
+        Me.GroupBox19.Controls.Add(Me.WeatherCaptionLabel)
+        Me.GroupBox19.Controls.Add(Me.TextBox6)
+        Me.GroupBox19.Controls.Add(Me.Label12)
+        Me.GroupBox19.Controls.Add(Me.TextBox5)
+        Me.GroupBox19.Controls.Add(Me.Label11)
+        Me.GroupBox19.Controls.Add(Me.TextBox4)
+        Me.GroupBox19.Controls.Add(Me.Label10)
+        Me.GroupBox19.Controls.Add(Me.TextBox3)
+        Me.GroupBox19.Controls.Add(Me.Label9)
+        Me.GroupBox19.Text = "Race Day (selected race)"
+        Me.GroupBox19.Location = New System.Drawing.Point(616, 230)
+        Me.GroupBox19.Name = "GroupBox19"
+        Me.GroupBox19.Size = New System.Drawing.Size(352, 190)
+        Me.GroupBox19.TabIndex = 2
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Text = "Birds under Scheme"
+        Me.Label9.Location = New System.Drawing.Point(8, 23)
+        Me.Label9.Name = "Label9"
+        Me.Label9.TabIndex = 0
+        '
+        'TextBox3
+        '
+        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "BirdsUnderScheme", True))
+        Me.TextBox3.Location = New System.Drawing.Point(130, 20)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox3.TabIndex = 1
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Text = "Amount per Bird"
+        Me.Label10.Location = New System.Drawing.Point(8, 49)
+        Me.Label10.Name = "Label10"
+        Me.Label10.TabIndex = 2
+        '
+        'TextBox4
+        '
+        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "AmountPerBird", True))
+        Me.TextBox4.Location = New System.Drawing.Point(130, 46)
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox4.TabIndex = 3
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Text = "Nom Fee"
+        Me.Label11.Location = New System.Drawing.Point(8, 75)
+        Me.Label11.Name = "Label11"
+        Me.Label11.TabIndex = 4
+        '
+        'TextBox5
+        '
+        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "NomFee", True))
+        Me.TextBox5.Location = New System.Drawing.Point(130, 72)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox5.TabIndex = 5
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Text = "Temperature"
+        Me.Label12.Location = New System.Drawing.Point(8, 101)
+        Me.Label12.Name = "Label12"
+        Me.Label12.TabIndex = 6
+        '
+        'TextBox6
+        '
+        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "Temperature", True))
+        Me.TextBox6.Location = New System.Drawing.Point(130, 98)
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox6.TabIndex = 7
+        '
+        'WeatherCaptionLabel
+        '
+        Me.WeatherCaptionLabel.AutoSize = True
+        Me.WeatherCaptionLabel.Text = "Weather"
+        Me.WeatherCaptionLabel.Location = New System.Drawing.Point(8, 127)
+        Me.WeatherCaptionLabel.Name = "WeatherCaptionLabel"
+        Me.WeatherCaptionLabel.TabIndex = 8
+        '
+        'WeatherComboBox
+        '
+        Me.WeatherComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "Weather", True))
+        Me.WeatherComboBox.Items.AddRange(New Object() {"Sunny", "Cloudy", "Rain", "Head Wind", "Tail Wind", "Cross Wind"})
+        Me.WeatherComboBox.Location = New System.Drawing.Point(130, 124)
+        Me.WeatherComboBox.Name = "WeatherComboBox"
+        Me.WeatherComboBox.Size = New System.Drawing.Size(210, 21)
+        Me.WeatherComboBox.TabIndex = 9
+        '
+        'Button10
+        '
+        Me.Button10.Text = "Save Race"
+        Me.Button10.UseVisualStyleBackColor = True
+        Me.Button10.Location = New System.Drawing.Point(130, 155)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(90, 25)
+        Me.Button10.TabIndex = 10
+        '
+        'GroupBox20
+        '
+        Me.GroupBox20.Controls.Add(Me.PrintRaceRprtBtn)
+        Me.GroupBox20.Controls.Add(Me.DeleteRaceBtn)
+        Me.GroupBox20.Controls.Add(Me.CheckBox1)
+        Me.GroupBox20.Text = "Selected Race"
+        Me.GroupBox20.Location = New System.Drawing.Point(616, 426)
+        Me.GroupBox20.Name = "GroupBox20"
+        Me.GroupBox20.Size = New System.Drawing.Size(352, 90)
+        Me.GroupBox20.TabIndex = 3
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Text = "Allow Delete"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.CheckBox1.Location = New System.Drawing.Point(10, 22)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(90, 17)
+        Me.CheckBox1.TabIndex = 0
+        '
+        'DeleteRaceBtn
+        '
+        Me.DeleteRaceBtn.Enabled = False
+        Me.DeleteRaceBtn.Text = "Delete Race"
+        Me.DeleteRaceBtn.UseVisualStyleBackColor = True
+        Me.DeleteRaceBtn.Location = New System.Drawing.Point(10, 52)
+        Me.DeleteRaceBtn.Name = "DeleteRaceBtn"
+        Me.DeleteRaceBtn.Size = New System.Drawing.Size(100, 25)
+        Me.DeleteRaceBtn.TabIndex = 1
+        '
+        'PrintRaceRprtBtn
+        '
+        Me.PrintRaceRprtBtn.Text = "Print Race Report"
+        Me.PrintRaceRprtBtn.UseVisualStyleBackColor = True
+        Me.PrintRaceRprtBtn.Location = New System.Drawing.Point(120, 52)
+        Me.PrintRaceRprtBtn.Name = "PrintRaceRprtBtn"
+        Me.PrintRaceRprtBtn.Size = New System.Drawing.Size(130, 25)
+        Me.PrintRaceRprtBtn.TabIndex = 2
         '
         'TabPage4
         '
@@ -1413,6 +1805,14 @@ Partial Class Form1
         Me.TabPage1.ResumeLayout(False)
         Me.TabPage2.ResumeLayout(False)
         Me.TabPage3.ResumeLayout(False)
+        Me.GroupBox16.ResumeLayout(False)
+        CType(Me.RacesDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox18.ResumeLayout(False)
+        Me.GroupBox18.PerformLayout()
+        Me.GroupBox19.ResumeLayout(False)
+        Me.GroupBox19.PerformLayout()
+        Me.GroupBox20.ResumeLayout(False)
+        Me.GroupBox20.PerformLayout()
         Me.TabPage4.ResumeLayout(False)
         Me.TabPage5.ResumeLayout(False)
         Me.TabPage6.ResumeLayout(False)

@@ -90,10 +90,18 @@ Public Class LoftRaceReportLayout
         DetailTable = "RacesFlown"
         AddField("RaceName1", "RacesFlown.RaceName")
         AddField("RaceDate1", "RacesFlown.RaceDate")
+        AddField("Distance1", "RacesFlown.Distance")
+        AddField("Weather1", "RacesFlown.Weather")
         AddField("BandNo1", "RacesFlown.BandNo")
+        AddField("BirdColour1", "RacesFlown.BirdColour")
+        AddField("Sex1", "RacesFlown.Sex")
         AddField("Velocity1", "RacesFlown.Velocity")
         AddField("LoftPos1", "RacesFlown.LoftPos")
         AddField("ClubPos1", "RacesFlown.ClubPos")
+        AddField("FedPos1", "RacesFlown.FedPos")
+        AddField("UnionPos1", "RacesFlown.UnionPos")
+        AddField("PrizeMoney1", "RacesFlown.PrizeMoney")
+        AddField("LoftPoints1", "RacesFlown.LoftPoints")
     End Sub
 End Class
 
