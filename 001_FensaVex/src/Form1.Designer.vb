@@ -51,6 +51,41 @@ Partial Class Form1
         Me.TabPage6 = New System.Windows.Forms.TabPage()
         Me.TabPage7 = New System.Windows.Forms.TabPage()
         Me.TabPage8 = New System.Windows.Forms.TabPage()
+        Me.GroupBox31 = New System.Windows.Forms.GroupBox()
+        Me.PairsDataGridView = New System.Windows.Forms.DataGridView()
+        Me.PairCockCaptionLabel = New System.Windows.Forms.Label()
+        Me.CockRingNoTextBox = New System.Windows.Forms.TextBox()
+        Me.PairHenCaptionLabel = New System.Windows.Forms.Label()
+        Me.HenRingNoTextBox = New System.Windows.Forms.TextBox()
+        Me.PairedDateCaptionLabel = New System.Windows.Forms.Label()
+        Me.PairedDateTextBox = New System.Windows.Forms.TextBox()
+        Me.PairRatingCaptionLabel = New System.Windows.Forms.Label()
+        Me.FancierPairRatingTextBox = New System.Windows.Forms.TextBox()
+        Me.PairNotesCaptionLabel = New System.Windows.Forms.Label()
+        Me.PairNotesTextBox = New System.Windows.Forms.TextBox()
+        Me.HiddenPairIdTextBox = New System.Windows.Forms.TextBox()
+        Me.HiddenPairNameTextBox = New System.Windows.Forms.TextBox()
+        Me.AddPairBtn = New System.Windows.Forms.Button()
+        Me.ChangePairNameBtn = New System.Windows.Forms.Button()
+        Me.DeletePairBtn = New System.Windows.Forms.Button()
+        Me.GroupBox32 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox33 = New System.Windows.Forms.GroupBox()
+        Me.StockCockComboBox = New System.Windows.Forms.ComboBox()
+        Me.SelectStocCockBtn = New System.Windows.Forms.Button()
+        Me.SSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SSSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SSDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SDSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SDDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.StockHenComboBox = New System.Windows.Forms.ComboBox()
+        Me.SelectStockHenBtn = New System.Windows.Forms.Button()
+        Me.DSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DSSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DSDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DDSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DDDBandNoTextBox = New System.Windows.Forms.TextBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.BandNoTextBox = New System.Windows.Forms.TextBox()
         Me.ChangeBandNoBtn = New System.Windows.Forms.Button()
@@ -192,6 +227,10 @@ Partial Class Form1
         Me.TabPage6.SuspendLayout()
         Me.TabPage7.SuspendLayout()
         Me.TabPage8.SuspendLayout()
+        Me.GroupBox31.SuspendLayout()
+        CType(Me.PairsDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox32.SuspendLayout()
+        Me.GroupBox33.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -772,6 +811,9 @@ Partial Class Form1
         '
         'TabPage8
         '
+        Me.TabPage8.Controls.Add(Me.GroupBox33)
+        Me.TabPage8.Controls.Add(Me.GroupBox32)
+        Me.TabPage8.Controls.Add(Me.GroupBox31)
         Me.TabPage8.Location = New System.Drawing.Point(4, 22)
         Me.TabPage8.Name = "TabPage8"
         Me.TabPage8.Padding = New System.Windows.Forms.Padding(3)
@@ -779,6 +821,352 @@ Partial Class Form1
         Me.TabPage8.TabIndex = 7
         Me.TabPage8.Text = "Pairs and Stock Birds"
         Me.TabPage8.UseVisualStyleBackColor = True
+        '
+        'GroupBox31
+        '
+        Me.GroupBox31.Controls.Add(Me.DeletePairBtn)
+        Me.GroupBox31.Controls.Add(Me.ChangePairNameBtn)
+        Me.GroupBox31.Controls.Add(Me.AddPairBtn)
+        Me.GroupBox31.Controls.Add(Me.HiddenPairNameTextBox)
+        Me.GroupBox31.Controls.Add(Me.HiddenPairIdTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairNotesTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairNotesCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.FancierPairRatingTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairRatingCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.PairedDateTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairedDateCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.HenRingNoTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairHenCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.CockRingNoTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairCockCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.PairsDataGridView)
+        Me.GroupBox31.Location = New System.Drawing.Point(8, 8)
+        Me.GroupBox31.Name = "GroupBox31"
+        Me.GroupBox31.Size = New System.Drawing.Size(600, 300)
+        Me.GroupBox31.TabIndex = 0
+        Me.GroupBox31.TabStop = False
+        Me.GroupBox31.Text = "Pairs"
+        '
+        'PairsDataGridView
+        '
+        Me.PairsDataGridView.AllowUserToAddRows = False
+        Me.PairsDataGridView.AllowUserToDeleteRows = False
+        Me.PairsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.PairsDataGridView.DataSource = Me.PairsBindingSource
+        Me.PairsDataGridView.MultiSelect = False
+        Me.PairsDataGridView.ReadOnly = True
+        Me.PairsDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.PairsDataGridView.Location = New System.Drawing.Point(10, 20)
+        Me.PairsDataGridView.Name = "PairsDataGridView"
+        Me.PairsDataGridView.Size = New System.Drawing.Size(580, 150)
+        Me.PairsDataGridView.TabIndex = 0
+        '
+        'PairCockCaptionLabel
+        '
+        Me.PairCockCaptionLabel.AutoSize = True
+        Me.PairCockCaptionLabel.Location = New System.Drawing.Point(10, 183)
+        Me.PairCockCaptionLabel.Name = "PairCockCaptionLabel"
+        Me.PairCockCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairCockCaptionLabel.TabIndex = 1
+        Me.PairCockCaptionLabel.Text = "Cock"
+        '
+        'CockRingNoTextBox
+        '
+        Me.CockRingNoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "CockRingNo", True))
+        Me.CockRingNoTextBox.ReadOnly = True
+        Me.CockRingNoTextBox.Location = New System.Drawing.Point(60, 180)
+        Me.CockRingNoTextBox.Name = "CockRingNoTextBox"
+        Me.CockRingNoTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.CockRingNoTextBox.TabIndex = 2
+        '
+        'PairHenCaptionLabel
+        '
+        Me.PairHenCaptionLabel.AutoSize = True
+        Me.PairHenCaptionLabel.Location = New System.Drawing.Point(200, 183)
+        Me.PairHenCaptionLabel.Name = "PairHenCaptionLabel"
+        Me.PairHenCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairHenCaptionLabel.TabIndex = 3
+        Me.PairHenCaptionLabel.Text = "Hen"
+        '
+        'HenRingNoTextBox
+        '
+        Me.HenRingNoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "HenRingNo", True))
+        Me.HenRingNoTextBox.ReadOnly = True
+        Me.HenRingNoTextBox.Location = New System.Drawing.Point(240, 180)
+        Me.HenRingNoTextBox.Name = "HenRingNoTextBox"
+        Me.HenRingNoTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.HenRingNoTextBox.TabIndex = 4
+        '
+        'PairedDateCaptionLabel
+        '
+        Me.PairedDateCaptionLabel.AutoSize = True
+        Me.PairedDateCaptionLabel.Location = New System.Drawing.Point(380, 183)
+        Me.PairedDateCaptionLabel.Name = "PairedDateCaptionLabel"
+        Me.PairedDateCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairedDateCaptionLabel.TabIndex = 5
+        Me.PairedDateCaptionLabel.Text = "Paired"
+        '
+        'PairedDateTextBox
+        '
+        Me.PairedDateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "PairedDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "d"))
+        Me.PairedDateTextBox.Location = New System.Drawing.Point(430, 180)
+        Me.PairedDateTextBox.Name = "PairedDateTextBox"
+        Me.PairedDateTextBox.Size = New System.Drawing.Size(90, 20)
+        Me.PairedDateTextBox.TabIndex = 6
+        '
+        'PairRatingCaptionLabel
+        '
+        Me.PairRatingCaptionLabel.AutoSize = True
+        Me.PairRatingCaptionLabel.Location = New System.Drawing.Point(10, 209)
+        Me.PairRatingCaptionLabel.Name = "PairRatingCaptionLabel"
+        Me.PairRatingCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairRatingCaptionLabel.TabIndex = 7
+        Me.PairRatingCaptionLabel.Text = "Rating"
+        '
+        'FancierPairRatingTextBox
+        '
+        Me.FancierPairRatingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "FancierPairRating", True))
+        Me.FancierPairRatingTextBox.Location = New System.Drawing.Point(60, 206)
+        Me.FancierPairRatingTextBox.Name = "FancierPairRatingTextBox"
+        Me.FancierPairRatingTextBox.Size = New System.Drawing.Size(50, 20)
+        Me.FancierPairRatingTextBox.TabIndex = 8
+        '
+        'PairNotesCaptionLabel
+        '
+        Me.PairNotesCaptionLabel.AutoSize = True
+        Me.PairNotesCaptionLabel.Location = New System.Drawing.Point(200, 209)
+        Me.PairNotesCaptionLabel.Name = "PairNotesCaptionLabel"
+        Me.PairNotesCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairNotesCaptionLabel.TabIndex = 9
+        Me.PairNotesCaptionLabel.Text = "Notes"
+        '
+        'PairNotesTextBox
+        '
+        Me.PairNotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "PairNotes", True))
+        Me.PairNotesTextBox.Multiline = True
+        Me.PairNotesTextBox.Location = New System.Drawing.Point(240, 206)
+        Me.PairNotesTextBox.Name = "PairNotesTextBox"
+        Me.PairNotesTextBox.Size = New System.Drawing.Size(350, 50)
+        Me.PairNotesTextBox.TabIndex = 10
+        '
+        'HiddenPairIdTextBox
+        '
+        Me.HiddenPairIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "PairId", True))
+        Me.HiddenPairIdTextBox.Visible = False
+        Me.HiddenPairIdTextBox.Location = New System.Drawing.Point(440, 266)
+        Me.HiddenPairIdTextBox.Name = "HiddenPairIdTextBox"
+        Me.HiddenPairIdTextBox.Size = New System.Drawing.Size(40, 20)
+        Me.HiddenPairIdTextBox.TabIndex = 11
+        '
+        'HiddenPairNameTextBox
+        '
+        Me.HiddenPairNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "PairName", True))
+        Me.HiddenPairNameTextBox.Visible = False
+        Me.HiddenPairNameTextBox.Location = New System.Drawing.Point(490, 266)
+        Me.HiddenPairNameTextBox.Name = "HiddenPairNameTextBox"
+        Me.HiddenPairNameTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.HiddenPairNameTextBox.TabIndex = 12
+        '
+        'AddPairBtn
+        '
+        Me.AddPairBtn.UseVisualStyleBackColor = True
+        Me.AddPairBtn.Location = New System.Drawing.Point(10, 265)
+        Me.AddPairBtn.Name = "AddPairBtn"
+        Me.AddPairBtn.Size = New System.Drawing.Size(90, 23)
+        Me.AddPairBtn.TabIndex = 13
+        Me.AddPairBtn.Text = "Add Pair"
+        '
+        'ChangePairNameBtn
+        '
+        Me.ChangePairNameBtn.UseVisualStyleBackColor = True
+        Me.ChangePairNameBtn.Location = New System.Drawing.Point(106, 265)
+        Me.ChangePairNameBtn.Name = "ChangePairNameBtn"
+        Me.ChangePairNameBtn.Size = New System.Drawing.Size(120, 23)
+        Me.ChangePairNameBtn.TabIndex = 14
+        Me.ChangePairNameBtn.Text = "Change Pair Name"
+        '
+        'DeletePairBtn
+        '
+        Me.DeletePairBtn.UseVisualStyleBackColor = True
+        Me.DeletePairBtn.Location = New System.Drawing.Point(232, 265)
+        Me.DeletePairBtn.Name = "DeletePairBtn"
+        Me.DeletePairBtn.Size = New System.Drawing.Size(90, 23)
+        Me.DeletePairBtn.TabIndex = 15
+        Me.DeletePairBtn.Text = "Delete Pair"
+        '
+        'GroupBox32
+        '
+        Me.GroupBox32.Location = New System.Drawing.Point(616, 8)
+        Me.GroupBox32.Name = "GroupBox32"
+        Me.GroupBox32.Size = New System.Drawing.Size(352, 300)
+        Me.GroupBox32.TabIndex = 1
+        Me.GroupBox32.TabStop = False
+        Me.GroupBox32.Text = "Pair Ratings"
+        '
+        'GroupBox33
+        '
+        Me.GroupBox33.Controls.Add(Me.DDDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DDSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DSDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DSSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SelectStockHenBtn)
+        Me.GroupBox33.Controls.Add(Me.StockHenComboBox)
+        Me.GroupBox33.Controls.Add(Me.SDDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SDSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SSDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SSSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SelectStocCockBtn)
+        Me.GroupBox33.Controls.Add(Me.StockCockComboBox)
+        Me.GroupBox33.Location = New System.Drawing.Point(8, 316)
+        Me.GroupBox33.Name = "GroupBox33"
+        Me.GroupBox33.Size = New System.Drawing.Size(960, 290)
+        Me.GroupBox33.TabIndex = 2
+        Me.GroupBox33.TabStop = False
+        Me.GroupBox33.Text = "Stock Birds"
+        '
+        'StockCockComboBox
+        '
+        Me.StockCockComboBox.Location = New System.Drawing.Point(10, 21)
+        Me.StockCockComboBox.Name = "StockCockComboBox"
+        Me.StockCockComboBox.Size = New System.Drawing.Size(150, 21)
+        Me.StockCockComboBox.TabIndex = 0
+        '
+        'SelectStocCockBtn
+        '
+        Me.SelectStocCockBtn.UseVisualStyleBackColor = True
+        Me.SelectStocCockBtn.Location = New System.Drawing.Point(166, 20)
+        Me.SelectStocCockBtn.Name = "SelectStocCockBtn"
+        Me.SelectStocCockBtn.Size = New System.Drawing.Size(110, 23)
+        Me.SelectStocCockBtn.TabIndex = 1
+        Me.SelectStocCockBtn.Text = "Select Stock Cock"
+        '
+        'SSBandNoTextBox
+        '
+        Me.SSBandNoTextBox.ReadOnly = True
+        Me.SSBandNoTextBox.Location = New System.Drawing.Point(10, 100)
+        Me.SSBandNoTextBox.Name = "SSBandNoTextBox"
+        Me.SSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SSBandNoTextBox.TabIndex = 2
+        Me.ToolTip1.SetToolTip(Me.SSBandNoTextBox, "Sire of the stock cock: click to chart its ratings")
+        '
+        'SDBandNoTextBox
+        '
+        Me.SDBandNoTextBox.ReadOnly = True
+        Me.SDBandNoTextBox.Location = New System.Drawing.Point(10, 205)
+        Me.SDBandNoTextBox.Name = "SDBandNoTextBox"
+        Me.SDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SDBandNoTextBox.TabIndex = 3
+        Me.ToolTip1.SetToolTip(Me.SDBandNoTextBox, "Dam of the stock cock: click to chart its ratings")
+        '
+        'SSSBandNoTextBox
+        '
+        Me.SSSBandNoTextBox.ReadOnly = True
+        Me.SSSBandNoTextBox.Location = New System.Drawing.Point(140, 70)
+        Me.SSSBandNoTextBox.Name = "SSSBandNoTextBox"
+        Me.SSSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SSSBandNoTextBox.TabIndex = 4
+        Me.ToolTip1.SetToolTip(Me.SSSBandNoTextBox, "Sire's sire of the stock cock: click to chart its ratings")
+        '
+        'SSDBandNoTextBox
+        '
+        Me.SSDBandNoTextBox.ReadOnly = True
+        Me.SSDBandNoTextBox.Location = New System.Drawing.Point(140, 125)
+        Me.SSDBandNoTextBox.Name = "SSDBandNoTextBox"
+        Me.SSDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SSDBandNoTextBox.TabIndex = 5
+        Me.ToolTip1.SetToolTip(Me.SSDBandNoTextBox, "Sire's dam of the stock cock: click to chart its ratings")
+        '
+        'SDSBandNoTextBox
+        '
+        Me.SDSBandNoTextBox.ReadOnly = True
+        Me.SDSBandNoTextBox.Location = New System.Drawing.Point(140, 180)
+        Me.SDSBandNoTextBox.Name = "SDSBandNoTextBox"
+        Me.SDSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SDSBandNoTextBox.TabIndex = 6
+        Me.ToolTip1.SetToolTip(Me.SDSBandNoTextBox, "Dam's sire of the stock cock: click to chart its ratings")
+        '
+        'SDDBandNoTextBox
+        '
+        Me.SDDBandNoTextBox.ReadOnly = True
+        Me.SDDBandNoTextBox.Location = New System.Drawing.Point(140, 235)
+        Me.SDDBandNoTextBox.Name = "SDDBandNoTextBox"
+        Me.SDDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SDDBandNoTextBox.TabIndex = 7
+        Me.ToolTip1.SetToolTip(Me.SDDBandNoTextBox, "Dam's dam of the stock cock: click to chart its ratings")
+        '
+        'StockHenComboBox
+        '
+        Me.StockHenComboBox.Location = New System.Drawing.Point(490, 21)
+        Me.StockHenComboBox.Name = "StockHenComboBox"
+        Me.StockHenComboBox.Size = New System.Drawing.Size(150, 21)
+        Me.StockHenComboBox.TabIndex = 8
+        '
+        'SelectStockHenBtn
+        '
+        Me.SelectStockHenBtn.UseVisualStyleBackColor = True
+        Me.SelectStockHenBtn.Location = New System.Drawing.Point(646, 20)
+        Me.SelectStockHenBtn.Name = "SelectStockHenBtn"
+        Me.SelectStockHenBtn.Size = New System.Drawing.Size(110, 23)
+        Me.SelectStockHenBtn.TabIndex = 9
+        Me.SelectStockHenBtn.Text = "Select Stock Hen"
+        '
+        'DSBandNoTextBox
+        '
+        Me.DSBandNoTextBox.ReadOnly = True
+        Me.DSBandNoTextBox.Location = New System.Drawing.Point(490, 100)
+        Me.DSBandNoTextBox.Name = "DSBandNoTextBox"
+        Me.DSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DSBandNoTextBox.TabIndex = 10
+        Me.ToolTip1.SetToolTip(Me.DSBandNoTextBox, "Sire of the stock hen: click to chart its ratings")
+        '
+        'DDBandNoTextBox
+        '
+        Me.DDBandNoTextBox.ReadOnly = True
+        Me.DDBandNoTextBox.Location = New System.Drawing.Point(490, 205)
+        Me.DDBandNoTextBox.Name = "DDBandNoTextBox"
+        Me.DDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DDBandNoTextBox.TabIndex = 11
+        Me.ToolTip1.SetToolTip(Me.DDBandNoTextBox, "Dam of the stock hen: click to chart its ratings")
+        '
+        'DSSBandNoTextBox
+        '
+        Me.DSSBandNoTextBox.ReadOnly = True
+        Me.DSSBandNoTextBox.Location = New System.Drawing.Point(620, 70)
+        Me.DSSBandNoTextBox.Name = "DSSBandNoTextBox"
+        Me.DSSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DSSBandNoTextBox.TabIndex = 12
+        Me.ToolTip1.SetToolTip(Me.DSSBandNoTextBox, "Sire's sire of the stock hen: click to chart its ratings")
+        '
+        'DSDBandNoTextBox
+        '
+        Me.DSDBandNoTextBox.ReadOnly = True
+        Me.DSDBandNoTextBox.Location = New System.Drawing.Point(620, 125)
+        Me.DSDBandNoTextBox.Name = "DSDBandNoTextBox"
+        Me.DSDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DSDBandNoTextBox.TabIndex = 13
+        Me.ToolTip1.SetToolTip(Me.DSDBandNoTextBox, "Sire's dam of the stock hen: click to chart its ratings")
+        '
+        'DDSBandNoTextBox
+        '
+        Me.DDSBandNoTextBox.ReadOnly = True
+        Me.DDSBandNoTextBox.Location = New System.Drawing.Point(620, 180)
+        Me.DDSBandNoTextBox.Name = "DDSBandNoTextBox"
+        Me.DDSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DDSBandNoTextBox.TabIndex = 14
+        Me.ToolTip1.SetToolTip(Me.DDSBandNoTextBox, "Dam's sire of the stock hen: click to chart its ratings")
+        '
+        'DDDBandNoTextBox
+        '
+        Me.DDDBandNoTextBox.ReadOnly = True
+        Me.DDDBandNoTextBox.Location = New System.Drawing.Point(620, 235)
+        Me.DDDBandNoTextBox.Name = "DDDBandNoTextBox"
+        Me.DDDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DDDBandNoTextBox.TabIndex = 15
+        Me.ToolTip1.SetToolTip(Me.DDDBandNoTextBox, "Dam's dam of the stock hen: click to chart its ratings")
         '
         'GroupBox1
         '
@@ -1418,6 +1806,12 @@ Partial Class Form1
         Me.TabPage6.ResumeLayout(False)
         Me.TabPage7.ResumeLayout(False)
         Me.TabPage8.ResumeLayout(False)
+        Me.GroupBox31.ResumeLayout(False)
+        Me.GroupBox31.PerformLayout()
+        CType(Me.PairsDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox32.ResumeLayout(False)
+        Me.GroupBox33.ResumeLayout(False)
+        Me.GroupBox33.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)

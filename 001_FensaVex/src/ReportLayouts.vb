@@ -101,6 +101,7 @@ Public Class StockRatingsReportLayout
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Protected Overrides Sub DefineLayout()
+        AddFormula("Title")
         DetailTable = "StockBirdRatings"
         AddField("RingNo1", "StockBirdRatings.RingNo")
         AddField("RatedYear1", "StockBirdRatings.RatedYear")
@@ -123,6 +124,9 @@ Public Class PairRatingsReportLayout
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Protected Overrides Sub DefineLayout()
+        AddFormula("PairName")
+        AddFormula("Cock")
+        AddFormula("Hen")
         DetailTable = "PairRatings"
         AddField("PairId1", "PairRatings.PairId")
         AddField("RatedYear1", "PairRatings.RatedYear")
@@ -147,6 +151,9 @@ Public Class PredictionReportLayout
 
     Protected Overrides Sub DefineLayout()
         DetailTable = "BirdsPredictedTemp"
+        AddField("BandNo1", "BirdsPredictedTemp.BandNo")
+        AddField("AvePos1", "BirdsPredictedTemp.AvePos")
+        AddField("TotRacesFlown1", "BirdsPredictedTemp.TotRacesFlown")
     End Sub
 End Class
 
@@ -154,11 +161,15 @@ Public Class NestboxCardReportLayout
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Protected Overrides Sub DefineLayout()
+        AddFormula("LoftName")
         DetailTable = "Pairs"
         AddField("PairName1", "Pairs.PairName")
         AddField("CockRingNo1", "Pairs.CockRingNo")
         AddField("HenRingNo1", "Pairs.HenRingNo")
         AddField("PairedDate1", "Pairs.PairedDate")
+        AddText("Round1", "1st round: eggs laid ______ hatched ______ young ringed ______")
+        AddText("Round2", "2nd round: eggs laid ______ hatched ______ young ringed ______")
+        AddText("Round3", "3rd round: eggs laid ______ hatched ______ young ringed ______")
     End Sub
 End Class
 
