@@ -53,6 +53,7 @@ Partial Public Class Form1
         End Try
         SavePairs()
         PairsTableAdapter.Fill(DataSet1.Pairs)
+        UpdateStockAndPairRatings()
         PairsBindingSource.Position = PairsBindingSource.List.Cast(Of DataRowView).ToList.FindIndex(Function(p) p("CockRingNo").ToString = Cock AndAlso p("HenRingNo").ToString = Hen)
     End Sub
 
@@ -97,7 +98,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Rewrites StockBirdRatings and PairRatings from the young's race ratings (RacersRatings keeps
     ''' each young's Sire and Dam): a parent's rating for a season is the mean of its young's ratings
-    ''' that season, a pair's the mean of the ratings of that cock's and hen's young.
+    ''' that season, a pair's the mean of the ratings of that cock's and hen's young (to 2 places).
     ''' </summary>
     Private Sub UpdateStockAndPairRatings()
         Dim Young = DataSet1.RacersRatings.Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso Not r.IsRatingNull).ToList
@@ -108,7 +109,7 @@ Partial Public Class Form1
         Dim Parents = From r In Young From Parent In {r("Sire").ToString, r("Dam").ToString} Where Parent <> ""
                       Group r By Parent, r.RatedYear Into Ratings = Group
         For Each Season In Parents
-            DataSet1.StockBirdRatings.Rows.Add(Season.Parent, Season.RatedYear, Season.Ratings.Average(Function(r) r.Rating))
+            DataSet1.StockBirdRatings.Rows.Add(Season.Parent, Season.RatedYear, Math.Round(Season.Ratings.Average(Function(r) r.Rating), 2))
         Next
 
         For Each Rating In DataSet1.PairRatings.ToList
@@ -118,7 +119,7 @@ Partial Public Class Form1
             Dim Seasons = From r In Young Where r("Sire").ToString = Pair.CockRingNo AndAlso r("Dam").ToString = Pair.HenRingNo
                           Group r By r.RatedYear Into Ratings = Group
             For Each Season In Seasons
-                DataSet1.PairRatings.Rows.Add(Pair.PairId, Season.RatedYear, Season.Ratings.Average(Function(r) r.Rating))
+                DataSet1.PairRatings.Rows.Add(Pair.PairId, Season.RatedYear, Math.Round(Season.Ratings.Average(Function(r) r.Rating), 2))
             Next
         Next
 
