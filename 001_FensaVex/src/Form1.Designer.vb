@@ -44,8 +44,50 @@ Partial Class Form1
         Me.CreateChipringFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.PrintPedBtn = New System.Windows.Forms.Button()
+        Me.EmailPedBtn = New System.Windows.Forms.Button()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.GroupBox16 = New System.Windows.Forms.GroupBox()
+        Me.RacesDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GroupBox18 = New System.Windows.Forms.GroupBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.RaceNameTxt = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.RaceDateTimePicker = New System.Windows.Forms.DateTimePicker()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.DistanceTxt = New System.Windows.Forms.TextBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.NomFeeTxt = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.AmountPerBirdTxt = New System.Windows.Forms.TextBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.UnderSchemeTxt = New System.Windows.Forms.TextBox()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.GroupBox19 = New System.Windows.Forms.GroupBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.WeatherCaptionLabel = New System.Windows.Forms.Label()
+        Me.WeatherComboBox = New System.Windows.Forms.ComboBox()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.GroupBox20 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.DeleteRaceBtn = New System.Windows.Forms.Button()
+        Me.PrintRaceRprtBtn = New System.Windows.Forms.Button()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
         Me.TabPage5 = New System.Windows.Forms.TabPage()
         Me.Label13 = New System.Windows.Forms.Label()
@@ -124,6 +166,41 @@ Partial Class Form1
         Me.TabPage6 = New System.Windows.Forms.TabPage()
         Me.TabPage7 = New System.Windows.Forms.TabPage()
         Me.TabPage8 = New System.Windows.Forms.TabPage()
+        Me.GroupBox31 = New System.Windows.Forms.GroupBox()
+        Me.PairsDataGridView = New System.Windows.Forms.DataGridView()
+        Me.PairCockCaptionLabel = New System.Windows.Forms.Label()
+        Me.CockRingNoTextBox = New System.Windows.Forms.TextBox()
+        Me.PairHenCaptionLabel = New System.Windows.Forms.Label()
+        Me.HenRingNoTextBox = New System.Windows.Forms.TextBox()
+        Me.PairedDateCaptionLabel = New System.Windows.Forms.Label()
+        Me.PairedDateTextBox = New System.Windows.Forms.TextBox()
+        Me.PairRatingCaptionLabel = New System.Windows.Forms.Label()
+        Me.FancierPairRatingTextBox = New System.Windows.Forms.TextBox()
+        Me.PairNotesCaptionLabel = New System.Windows.Forms.Label()
+        Me.PairNotesTextBox = New System.Windows.Forms.TextBox()
+        Me.HiddenPairIdTextBox = New System.Windows.Forms.TextBox()
+        Me.HiddenPairNameTextBox = New System.Windows.Forms.TextBox()
+        Me.AddPairBtn = New System.Windows.Forms.Button()
+        Me.ChangePairNameBtn = New System.Windows.Forms.Button()
+        Me.DeletePairBtn = New System.Windows.Forms.Button()
+        Me.GroupBox32 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox33 = New System.Windows.Forms.GroupBox()
+        Me.StockCockComboBox = New System.Windows.Forms.ComboBox()
+        Me.SelectStocCockBtn = New System.Windows.Forms.Button()
+        Me.SSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SSSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SSDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SDSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.SDDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.StockHenComboBox = New System.Windows.Forms.ComboBox()
+        Me.SelectStockHenBtn = New System.Windows.Forms.Button()
+        Me.DSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DSSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DSDBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DDSBandNoTextBox = New System.Windows.Forms.TextBox()
+        Me.DDDBandNoTextBox = New System.Windows.Forms.TextBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.BandNoTextBox = New System.Windows.Forms.TextBox()
         Me.ChangeBandNoBtn = New System.Windows.Forms.Button()
@@ -260,6 +337,11 @@ Partial Class Form1
         Me.TabPage1.SuspendLayout()
         Me.TabPage2.SuspendLayout()
         Me.TabPage3.SuspendLayout()
+        Me.GroupBox16.SuspendLayout()
+        CType(Me.RacesDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox18.SuspendLayout()
+        Me.GroupBox19.SuspendLayout()
+        Me.GroupBox20.SuspendLayout()
         Me.TabPage4.SuspendLayout()
         Me.TabPage5.SuspendLayout()
         CType(Me.RacesDataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -273,6 +355,10 @@ Partial Class Form1
         Me.TabPage6.SuspendLayout()
         Me.TabPage7.SuspendLayout()
         Me.TabPage8.SuspendLayout()
+        Me.GroupBox31.SuspendLayout()
+        CType(Me.PairsDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox32.SuspendLayout()
+        Me.GroupBox33.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -770,6 +856,10 @@ Partial Class Form1
         '
         'TabPage1
         '
+        Me.TabPage1.Controls.Add(Me.EmailPedBtn)
+        Me.TabPage1.Controls.Add(Me.PrintPedBtn)
+        Me.TabPage1.Controls.Add(Me.Button7)
+        Me.TabPage1.Controls.Add(Me.Button5)
         Me.TabPage1.Controls.Add(Me.Button2)
         Me.TabPage1.Controls.Add(Me.DeleteBirdBtn)
         Me.TabPage1.Controls.Add(Me.AddBirdBtn)
@@ -791,6 +881,42 @@ Partial Class Form1
         Me.TabPage1.Text = "Birds"
         Me.TabPage1.UseVisualStyleBackColor = True
         '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(8, 570)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(100, 25)
+        Me.Button5.TabIndex = 13
+        Me.Button5.Text = "Pedigree"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Button7
+        '
+        Me.Button7.Location = New System.Drawing.Point(114, 570)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(100, 25)
+        Me.Button7.TabIndex = 14
+        Me.Button7.Text = "Offspring"
+        Me.Button7.UseVisualStyleBackColor = True
+        '
+        'PrintPedBtn
+        '
+        Me.PrintPedBtn.Location = New System.Drawing.Point(220, 570)
+        Me.PrintPedBtn.Name = "PrintPedBtn"
+        Me.PrintPedBtn.Size = New System.Drawing.Size(100, 25)
+        Me.PrintPedBtn.TabIndex = 15
+        Me.PrintPedBtn.Text = "Print Pedigree"
+        Me.PrintPedBtn.UseVisualStyleBackColor = True
+        '
+        'EmailPedBtn
+        '
+        Me.EmailPedBtn.Location = New System.Drawing.Point(326, 570)
+        Me.EmailPedBtn.Name = "EmailPedBtn"
+        Me.EmailPedBtn.Size = New System.Drawing.Size(100, 25)
+        Me.EmailPedBtn.TabIndex = 16
+        Me.EmailPedBtn.Text = "Email Pedigree"
+        Me.EmailPedBtn.UseVisualStyleBackColor = True
+        '
         'TabPage2
         '
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
@@ -803,6 +929,10 @@ Partial Class Form1
         '
         'TabPage3
         '
+        Me.TabPage3.Controls.Add(Me.GroupBox20)
+        Me.TabPage3.Controls.Add(Me.GroupBox19)
+        Me.TabPage3.Controls.Add(Me.GroupBox18)
+        Me.TabPage3.Controls.Add(Me.GroupBox16)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
@@ -810,6 +940,351 @@ Partial Class Form1
         Me.TabPage3.TabIndex = 2
         Me.TabPage3.Text = "Races"
         Me.TabPage3.UseVisualStyleBackColor = True
+        '
+        'GroupBox16
+        '
+        Me.GroupBox16.Controls.Add(Me.RacesDataGridView)
+        Me.GroupBox16.Text = "Races"
+        Me.GroupBox16.Location = New System.Drawing.Point(8, 8)
+        Me.GroupBox16.Name = "GroupBox16"
+        Me.GroupBox16.Size = New System.Drawing.Size(600, 596)
+        Me.GroupBox16.TabIndex = 0
+        '
+        'RacesDataGridView
+        '
+        Me.RacesDataGridView.AllowUserToAddRows = False
+        Me.RacesDataGridView.AllowUserToDeleteRows = False
+        Me.RacesDataGridView.AutoGenerateColumns = False
+        Me.RacesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.RacesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10})
+        Me.RacesDataGridView.DataSource = Me.RacesBindingSource
+        Me.RacesDataGridView.MultiSelect = False
+        Me.RacesDataGridView.ReadOnly = True
+        Me.RacesDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.RacesDataGridView.Location = New System.Drawing.Point(6, 19)
+        Me.RacesDataGridView.Name = "RacesDataGridView"
+        Me.RacesDataGridView.Size = New System.Drawing.Size(588, 571)
+        Me.RacesDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "RaceName"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Race"
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.ReadOnly = True
+        Me.DataGridViewTextBoxColumn5.Width = 150
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "RaceDate"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Date"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.ReadOnly = True
+        Me.DataGridViewTextBoxColumn6.DefaultCellStyle.Format = "d"
+        Me.DataGridViewTextBoxColumn6.Width = 80
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "RaceDistance"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "Distance"
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.ReadOnly = True
+        Me.DataGridViewTextBoxColumn7.Width = 70
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "BirdsUnderScheme"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Under Scheme"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.ReadOnly = True
+        Me.DataGridViewTextBoxColumn8.Width = 80
+        '
+        'DataGridViewTextBoxColumn9
+        '
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "AmountPerBird"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "Per Bird"
+        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.ReadOnly = True
+        Me.DataGridViewTextBoxColumn9.Width = 70
+        '
+        'DataGridViewTextBoxColumn10
+        '
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "NomFee"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "Nom Fee"
+        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.ReadOnly = True
+        Me.DataGridViewTextBoxColumn10.Width = 70
+        '
+        'GroupBox18
+        '
+        Me.GroupBox18.Controls.Add(Me.Button9)
+        Me.GroupBox18.Controls.Add(Me.UnderSchemeTxt)
+        Me.GroupBox18.Controls.Add(Me.Label8)
+        Me.GroupBox18.Controls.Add(Me.AmountPerBirdTxt)
+        Me.GroupBox18.Controls.Add(Me.Label7)
+        Me.GroupBox18.Controls.Add(Me.NomFeeTxt)
+        Me.GroupBox18.Controls.Add(Me.Label6)
+        Me.GroupBox18.Controls.Add(Me.DistanceTxt)
+        Me.GroupBox18.Controls.Add(Me.Label5)
+        Me.GroupBox18.Controls.Add(Me.RaceDateTimePicker)
+        Me.GroupBox18.Controls.Add(Me.Label4)
+        Me.GroupBox18.Controls.Add(Me.RaceNameTxt)
+        Me.GroupBox18.Controls.Add(Me.Label3)
+        Me.GroupBox18.Text = "New Race"
+        Me.GroupBox18.Location = New System.Drawing.Point(616, 8)
+        Me.GroupBox18.Name = "GroupBox18"
+        Me.GroupBox18.Size = New System.Drawing.Size(352, 216)
+        Me.GroupBox18.TabIndex = 1
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Text = "Race Name"
+        Me.Label3.Location = New System.Drawing.Point(8, 23)
+        Me.Label3.Name = "Label3"
+        Me.Label3.TabIndex = 0
+        '
+        'RaceNameTxt
+        '
+        Me.RaceNameTxt.MaxLength = 30
+        Me.RaceNameTxt.Location = New System.Drawing.Point(130, 20)
+        Me.RaceNameTxt.Name = "RaceNameTxt"
+        Me.RaceNameTxt.Size = New System.Drawing.Size(210, 20)
+        Me.RaceNameTxt.TabIndex = 1
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Text = "Race Date"
+        Me.Label4.Location = New System.Drawing.Point(8, 49)
+        Me.Label4.Name = "Label4"
+        Me.Label4.TabIndex = 2
+        '
+        'RaceDateTimePicker
+        '
+        Me.RaceDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.RaceDateTimePicker.Location = New System.Drawing.Point(130, 46)
+        Me.RaceDateTimePicker.Name = "RaceDateTimePicker"
+        Me.RaceDateTimePicker.Size = New System.Drawing.Size(120, 20)
+        Me.RaceDateTimePicker.TabIndex = 3
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Text = "Distance (km)"
+        Me.Label5.Location = New System.Drawing.Point(8, 75)
+        Me.Label5.Name = "Label5"
+        Me.Label5.TabIndex = 4
+        '
+        'DistanceTxt
+        '
+        Me.DistanceTxt.Location = New System.Drawing.Point(130, 72)
+        Me.DistanceTxt.Name = "DistanceTxt"
+        Me.DistanceTxt.Size = New System.Drawing.Size(80, 20)
+        Me.DistanceTxt.TabIndex = 5
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Text = "Nom Fee"
+        Me.Label6.Location = New System.Drawing.Point(8, 101)
+        Me.Label6.Name = "Label6"
+        Me.Label6.TabIndex = 6
+        '
+        'NomFeeTxt
+        '
+        Me.NomFeeTxt.Location = New System.Drawing.Point(130, 98)
+        Me.NomFeeTxt.Name = "NomFeeTxt"
+        Me.NomFeeTxt.Size = New System.Drawing.Size(80, 20)
+        Me.NomFeeTxt.TabIndex = 7
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Text = "Amount per Bird"
+        Me.Label7.Location = New System.Drawing.Point(8, 127)
+        Me.Label7.Name = "Label7"
+        Me.Label7.TabIndex = 8
+        '
+        'AmountPerBirdTxt
+        '
+        Me.AmountPerBirdTxt.Location = New System.Drawing.Point(130, 124)
+        Me.AmountPerBirdTxt.Name = "AmountPerBirdTxt"
+        Me.AmountPerBirdTxt.Size = New System.Drawing.Size(80, 20)
+        Me.AmountPerBirdTxt.TabIndex = 9
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Text = "Birds under Scheme"
+        Me.Label8.Location = New System.Drawing.Point(8, 153)
+        Me.Label8.Name = "Label8"
+        Me.Label8.TabIndex = 10
+        '
+        'UnderSchemeTxt
+        '
+        Me.UnderSchemeTxt.Location = New System.Drawing.Point(130, 150)
+        Me.UnderSchemeTxt.Name = "UnderSchemeTxt"
+        Me.UnderSchemeTxt.Size = New System.Drawing.Size(80, 20)
+        Me.UnderSchemeTxt.TabIndex = 11
+        '
+        'Button9
+        '
+        Me.Button9.Text = "Add Race"
+        Me.Button9.UseVisualStyleBackColor = True
+        Me.Button9.Location = New System.Drawing.Point(130, 180)
+        Me.Button9.Name = "Button9"
+        Me.Button9.Size = New System.Drawing.Size(90, 25)
+        Me.Button9.TabIndex = 12
+        '
+        'GroupBox19
+        '
+        Me.GroupBox19.Controls.Add(Me.Button10)
+        Me.GroupBox19.Controls.Add(Me.WeatherComboBox)
+        Me.GroupBox19.Controls.Add(Me.WeatherCaptionLabel)
+        Me.GroupBox19.Controls.Add(Me.TextBox6)
+        Me.GroupBox19.Controls.Add(Me.Label12)
+        Me.GroupBox19.Controls.Add(Me.TextBox5)
+        Me.GroupBox19.Controls.Add(Me.Label11)
+        Me.GroupBox19.Controls.Add(Me.TextBox4)
+        Me.GroupBox19.Controls.Add(Me.Label10)
+        Me.GroupBox19.Controls.Add(Me.TextBox3)
+        Me.GroupBox19.Controls.Add(Me.Label9)
+        Me.GroupBox19.Text = "Race Day (selected race)"
+        Me.GroupBox19.Location = New System.Drawing.Point(616, 230)
+        Me.GroupBox19.Name = "GroupBox19"
+        Me.GroupBox19.Size = New System.Drawing.Size(352, 190)
+        Me.GroupBox19.TabIndex = 2
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Text = "Birds under Scheme"
+        Me.Label9.Location = New System.Drawing.Point(8, 23)
+        Me.Label9.Name = "Label9"
+        Me.Label9.TabIndex = 0
+        '
+        'TextBox3
+        '
+        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "BirdsUnderScheme", True))
+        Me.TextBox3.Location = New System.Drawing.Point(130, 20)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox3.TabIndex = 1
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Text = "Amount per Bird"
+        Me.Label10.Location = New System.Drawing.Point(8, 49)
+        Me.Label10.Name = "Label10"
+        Me.Label10.TabIndex = 2
+        '
+        'TextBox4
+        '
+        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "AmountPerBird", True))
+        Me.TextBox4.Location = New System.Drawing.Point(130, 46)
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox4.TabIndex = 3
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Text = "Nom Fee"
+        Me.Label11.Location = New System.Drawing.Point(8, 75)
+        Me.Label11.Name = "Label11"
+        Me.Label11.TabIndex = 4
+        '
+        'TextBox5
+        '
+        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "NomFee", True))
+        Me.TextBox5.Location = New System.Drawing.Point(130, 72)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox5.TabIndex = 5
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Text = "Temperature"
+        Me.Label12.Location = New System.Drawing.Point(8, 101)
+        Me.Label12.Name = "Label12"
+        Me.Label12.TabIndex = 6
+        '
+        'TextBox6
+        '
+        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "Temperature", True))
+        Me.TextBox6.Location = New System.Drawing.Point(130, 98)
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox6.TabIndex = 7
+        '
+        'WeatherCaptionLabel
+        '
+        Me.WeatherCaptionLabel.AutoSize = True
+        Me.WeatherCaptionLabel.Text = "Weather"
+        Me.WeatherCaptionLabel.Location = New System.Drawing.Point(8, 127)
+        Me.WeatherCaptionLabel.Name = "WeatherCaptionLabel"
+        Me.WeatherCaptionLabel.TabIndex = 8
+        '
+        'WeatherComboBox
+        '
+        Me.WeatherComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesBindingSource, "Weather", True))
+        Me.WeatherComboBox.Items.AddRange(New Object() {"Sunny", "Cloudy", "Rain", "Head Wind", "Tail Wind", "Cross Wind"})
+        Me.WeatherComboBox.Location = New System.Drawing.Point(130, 124)
+        Me.WeatherComboBox.Name = "WeatherComboBox"
+        Me.WeatherComboBox.Size = New System.Drawing.Size(210, 21)
+        Me.WeatherComboBox.TabIndex = 9
+        '
+        'Button10
+        '
+        Me.Button10.Text = "Save Race"
+        Me.Button10.UseVisualStyleBackColor = True
+        Me.Button10.Location = New System.Drawing.Point(130, 155)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(90, 25)
+        Me.Button10.TabIndex = 10
+        '
+        'GroupBox20
+        '
+        Me.GroupBox20.Controls.Add(Me.PrintRaceRprtBtn)
+        Me.GroupBox20.Controls.Add(Me.DeleteRaceBtn)
+        Me.GroupBox20.Controls.Add(Me.CheckBox1)
+        Me.GroupBox20.Text = "Selected Race"
+        Me.GroupBox20.Location = New System.Drawing.Point(616, 426)
+        Me.GroupBox20.Name = "GroupBox20"
+        Me.GroupBox20.Size = New System.Drawing.Size(352, 90)
+        Me.GroupBox20.TabIndex = 3
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Text = "Allow Delete"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.CheckBox1.Location = New System.Drawing.Point(10, 22)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(90, 17)
+        Me.CheckBox1.TabIndex = 0
+        '
+        'DeleteRaceBtn
+        '
+        Me.DeleteRaceBtn.Enabled = False
+        Me.DeleteRaceBtn.Text = "Delete Race"
+        Me.DeleteRaceBtn.UseVisualStyleBackColor = True
+        Me.DeleteRaceBtn.Location = New System.Drawing.Point(10, 52)
+        Me.DeleteRaceBtn.Name = "DeleteRaceBtn"
+        Me.DeleteRaceBtn.Size = New System.Drawing.Size(100, 25)
+        Me.DeleteRaceBtn.TabIndex = 1
+        '
+        'PrintRaceRprtBtn
+        '
+        Me.PrintRaceRprtBtn.Text = "Print Race Report"
+        Me.PrintRaceRprtBtn.UseVisualStyleBackColor = True
+        Me.PrintRaceRprtBtn.Location = New System.Drawing.Point(120, 52)
+        Me.PrintRaceRprtBtn.Name = "PrintRaceRprtBtn"
+        Me.PrintRaceRprtBtn.Size = New System.Drawing.Size(130, 25)
+        Me.PrintRaceRprtBtn.TabIndex = 2
         '
         'TabPage4
         '
@@ -1566,6 +2041,9 @@ Partial Class Form1
         '
         'TabPage8
         '
+        Me.TabPage8.Controls.Add(Me.GroupBox33)
+        Me.TabPage8.Controls.Add(Me.GroupBox32)
+        Me.TabPage8.Controls.Add(Me.GroupBox31)
         Me.TabPage8.Location = New System.Drawing.Point(4, 22)
         Me.TabPage8.Name = "TabPage8"
         Me.TabPage8.Padding = New System.Windows.Forms.Padding(3)
@@ -1573,6 +2051,352 @@ Partial Class Form1
         Me.TabPage8.TabIndex = 7
         Me.TabPage8.Text = "Pairs and Stock Birds"
         Me.TabPage8.UseVisualStyleBackColor = True
+        '
+        'GroupBox31
+        '
+        Me.GroupBox31.Controls.Add(Me.DeletePairBtn)
+        Me.GroupBox31.Controls.Add(Me.ChangePairNameBtn)
+        Me.GroupBox31.Controls.Add(Me.AddPairBtn)
+        Me.GroupBox31.Controls.Add(Me.HiddenPairNameTextBox)
+        Me.GroupBox31.Controls.Add(Me.HiddenPairIdTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairNotesTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairNotesCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.FancierPairRatingTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairRatingCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.PairedDateTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairedDateCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.HenRingNoTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairHenCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.CockRingNoTextBox)
+        Me.GroupBox31.Controls.Add(Me.PairCockCaptionLabel)
+        Me.GroupBox31.Controls.Add(Me.PairsDataGridView)
+        Me.GroupBox31.Location = New System.Drawing.Point(8, 8)
+        Me.GroupBox31.Name = "GroupBox31"
+        Me.GroupBox31.Size = New System.Drawing.Size(600, 300)
+        Me.GroupBox31.TabIndex = 0
+        Me.GroupBox31.TabStop = False
+        Me.GroupBox31.Text = "Pairs"
+        '
+        'PairsDataGridView
+        '
+        Me.PairsDataGridView.AllowUserToAddRows = False
+        Me.PairsDataGridView.AllowUserToDeleteRows = False
+        Me.PairsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.PairsDataGridView.DataSource = Me.PairsBindingSource
+        Me.PairsDataGridView.MultiSelect = False
+        Me.PairsDataGridView.ReadOnly = True
+        Me.PairsDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.PairsDataGridView.Location = New System.Drawing.Point(10, 20)
+        Me.PairsDataGridView.Name = "PairsDataGridView"
+        Me.PairsDataGridView.Size = New System.Drawing.Size(580, 150)
+        Me.PairsDataGridView.TabIndex = 0
+        '
+        'PairCockCaptionLabel
+        '
+        Me.PairCockCaptionLabel.AutoSize = True
+        Me.PairCockCaptionLabel.Location = New System.Drawing.Point(10, 183)
+        Me.PairCockCaptionLabel.Name = "PairCockCaptionLabel"
+        Me.PairCockCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairCockCaptionLabel.TabIndex = 1
+        Me.PairCockCaptionLabel.Text = "Cock"
+        '
+        'CockRingNoTextBox
+        '
+        Me.CockRingNoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "CockRingNo", True))
+        Me.CockRingNoTextBox.ReadOnly = True
+        Me.CockRingNoTextBox.Location = New System.Drawing.Point(60, 180)
+        Me.CockRingNoTextBox.Name = "CockRingNoTextBox"
+        Me.CockRingNoTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.CockRingNoTextBox.TabIndex = 2
+        '
+        'PairHenCaptionLabel
+        '
+        Me.PairHenCaptionLabel.AutoSize = True
+        Me.PairHenCaptionLabel.Location = New System.Drawing.Point(200, 183)
+        Me.PairHenCaptionLabel.Name = "PairHenCaptionLabel"
+        Me.PairHenCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairHenCaptionLabel.TabIndex = 3
+        Me.PairHenCaptionLabel.Text = "Hen"
+        '
+        'HenRingNoTextBox
+        '
+        Me.HenRingNoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "HenRingNo", True))
+        Me.HenRingNoTextBox.ReadOnly = True
+        Me.HenRingNoTextBox.Location = New System.Drawing.Point(240, 180)
+        Me.HenRingNoTextBox.Name = "HenRingNoTextBox"
+        Me.HenRingNoTextBox.Size = New System.Drawing.Size(130, 20)
+        Me.HenRingNoTextBox.TabIndex = 4
+        '
+        'PairedDateCaptionLabel
+        '
+        Me.PairedDateCaptionLabel.AutoSize = True
+        Me.PairedDateCaptionLabel.Location = New System.Drawing.Point(380, 183)
+        Me.PairedDateCaptionLabel.Name = "PairedDateCaptionLabel"
+        Me.PairedDateCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairedDateCaptionLabel.TabIndex = 5
+        Me.PairedDateCaptionLabel.Text = "Paired"
+        '
+        'PairedDateTextBox
+        '
+        Me.PairedDateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "PairedDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "d"))
+        Me.PairedDateTextBox.Location = New System.Drawing.Point(430, 180)
+        Me.PairedDateTextBox.Name = "PairedDateTextBox"
+        Me.PairedDateTextBox.Size = New System.Drawing.Size(90, 20)
+        Me.PairedDateTextBox.TabIndex = 6
+        '
+        'PairRatingCaptionLabel
+        '
+        Me.PairRatingCaptionLabel.AutoSize = True
+        Me.PairRatingCaptionLabel.Location = New System.Drawing.Point(10, 209)
+        Me.PairRatingCaptionLabel.Name = "PairRatingCaptionLabel"
+        Me.PairRatingCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairRatingCaptionLabel.TabIndex = 7
+        Me.PairRatingCaptionLabel.Text = "Rating"
+        '
+        'FancierPairRatingTextBox
+        '
+        Me.FancierPairRatingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "FancierPairRating", True))
+        Me.FancierPairRatingTextBox.Location = New System.Drawing.Point(60, 206)
+        Me.FancierPairRatingTextBox.Name = "FancierPairRatingTextBox"
+        Me.FancierPairRatingTextBox.Size = New System.Drawing.Size(50, 20)
+        Me.FancierPairRatingTextBox.TabIndex = 8
+        '
+        'PairNotesCaptionLabel
+        '
+        Me.PairNotesCaptionLabel.AutoSize = True
+        Me.PairNotesCaptionLabel.Location = New System.Drawing.Point(200, 209)
+        Me.PairNotesCaptionLabel.Name = "PairNotesCaptionLabel"
+        Me.PairNotesCaptionLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PairNotesCaptionLabel.TabIndex = 9
+        Me.PairNotesCaptionLabel.Text = "Notes"
+        '
+        'PairNotesTextBox
+        '
+        Me.PairNotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "PairNotes", True))
+        Me.PairNotesTextBox.Multiline = True
+        Me.PairNotesTextBox.Location = New System.Drawing.Point(240, 206)
+        Me.PairNotesTextBox.Name = "PairNotesTextBox"
+        Me.PairNotesTextBox.Size = New System.Drawing.Size(350, 50)
+        Me.PairNotesTextBox.TabIndex = 10
+        '
+        'HiddenPairIdTextBox
+        '
+        Me.HiddenPairIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "PairId", True))
+        Me.HiddenPairIdTextBox.Visible = False
+        Me.HiddenPairIdTextBox.Location = New System.Drawing.Point(440, 266)
+        Me.HiddenPairIdTextBox.Name = "HiddenPairIdTextBox"
+        Me.HiddenPairIdTextBox.Size = New System.Drawing.Size(40, 20)
+        Me.HiddenPairIdTextBox.TabIndex = 11
+        '
+        'HiddenPairNameTextBox
+        '
+        Me.HiddenPairNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PairsBindingSource, "PairName", True))
+        Me.HiddenPairNameTextBox.Visible = False
+        Me.HiddenPairNameTextBox.Location = New System.Drawing.Point(490, 266)
+        Me.HiddenPairNameTextBox.Name = "HiddenPairNameTextBox"
+        Me.HiddenPairNameTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.HiddenPairNameTextBox.TabIndex = 12
+        '
+        'AddPairBtn
+        '
+        Me.AddPairBtn.UseVisualStyleBackColor = True
+        Me.AddPairBtn.Location = New System.Drawing.Point(10, 265)
+        Me.AddPairBtn.Name = "AddPairBtn"
+        Me.AddPairBtn.Size = New System.Drawing.Size(90, 23)
+        Me.AddPairBtn.TabIndex = 13
+        Me.AddPairBtn.Text = "Add Pair"
+        '
+        'ChangePairNameBtn
+        '
+        Me.ChangePairNameBtn.UseVisualStyleBackColor = True
+        Me.ChangePairNameBtn.Location = New System.Drawing.Point(106, 265)
+        Me.ChangePairNameBtn.Name = "ChangePairNameBtn"
+        Me.ChangePairNameBtn.Size = New System.Drawing.Size(120, 23)
+        Me.ChangePairNameBtn.TabIndex = 14
+        Me.ChangePairNameBtn.Text = "Change Pair Name"
+        '
+        'DeletePairBtn
+        '
+        Me.DeletePairBtn.UseVisualStyleBackColor = True
+        Me.DeletePairBtn.Location = New System.Drawing.Point(232, 265)
+        Me.DeletePairBtn.Name = "DeletePairBtn"
+        Me.DeletePairBtn.Size = New System.Drawing.Size(90, 23)
+        Me.DeletePairBtn.TabIndex = 15
+        Me.DeletePairBtn.Text = "Delete Pair"
+        '
+        'GroupBox32
+        '
+        Me.GroupBox32.Location = New System.Drawing.Point(616, 8)
+        Me.GroupBox32.Name = "GroupBox32"
+        Me.GroupBox32.Size = New System.Drawing.Size(352, 300)
+        Me.GroupBox32.TabIndex = 1
+        Me.GroupBox32.TabStop = False
+        Me.GroupBox32.Text = "Pair Ratings"
+        '
+        'GroupBox33
+        '
+        Me.GroupBox33.Controls.Add(Me.DDDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DDSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DSDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DSSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.DSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SelectStockHenBtn)
+        Me.GroupBox33.Controls.Add(Me.StockHenComboBox)
+        Me.GroupBox33.Controls.Add(Me.SDDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SDSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SSDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SSSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SDBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SSBandNoTextBox)
+        Me.GroupBox33.Controls.Add(Me.SelectStocCockBtn)
+        Me.GroupBox33.Controls.Add(Me.StockCockComboBox)
+        Me.GroupBox33.Location = New System.Drawing.Point(8, 316)
+        Me.GroupBox33.Name = "GroupBox33"
+        Me.GroupBox33.Size = New System.Drawing.Size(960, 290)
+        Me.GroupBox33.TabIndex = 2
+        Me.GroupBox33.TabStop = False
+        Me.GroupBox33.Text = "Stock Birds"
+        '
+        'StockCockComboBox
+        '
+        Me.StockCockComboBox.Location = New System.Drawing.Point(10, 21)
+        Me.StockCockComboBox.Name = "StockCockComboBox"
+        Me.StockCockComboBox.Size = New System.Drawing.Size(150, 21)
+        Me.StockCockComboBox.TabIndex = 0
+        '
+        'SelectStocCockBtn
+        '
+        Me.SelectStocCockBtn.UseVisualStyleBackColor = True
+        Me.SelectStocCockBtn.Location = New System.Drawing.Point(166, 20)
+        Me.SelectStocCockBtn.Name = "SelectStocCockBtn"
+        Me.SelectStocCockBtn.Size = New System.Drawing.Size(110, 23)
+        Me.SelectStocCockBtn.TabIndex = 1
+        Me.SelectStocCockBtn.Text = "Select Stock Cock"
+        '
+        'SSBandNoTextBox
+        '
+        Me.SSBandNoTextBox.ReadOnly = True
+        Me.SSBandNoTextBox.Location = New System.Drawing.Point(10, 100)
+        Me.SSBandNoTextBox.Name = "SSBandNoTextBox"
+        Me.SSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SSBandNoTextBox.TabIndex = 2
+        Me.ToolTip1.SetToolTip(Me.SSBandNoTextBox, "Sire of the stock cock: click to chart its ratings")
+        '
+        'SDBandNoTextBox
+        '
+        Me.SDBandNoTextBox.ReadOnly = True
+        Me.SDBandNoTextBox.Location = New System.Drawing.Point(10, 205)
+        Me.SDBandNoTextBox.Name = "SDBandNoTextBox"
+        Me.SDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SDBandNoTextBox.TabIndex = 3
+        Me.ToolTip1.SetToolTip(Me.SDBandNoTextBox, "Dam of the stock cock: click to chart its ratings")
+        '
+        'SSSBandNoTextBox
+        '
+        Me.SSSBandNoTextBox.ReadOnly = True
+        Me.SSSBandNoTextBox.Location = New System.Drawing.Point(140, 70)
+        Me.SSSBandNoTextBox.Name = "SSSBandNoTextBox"
+        Me.SSSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SSSBandNoTextBox.TabIndex = 4
+        Me.ToolTip1.SetToolTip(Me.SSSBandNoTextBox, "Sire's sire of the stock cock: click to chart its ratings")
+        '
+        'SSDBandNoTextBox
+        '
+        Me.SSDBandNoTextBox.ReadOnly = True
+        Me.SSDBandNoTextBox.Location = New System.Drawing.Point(140, 125)
+        Me.SSDBandNoTextBox.Name = "SSDBandNoTextBox"
+        Me.SSDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SSDBandNoTextBox.TabIndex = 5
+        Me.ToolTip1.SetToolTip(Me.SSDBandNoTextBox, "Sire's dam of the stock cock: click to chart its ratings")
+        '
+        'SDSBandNoTextBox
+        '
+        Me.SDSBandNoTextBox.ReadOnly = True
+        Me.SDSBandNoTextBox.Location = New System.Drawing.Point(140, 180)
+        Me.SDSBandNoTextBox.Name = "SDSBandNoTextBox"
+        Me.SDSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SDSBandNoTextBox.TabIndex = 6
+        Me.ToolTip1.SetToolTip(Me.SDSBandNoTextBox, "Dam's sire of the stock cock: click to chart its ratings")
+        '
+        'SDDBandNoTextBox
+        '
+        Me.SDDBandNoTextBox.ReadOnly = True
+        Me.SDDBandNoTextBox.Location = New System.Drawing.Point(140, 235)
+        Me.SDDBandNoTextBox.Name = "SDDBandNoTextBox"
+        Me.SDDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.SDDBandNoTextBox.TabIndex = 7
+        Me.ToolTip1.SetToolTip(Me.SDDBandNoTextBox, "Dam's dam of the stock cock: click to chart its ratings")
+        '
+        'StockHenComboBox
+        '
+        Me.StockHenComboBox.Location = New System.Drawing.Point(490, 21)
+        Me.StockHenComboBox.Name = "StockHenComboBox"
+        Me.StockHenComboBox.Size = New System.Drawing.Size(150, 21)
+        Me.StockHenComboBox.TabIndex = 8
+        '
+        'SelectStockHenBtn
+        '
+        Me.SelectStockHenBtn.UseVisualStyleBackColor = True
+        Me.SelectStockHenBtn.Location = New System.Drawing.Point(646, 20)
+        Me.SelectStockHenBtn.Name = "SelectStockHenBtn"
+        Me.SelectStockHenBtn.Size = New System.Drawing.Size(110, 23)
+        Me.SelectStockHenBtn.TabIndex = 9
+        Me.SelectStockHenBtn.Text = "Select Stock Hen"
+        '
+        'DSBandNoTextBox
+        '
+        Me.DSBandNoTextBox.ReadOnly = True
+        Me.DSBandNoTextBox.Location = New System.Drawing.Point(490, 100)
+        Me.DSBandNoTextBox.Name = "DSBandNoTextBox"
+        Me.DSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DSBandNoTextBox.TabIndex = 10
+        Me.ToolTip1.SetToolTip(Me.DSBandNoTextBox, "Sire of the stock hen: click to chart its ratings")
+        '
+        'DDBandNoTextBox
+        '
+        Me.DDBandNoTextBox.ReadOnly = True
+        Me.DDBandNoTextBox.Location = New System.Drawing.Point(490, 205)
+        Me.DDBandNoTextBox.Name = "DDBandNoTextBox"
+        Me.DDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DDBandNoTextBox.TabIndex = 11
+        Me.ToolTip1.SetToolTip(Me.DDBandNoTextBox, "Dam of the stock hen: click to chart its ratings")
+        '
+        'DSSBandNoTextBox
+        '
+        Me.DSSBandNoTextBox.ReadOnly = True
+        Me.DSSBandNoTextBox.Location = New System.Drawing.Point(620, 70)
+        Me.DSSBandNoTextBox.Name = "DSSBandNoTextBox"
+        Me.DSSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DSSBandNoTextBox.TabIndex = 12
+        Me.ToolTip1.SetToolTip(Me.DSSBandNoTextBox, "Sire's sire of the stock hen: click to chart its ratings")
+        '
+        'DSDBandNoTextBox
+        '
+        Me.DSDBandNoTextBox.ReadOnly = True
+        Me.DSDBandNoTextBox.Location = New System.Drawing.Point(620, 125)
+        Me.DSDBandNoTextBox.Name = "DSDBandNoTextBox"
+        Me.DSDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DSDBandNoTextBox.TabIndex = 13
+        Me.ToolTip1.SetToolTip(Me.DSDBandNoTextBox, "Sire's dam of the stock hen: click to chart its ratings")
+        '
+        'DDSBandNoTextBox
+        '
+        Me.DDSBandNoTextBox.ReadOnly = True
+        Me.DDSBandNoTextBox.Location = New System.Drawing.Point(620, 180)
+        Me.DDSBandNoTextBox.Name = "DDSBandNoTextBox"
+        Me.DDSBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DDSBandNoTextBox.TabIndex = 14
+        Me.ToolTip1.SetToolTip(Me.DDSBandNoTextBox, "Dam's sire of the stock hen: click to chart its ratings")
+        '
+        'DDDBandNoTextBox
+        '
+        Me.DDDBandNoTextBox.ReadOnly = True
+        Me.DDDBandNoTextBox.Location = New System.Drawing.Point(620, 235)
+        Me.DDDBandNoTextBox.Name = "DDDBandNoTextBox"
+        Me.DDDBandNoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.DDDBandNoTextBox.TabIndex = 15
+        Me.ToolTip1.SetToolTip(Me.DDDBandNoTextBox, "Dam's dam of the stock hen: click to chart its ratings")
         '
         'GroupBox1
         '
@@ -2207,6 +3031,14 @@ Partial Class Form1
         Me.TabPage1.ResumeLayout(False)
         Me.TabPage2.ResumeLayout(False)
         Me.TabPage3.ResumeLayout(False)
+        Me.GroupBox16.ResumeLayout(False)
+        CType(Me.RacesDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox18.ResumeLayout(False)
+        Me.GroupBox18.PerformLayout()
+        Me.GroupBox19.ResumeLayout(False)
+        Me.GroupBox19.PerformLayout()
+        Me.GroupBox20.ResumeLayout(False)
+        Me.GroupBox20.PerformLayout()
         Me.TabPage4.ResumeLayout(False)
         Me.TabPage5.ResumeLayout(False)
         CType(Me.RacesDataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2223,6 +3055,12 @@ Partial Class Form1
         Me.TabPage6.ResumeLayout(False)
         Me.TabPage7.ResumeLayout(False)
         Me.TabPage8.ResumeLayout(False)
+        Me.GroupBox31.ResumeLayout(False)
+        Me.GroupBox31.PerformLayout()
+        CType(Me.PairsDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox32.ResumeLayout(False)
+        Me.GroupBox33.ResumeLayout(False)
+        Me.GroupBox33.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)

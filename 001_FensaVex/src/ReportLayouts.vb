@@ -6,11 +6,46 @@ Public Class PedigreeReportLayout
 
     Protected Overrides Sub DefineLayout()
         DetailTable = "Birds"
+        AddFormula("LoftName")
+        AddFormula("Slogan")
+        AddFormula("FancierAdress")
+        AddFormula("FancierContact")
+        AddText("LoftText", "Pedigree")
+        AddBox("Box32")
         AddField("BandNo1", "Birds.BandNo")
         AddField("BirdName1", "Birds.BirdName")
         AddField("BirdColour1", "Birds.BirdColour")
         AddField("Strain1", "Birds.Strain")
         AddField("PedNotes1", "Birds.PedNotes")
+        ' Each ancestor's band and notes from its own table: S the sire, SD the sire's dam, and so on.
+        AddField("BandNo7", "S.BandNo")
+        AddField("PedNotes7", "S.PedNotes")
+        AddField("BandNo2", "SS.BandNo")
+        AddField("PedNotes3", "SS.PedNotes")
+        AddField("SSS1", "SSS.BandNo")
+        AddField("PedNotes2", "SSS.PedNotes")
+        AddField("SSD1", "SSD.BandNo")
+        AddField("PedNotes9", "SSD.PedNotes")
+        AddField("BandNo4", "SD.BandNo")
+        AddField("PedNotes4", "SD.PedNotes")
+        AddField("SDS1", "SDS.BandNo")
+        AddField("PedNotes10", "SDS.PedNotes")
+        AddField("SDD1", "SDD.BandNo")
+        AddField("PedNotes11", "SDD.PedNotes")
+        AddField("BandNo8", "D.BandNo")
+        AddField("PedNotes8", "D.PedNotes")
+        AddField("BandNo5", "DS.BandNo")
+        AddField("PedNotes5", "DS.PedNotes")
+        AddField("DSS1", "DSS.BandNo")
+        AddField("PedNotes12", "DSS.PedNotes")
+        AddField("DSD1", "DSD.BandNo")
+        AddField("PedNotes13", "DSD.PedNotes")
+        AddField("BandNo6", "DD.BandNo")
+        AddField("PedNotes6", "DD.PedNotes")
+        AddField("DDS1", "DDS.BandNo")
+        AddField("PedNotes14", "DDS.PedNotes")
+        AddField("DDD1", "DDD.BandNo")
+        AddField("PedNotes15", "DDD.PedNotes")
     End Sub
 End Class
 
@@ -99,10 +134,18 @@ Public Class LoftRaceReportLayout
         DetailTable = "RacesFlown"
         AddField("RaceName1", "RacesFlown.RaceName")
         AddField("RaceDate1", "RacesFlown.RaceDate")
+        AddField("Distance1", "RacesFlown.Distance")
+        AddField("Weather1", "RacesFlown.Weather")
         AddField("BandNo1", "RacesFlown.BandNo")
+        AddField("BirdColour1", "RacesFlown.BirdColour")
+        AddField("Sex1", "RacesFlown.Sex")
         AddField("Velocity1", "RacesFlown.Velocity")
         AddField("LoftPos1", "RacesFlown.LoftPos")
         AddField("ClubPos1", "RacesFlown.ClubPos")
+        AddField("FedPos1", "RacesFlown.FedPos")
+        AddField("UnionPos1", "RacesFlown.UnionPos")
+        AddField("PrizeMoney1", "RacesFlown.PrizeMoney")
+        AddField("LoftPoints1", "RacesFlown.LoftPoints")
     End Sub
 End Class
 
@@ -110,6 +153,7 @@ Public Class StockRatingsReportLayout
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Protected Overrides Sub DefineLayout()
+        AddFormula("Title")
         DetailTable = "StockBirdRatings"
         AddField("RingNo1", "StockBirdRatings.RingNo")
         AddField("RatedYear1", "StockBirdRatings.RatedYear")
@@ -132,6 +176,9 @@ Public Class PairRatingsReportLayout
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Protected Overrides Sub DefineLayout()
+        AddFormula("PairName")
+        AddFormula("Cock")
+        AddFormula("Hen")
         DetailTable = "PairRatings"
         AddField("PairId1", "PairRatings.PairId")
         AddField("RatedYear1", "PairRatings.RatedYear")
@@ -156,6 +203,9 @@ Public Class PredictionReportLayout
 
     Protected Overrides Sub DefineLayout()
         DetailTable = "BirdsPredictedTemp"
+        AddField("BandNo1", "BirdsPredictedTemp.BandNo")
+        AddField("AvePos1", "BirdsPredictedTemp.AvePos")
+        AddField("TotRacesFlown1", "BirdsPredictedTemp.TotRacesFlown")
     End Sub
 End Class
 
@@ -163,11 +213,15 @@ Public Class NestboxCardReportLayout
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Protected Overrides Sub DefineLayout()
+        AddFormula("LoftName")
         DetailTable = "Pairs"
         AddField("PairName1", "Pairs.PairName")
         AddField("CockRingNo1", "Pairs.CockRingNo")
         AddField("HenRingNo1", "Pairs.HenRingNo")
         AddField("PairedDate1", "Pairs.PairedDate")
+        AddText("Round1", "1st round: eggs laid ______ hatched ______ young ringed ______")
+        AddText("Round2", "2nd round: eggs laid ______ hatched ______ young ringed ______")
+        AddText("Round3", "3rd round: eggs laid ______ hatched ______ young ringed ______")
     End Sub
 End Class
 
@@ -216,11 +270,63 @@ Public Class PedigreeReport2Layout
 
     Protected Overrides Sub DefineLayout()
         DetailTable = "Birds"
+        AddFormula("LoftName")
+        AddFormula("Slogan")
+        AddFormula("FancierAdress")
+        AddFormula("FancierContact")
+        AddText("LoftText", "Pedigree")
+        AddBox("Box4")
+        AddBox("Box5")
         AddField("BandNo1", "Birds.BandNo")
         AddField("BirdName1", "Birds.BirdName")
         AddField("BirdColour1", "Birds.BirdColour")
         AddField("Strain1", "Birds.Strain")
         AddField("PedNotes1", "Birds.PedNotes")
+        ' Each ancestor's band and notes from its own table: S the sire, SD the sire's dam, and so on.
+        AddField("BandNo7", "S.BandNo")
+        AddField("PedNotes7", "S.PedNotes")
+        AddField("BandNo2", "SS.BandNo")
+        AddField("PedNotes3", "SS.PedNotes")
+        AddField("SSS1", "SSS.BandNo")
+        AddField("PedNotes2", "SSS.PedNotes")
+        AddField("BandNo9", "SSSS.BandNo")
+        AddField("BandNo10", "SSSD.BandNo")
+        AddField("SSD1", "SSD.BandNo")
+        AddField("PedNotes9", "SSD.PedNotes")
+        AddField("BandNo11", "SSDS.BandNo")
+        AddField("BandNo12", "SSDD.BandNo")
+        AddField("BandNo4", "SD.BandNo")
+        AddField("PedNotes4", "SD.PedNotes")
+        AddField("SDS1", "SDS.BandNo")
+        AddField("PedNotes10", "SDS.PedNotes")
+        AddField("BandNo13", "SDSS.BandNo")
+        AddField("BandNo14", "SDSD.BandNo")
+        AddField("SDD1", "SDD.BandNo")
+        AddField("PedNotes11", "SDD.PedNotes")
+        AddField("BandNo15", "SDDS.BandNo")
+        AddField("BandNo16", "SDDD.BandNo")
+        AddField("BandNo8", "D.BandNo")
+        AddField("PedNotes8", "D.PedNotes")
+        AddField("BandNo5", "DS.BandNo")
+        AddField("PedNotes5", "DS.PedNotes")
+        AddField("DSS1", "DSS.BandNo")
+        AddField("PedNotes12", "DSS.PedNotes")
+        AddField("BandNo17", "DSSS.BandNo")
+        AddField("BandNo18", "DSSD.BandNo")
+        AddField("DSD1", "DSD.BandNo")
+        AddField("PedNotes13", "DSD.PedNotes")
+        AddField("BandNo19", "DSDS.BandNo")
+        AddField("BandNo20", "DSDD.BandNo")
+        AddField("BandNo6", "DD.BandNo")
+        AddField("PedNotes6", "DD.PedNotes")
+        AddField("DDS1", "DDS.BandNo")
+        AddField("PedNotes14", "DDS.PedNotes")
+        AddField("BandNo21", "DDSS.BandNo")
+        AddField("BandNo22", "DDSD.BandNo")
+        AddField("DDD1", "DDD.BandNo")
+        AddField("PedNotes15", "DDD.PedNotes")
+        AddField("BandNo23", "DDDS.BandNo")
+        AddField("BandNo24", "DDDD.BandNo")
     End Sub
 End Class
 
