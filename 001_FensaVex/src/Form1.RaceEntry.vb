@@ -21,7 +21,7 @@ Partial Public Class Form1
         RaceDistanceLabel2.Text = If(Race.IsRaceDistanceNull, 0D, Race.RaceDistance).ToString
         BirdsInRaceTxt.Text = ""
         For Each Entry As DataRowView In RacesRacesFlownBindingSource
-            If Not IsDBNull(Entry("BirdsCompeting")) Then BirdsInRaceTxt.Text = Entry("BirdsCompeting").ToString
+            If Val(Entry("BirdsCompeting").ToString) > 0 Then BirdsInRaceTxt.Text = Entry("BirdsCompeting").ToString
         Next
     End Sub
 
