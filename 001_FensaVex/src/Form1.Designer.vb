@@ -395,13 +395,13 @@ Partial Class Form1
         '
         'RacesRacesFlownBindingSource
         '
-        Me.RacesRacesFlownBindingSource.DataMember = "Races_RacesFlown"
         Me.RacesRacesFlownBindingSource.DataSource = Me.RacesBindingSource
+        Me.RacesRacesFlownBindingSource.DataMember = "Races_RacesFlown"
         '
         'RacesFlownBindingSource
         '
-        Me.RacesFlownBindingSource.DataMember = "FK_Birds_RacesFlown"
         Me.RacesFlownBindingSource.DataSource = Me.BirdsBindingSource1
+        Me.RacesFlownBindingSource.DataMember = "FK_Birds_RacesFlown"
         '
         'RacesFlownBindingSource1
         '
@@ -420,8 +420,8 @@ Partial Class Form1
         '
         'BirdsRacersRatingsBindingSource
         '
-        Me.BirdsRacersRatingsBindingSource.DataMember = "Birds_RacersRatings"
         Me.BirdsRacersRatingsBindingSource.DataSource = Me.BirdsBindingSource1
+        Me.BirdsRacersRatingsBindingSource.DataMember = "Birds_RacersRatings"
         '
         'RacersRatingsBindingSource
         '
@@ -440,8 +440,8 @@ Partial Class Form1
         '
         'PairsPairRatingsBindingSource
         '
-        Me.PairsPairRatingsBindingSource.DataMember = "Pairs_PairRatings"
         Me.PairsPairRatingsBindingSource.DataSource = Me.PairsBindingSource
+        Me.PairsPairRatingsBindingSource.DataMember = "Pairs_PairRatings"
         '
         'PairRatingsBindingSource
         '
@@ -465,8 +465,8 @@ Partial Class Form1
         '
         'M1RacesFlownM1RaceInfoBindingSource
         '
-        Me.M1RacesFlownM1RaceInfoBindingSource.DataMember = "M1RacesFlown_M1RaceInfo"
         Me.M1RacesFlownM1RaceInfoBindingSource.DataSource = Me.M1RacesFlownBindingSource
+        Me.M1RacesFlownM1RaceInfoBindingSource.DataMember = "M1RacesFlown_M1RaceInfo"
         '
         'M1RaceInfoBindingSource
         '

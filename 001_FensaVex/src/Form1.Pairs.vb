@@ -150,8 +150,6 @@ Partial Public Class Form1
     Private Sub TabPage8_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage8.Enter
         BindRatingsChart(Chart3, StockCockRatingsTempBindingSource)
         BindRatingsChart(Chart4, StockHenRatingsTempBindingSource)
-        ' Mono drops a child list's DataMember when its DataSource, a BindingSource, is set after it.
-        PairsPairRatingsBindingSource.DataMember = "Pairs_PairRatings"
         BindRatingsChart(Chart5, PairsPairRatingsBindingSource)
         UpdateStockAndPairRatings()
         StockCockComboBox.Items.Clear()
