@@ -1330,9 +1330,6 @@ Partial Class Form1
         Me.TabPage5.TabIndex = 4
         Me.TabPage5.Text = "Race Entry"
         Me.TabPage5.UseVisualStyleBackColor = True
-        ' Mono drops a relation's DataMember set before its DataSource; it takes it set again.
-        Me.RacesRacesFlownBindingSource.DataMember = "Races_RacesFlown"
-        Me.RacesFlownBindingSource.DataMember = "FK_Birds_RacesFlown"
         '
         'Label13
         '
