@@ -39,7 +39,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToGetPointsTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub ToGetPointsTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ToGetPointsComboBox.Validating
         If NormalRatingsCheckBox.CheckState = CheckState.Checked AndAlso ToGetPointsComboBox.Text = "" Then
             MsgBox("You must Enter the number of Birds to be Rated !")
             e.Cancel = True

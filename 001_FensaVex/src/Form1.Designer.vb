@@ -47,10 +47,89 @@ Partial Class Form1
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
+        Dim ChartArea1 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Series1 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Title1 As System.Windows.Forms.DataVisualization.Charting.Title = New System.Windows.Forms.DataVisualization.Charting.Title()
+        Dim ChartArea2 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Series2 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Title2 As System.Windows.Forms.DataVisualization.Charting.Title = New System.Windows.Forms.DataVisualization.Charting.Title()
+        Me.GroupBox17 = New System.Windows.Forms.GroupBox()
+        Me.PerfMovePrevBtn = New System.Windows.Forms.Button()
+        Me.PerfMoveNextBtn = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.GroupBox27 = New System.Windows.Forms.GroupBox()
+        Me.NormalRatingsCheckBox = New System.Windows.Forms.CheckBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.ToGetPointsComboBox = New System.Windows.Forms.ComboBox()
+        Me.UseDisgardingCheckBox = New System.Windows.Forms.CheckBox()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.RecalculateBtn = New System.Windows.Forms.Button()
+        Me.SeasonCaptionLabel = New System.Windows.Forms.Label()
+        Me.PickYear1ComboBox = New System.Windows.Forms.ComboBox()
+        Me.ShowRaceRecordBtn = New System.Windows.Forms.Button()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.TeamToPrintComboBox = New System.Windows.Forms.ComboBox()
+        Me.PrintBirdRaceRecordBtn = New System.Windows.Forms.Button()
+        Me.PrintAllBirdRatingsBtn = New System.Windows.Forms.Button()
+        Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.GroupBox34 = New System.Windows.Forms.GroupBox()
+        Me.Chart2 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.PerfStrainCaptionLabel = New System.Windows.Forms.Label()
+        Me.StrainTextBox = New System.Windows.Forms.TextBox()
+        Me.PerfRatingCaptionLabel = New System.Windows.Forms.Label()
+        Me.FancierRaceRatingTextBox1 = New System.Windows.Forms.TextBox()
+        Me.PerfSpecialNoteCaptionLabel = New System.Windows.Forms.Label()
+        Me.SpecialNoteTextBox1 = New System.Windows.Forms.TextBox()
+        Me.GenNotesTextBox1 = New System.Windows.Forms.TextBox()
         Me.TabPage5 = New System.Windows.Forms.TabPage()
         Me.TabPage6 = New System.Windows.Forms.TabPage()
+        Me.BandNoTextBox2 = New System.Windows.Forms.TextBox()
+        Me.BirdNameTextBox1 = New System.Windows.Forms.TextBox()
+        Me.SexTextBox2 = New System.Windows.Forms.TextBox()
+        Me.BirdColourTextBox1 = New System.Windows.Forms.TextBox()
+        Me.GroupBox26 = New System.Windows.Forms.GroupBox()
+        Me.RacesFlownDataGridView = New System.Windows.Forms.DataGridView()
+        Me.FlownRaceCaptionLabel = New System.Windows.Forms.Label()
+        Me.RaceNameTextBox = New System.Windows.Forms.TextBox()
+        Me.FlownDateCaptionLabel = New System.Windows.Forms.Label()
+        Me.RaceDateTextBox = New System.Windows.Forms.TextBox()
+        Me.FlownDistanceCaptionLabel = New System.Windows.Forms.Label()
+        Me.RaceDistanceTextBox = New System.Windows.Forms.TextBox()
+        Me.FlownVelocityCaptionLabel = New System.Windows.Forms.Label()
+        Me.VelocityTextBox = New System.Windows.Forms.TextBox()
+        Me.FlownLoftPosCaptionLabel = New System.Windows.Forms.Label()
+        Me.LoftPosTextBox = New System.Windows.Forms.TextBox()
+        Me.FlownClubPosCaptionLabel = New System.Windows.Forms.Label()
+        Me.ClubPosTextBox = New System.Windows.Forms.TextBox()
+        Me.FlownFedPosCaptionLabel = New System.Windows.Forms.Label()
+        Me.FedPosTextBox = New System.Windows.Forms.TextBox()
+        Me.FlownUnionPosCaptionLabel = New System.Windows.Forms.Label()
+        Me.UnionPosTextBox = New System.Windows.Forms.TextBox()
+        Me.FlownWeatherCaptionLabel = New System.Windows.Forms.Label()
+        Me.WeatherTextBox1 = New System.Windows.Forms.TextBox()
+        Me.FlownTemperatureCaptionLabel = New System.Windows.Forms.Label()
+        Me.TemperatureTextBox = New System.Windows.Forms.TextBox()
+        Me.HistoryRaceCaptionLabel = New System.Windows.Forms.Label()
+        Me.RaceNameComboBox = New System.Windows.Forms.ComboBox()
+        Me.GetRaceHistoryBtn = New System.Windows.Forms.Button()
+        Me.RaceHistoryDataGridView = New System.Windows.Forms.DataGridView()
+        Me.HistoryDateCaptionLabel = New System.Windows.Forms.Label()
+        Me.RaceDateTextBox1 = New System.Windows.Forms.TextBox()
+        Me.HistoryDistanceCaptionLabel = New System.Windows.Forms.Label()
+        Me.DistanceTextBox = New System.Windows.Forms.TextBox()
+        Me.HistoryTemperatureCaptionLabel = New System.Windows.Forms.Label()
+        Me.TemperatureTextBox1 = New System.Windows.Forms.TextBox()
         Me.TabPage7 = New System.Windows.Forms.TabPage()
         Me.TabPage8 = New System.Windows.Forms.TabPage()
+        Dim ChartArea3 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Series3 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim ChartArea4 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Series4 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim ChartArea5 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Series5 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Me.Chart3 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.Chart4 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.Chart5 = New System.Windows.Forms.DataVisualization.Charting.Chart()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.BandNoTextBox = New System.Windows.Forms.TextBox()
         Me.ChangeBandNoBtn = New System.Windows.Forms.Button()
@@ -188,10 +267,21 @@ Partial Class Form1
         Me.TabPage2.SuspendLayout()
         Me.TabPage3.SuspendLayout()
         Me.TabPage4.SuspendLayout()
+        Me.GroupBox17.SuspendLayout()
+        Me.GroupBox27.SuspendLayout()
+        Me.GroupBox34.SuspendLayout()
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Chart2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage5.SuspendLayout()
         Me.TabPage6.SuspendLayout()
+        Me.GroupBox26.SuspendLayout()
+        CType(Me.RacesFlownDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RaceHistoryDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage7.SuspendLayout()
         Me.TabPage8.SuspendLayout()
+        CType(Me.Chart3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Chart4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Chart5, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -732,6 +822,17 @@ Partial Class Form1
         '
         'TabPage4
         '
+        Me.TabPage4.Controls.Add(Me.GroupBox34)
+        Me.TabPage4.Controls.Add(Me.Chart1)
+        Me.TabPage4.Controls.Add(Me.PrintAllBirdRatingsBtn)
+        Me.TabPage4.Controls.Add(Me.PrintBirdRaceRecordBtn)
+        Me.TabPage4.Controls.Add(Me.TeamToPrintComboBox)
+        Me.TabPage4.Controls.Add(Me.Label19)
+        Me.TabPage4.Controls.Add(Me.ShowRaceRecordBtn)
+        Me.TabPage4.Controls.Add(Me.PickYear1ComboBox)
+        Me.TabPage4.Controls.Add(Me.SeasonCaptionLabel)
+        Me.TabPage4.Controls.Add(Me.GroupBox27)
+        Me.TabPage4.Controls.Add(Me.GroupBox17)
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Padding = New System.Windows.Forms.Padding(3)
@@ -739,6 +840,295 @@ Partial Class Form1
         Me.TabPage4.TabIndex = 3
         Me.TabPage4.Text = "Performance"
         Me.TabPage4.UseVisualStyleBackColor = True
+        '
+        'Mono empties the DataMember of a BindingSource on another BindingSource while that one initializes: named again.
+        '
+        Me.BirdsRacersRatingsBindingSource.DataMember = "Birds_RacersRatings"
+        '
+        'GroupBox17
+        '
+        Me.GroupBox17.Controls.Add(Me.Button4)
+        Me.GroupBox17.Controls.Add(Me.PerfMoveNextBtn)
+        Me.GroupBox17.Controls.Add(Me.PerfMovePrevBtn)
+        Me.GroupBox17.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "BandNo", True))
+        Me.GroupBox17.Location = New System.Drawing.Point(8, 8)
+        Me.GroupBox17.Name = "GroupBox17"
+        Me.GroupBox17.Size = New System.Drawing.Size(300, 56)
+        Me.GroupBox17.TabIndex = 0
+        Me.GroupBox17.TabStop = False
+        Me.GroupBox17.Text = "Bird"
+        '
+        'PerfMovePrevBtn
+        '
+        Me.PerfMovePrevBtn.Location = New System.Drawing.Point(8, 20)
+        Me.PerfMovePrevBtn.Name = "PerfMovePrevBtn"
+        Me.PerfMovePrevBtn.Size = New System.Drawing.Size(70, 23)
+        Me.PerfMovePrevBtn.TabIndex = 0
+        Me.PerfMovePrevBtn.Text = "< Previous"
+        Me.PerfMovePrevBtn.UseVisualStyleBackColor = True
+        '
+        'PerfMoveNextBtn
+        '
+        Me.PerfMoveNextBtn.Location = New System.Drawing.Point(84, 20)
+        Me.PerfMoveNextBtn.Name = "PerfMoveNextBtn"
+        Me.PerfMoveNextBtn.Size = New System.Drawing.Size(70, 23)
+        Me.PerfMoveNextBtn.TabIndex = 1
+        Me.PerfMoveNextBtn.Text = "Next >"
+        Me.PerfMoveNextBtn.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(160, 20)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(130, 23)
+        Me.Button4.TabIndex = 2
+        Me.Button4.Text = "Search Race Bird"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'GroupBox27
+        '
+        Me.GroupBox27.Controls.Add(Me.RecalculateBtn)
+        Me.GroupBox27.Controls.Add(Me.Button8)
+        Me.GroupBox27.Controls.Add(Me.UseDisgardingCheckBox)
+        Me.GroupBox27.Controls.Add(Me.ToGetPointsComboBox)
+        Me.GroupBox27.Controls.Add(Me.Label15)
+        Me.GroupBox27.Controls.Add(Me.NormalRatingsCheckBox)
+        Me.GroupBox27.Location = New System.Drawing.Point(316, 8)
+        Me.GroupBox27.Name = "GroupBox27"
+        Me.GroupBox27.Size = New System.Drawing.Size(652, 56)
+        Me.GroupBox27.TabIndex = 1
+        Me.GroupBox27.TabStop = False
+        Me.GroupBox27.Text = "Ratings"
+        '
+        'NormalRatingsCheckBox
+        '
+        Me.NormalRatingsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.FancierInfoBindingSource1, "NormalRatings", True))
+        Me.NormalRatingsCheckBox.AutoSize = True
+        Me.NormalRatingsCheckBox.Location = New System.Drawing.Point(10, 24)
+        Me.NormalRatingsCheckBox.Name = "NormalRatingsCheckBox"
+        Me.NormalRatingsCheckBox.Size = New System.Drawing.Size(100, 17)
+        Me.NormalRatingsCheckBox.TabIndex = 0
+        Me.NormalRatingsCheckBox.Text = "Normal Ratings"
+        Me.NormalRatingsCheckBox.UseVisualStyleBackColor = True
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Location = New System.Drawing.Point(124, 26)
+        Me.Label15.Name = "Label15"
+        Me.Label15.TabIndex = 1
+        Me.Label15.Text = "Birds to get points:"
+        '
+        'ToGetPointsComboBox
+        '
+        Me.ToGetPointsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "ToGetPoints", True))
+        Me.ToGetPointsComboBox.Items.AddRange(New Object() {"5", "10", "20", "25", "50", "100"})
+        Me.ToGetPointsComboBox.FormattingEnabled = True
+        Me.ToGetPointsComboBox.Location = New System.Drawing.Point(230, 22)
+        Me.ToGetPointsComboBox.Name = "ToGetPointsComboBox"
+        Me.ToGetPointsComboBox.Size = New System.Drawing.Size(60, 21)
+        Me.ToGetPointsComboBox.TabIndex = 2
+        '
+        'UseDisgardingCheckBox
+        '
+        Me.UseDisgardingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.FancierInfoBindingSource1, "UseDisgarding", True))
+        Me.UseDisgardingCheckBox.AutoSize = True
+        Me.UseDisgardingCheckBox.Location = New System.Drawing.Point(310, 24)
+        Me.UseDisgardingCheckBox.Name = "UseDisgardingCheckBox"
+        Me.UseDisgardingCheckBox.Size = New System.Drawing.Size(130, 17)
+        Me.UseDisgardingCheckBox.TabIndex = 3
+        Me.UseDisgardingCheckBox.Text = "Discard Worst Race"
+        Me.UseDisgardingCheckBox.UseVisualStyleBackColor = True
+        '
+        'Button8
+        '
+        Me.Button8.Location = New System.Drawing.Point(450, 20)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(24, 23)
+        Me.Button8.TabIndex = 4
+        Me.Button8.Text = "?"
+        Me.Button8.UseVisualStyleBackColor = True
+        '
+        'RecalculateBtn
+        '
+        Me.RecalculateBtn.Visible = False
+        Me.RecalculateBtn.Location = New System.Drawing.Point(490, 20)
+        Me.RecalculateBtn.Name = "RecalculateBtn"
+        Me.RecalculateBtn.Size = New System.Drawing.Size(150, 23)
+        Me.RecalculateBtn.TabIndex = 5
+        Me.RecalculateBtn.Text = "Recalculate"
+        Me.RecalculateBtn.UseVisualStyleBackColor = True
+        '
+        'SeasonCaptionLabel
+        '
+        Me.SeasonCaptionLabel.AutoSize = True
+        Me.SeasonCaptionLabel.Location = New System.Drawing.Point(8, 81)
+        Me.SeasonCaptionLabel.Name = "SeasonCaptionLabel"
+        Me.SeasonCaptionLabel.TabIndex = 2
+        Me.SeasonCaptionLabel.Text = "Season:"
+        '
+        'PickYear1ComboBox
+        '
+        Me.PickYear1ComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.PickYear1ComboBox.FormattingEnabled = True
+        Me.PickYear1ComboBox.Location = New System.Drawing.Point(60, 78)
+        Me.PickYear1ComboBox.Name = "PickYear1ComboBox"
+        Me.PickYear1ComboBox.Size = New System.Drawing.Size(80, 21)
+        Me.PickYear1ComboBox.TabIndex = 3
+        '
+        'ShowRaceRecordBtn
+        '
+        Me.ShowRaceRecordBtn.Location = New System.Drawing.Point(150, 77)
+        Me.ShowRaceRecordBtn.Name = "ShowRaceRecordBtn"
+        Me.ShowRaceRecordBtn.Size = New System.Drawing.Size(130, 23)
+        Me.ShowRaceRecordBtn.TabIndex = 4
+        Me.ShowRaceRecordBtn.Text = "Show Race Record"
+        Me.ShowRaceRecordBtn.UseVisualStyleBackColor = True
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.Location = New System.Drawing.Point(296, 81)
+        Me.Label19.Name = "Label19"
+        Me.Label19.TabIndex = 5
+        Me.Label19.Text = "Team:"
+        '
+        'TeamToPrintComboBox
+        '
+        Me.TeamToPrintComboBox.FormattingEnabled = True
+        Me.TeamToPrintComboBox.Location = New System.Drawing.Point(338, 78)
+        Me.TeamToPrintComboBox.Name = "TeamToPrintComboBox"
+        Me.TeamToPrintComboBox.Size = New System.Drawing.Size(140, 21)
+        Me.TeamToPrintComboBox.TabIndex = 6
+        '
+        'PrintBirdRaceRecordBtn
+        '
+        Me.PrintBirdRaceRecordBtn.Visible = False
+        Me.PrintBirdRaceRecordBtn.Location = New System.Drawing.Point(490, 77)
+        Me.PrintBirdRaceRecordBtn.Name = "PrintBirdRaceRecordBtn"
+        Me.PrintBirdRaceRecordBtn.Size = New System.Drawing.Size(160, 23)
+        Me.PrintBirdRaceRecordBtn.TabIndex = 7
+        Me.PrintBirdRaceRecordBtn.Text = "Print Bird Race Record"
+        Me.PrintBirdRaceRecordBtn.UseVisualStyleBackColor = True
+        '
+        'PrintAllBirdRatingsBtn
+        '
+        Me.PrintAllBirdRatingsBtn.Location = New System.Drawing.Point(660, 77)
+        Me.PrintAllBirdRatingsBtn.Name = "PrintAllBirdRatingsBtn"
+        Me.PrintAllBirdRatingsBtn.Size = New System.Drawing.Size(308, 23)
+        Me.PrintAllBirdRatingsBtn.TabIndex = 8
+        Me.PrintAllBirdRatingsBtn.Text = "Print All Race Bird Ratings"
+        Me.PrintAllBirdRatingsBtn.UseVisualStyleBackColor = True
+        '
+        'Chart1
+        '
+        ChartArea1.Name = "ChartArea1"
+        Me.Chart1.ChartAreas.Add(ChartArea1)
+        Me.Chart1.Location = New System.Drawing.Point(8, 108)
+        Me.Chart1.Name = "Chart1"
+        Series1.ChartArea = "ChartArea1"
+        Series1.Name = "Series1"
+        Me.Chart1.Series.Add(Series1)
+        Me.Chart1.Size = New System.Drawing.Size(960, 252)
+        Me.Chart1.TabIndex = 9
+        Title1.Name = "Title1"
+        Title1.Text = "RACE  HISTORY"
+        Me.Chart1.Titles.Add(Title1)
+        '
+        'GroupBox34
+        '
+        Me.GroupBox34.Controls.Add(Me.GenNotesTextBox1)
+        Me.GroupBox34.Controls.Add(Me.SpecialNoteTextBox1)
+        Me.GroupBox34.Controls.Add(Me.PerfSpecialNoteCaptionLabel)
+        Me.GroupBox34.Controls.Add(Me.FancierRaceRatingTextBox1)
+        Me.GroupBox34.Controls.Add(Me.PerfRatingCaptionLabel)
+        Me.GroupBox34.Controls.Add(Me.StrainTextBox)
+        Me.GroupBox34.Controls.Add(Me.PerfStrainCaptionLabel)
+        Me.GroupBox34.Controls.Add(Me.Chart2)
+        Me.GroupBox34.Location = New System.Drawing.Point(8, 366)
+        Me.GroupBox34.Name = "GroupBox34"
+        Me.GroupBox34.Size = New System.Drawing.Size(960, 240)
+        Me.GroupBox34.TabIndex = 10
+        Me.GroupBox34.TabStop = False
+        Me.GroupBox34.Text = "Ratings By Year and Notes"
+        '
+        'Chart2
+        '
+        ChartArea2.Name = "ChartArea1"
+        Me.Chart2.ChartAreas.Add(ChartArea2)
+        Me.Chart2.DataSource = Me.BirdsRacersRatingsBindingSource
+        Me.Chart2.Location = New System.Drawing.Point(8, 18)
+        Me.Chart2.Name = "Chart2"
+        Series2.ChartArea = "ChartArea1"
+        Series2.Name = "Series1"
+        Series2.XValueMember = "RatedYear"
+        Series2.YValueMembers = "Rating"
+        Me.Chart2.Series.Add(Series2)
+        Me.Chart2.Size = New System.Drawing.Size(560, 214)
+        Me.Chart2.TabIndex = 0
+        Title2.Name = "Title1"
+        Title2.Text = "RATINGS  BY  YEAR"
+        Me.Chart2.Titles.Add(Title2)
+        '
+        'PerfStrainCaptionLabel
+        '
+        Me.PerfStrainCaptionLabel.AutoSize = True
+        Me.PerfStrainCaptionLabel.Location = New System.Drawing.Point(576, 23)
+        Me.PerfStrainCaptionLabel.Name = "PerfStrainCaptionLabel"
+        Me.PerfStrainCaptionLabel.TabIndex = 1
+        Me.PerfStrainCaptionLabel.Text = "Strain:"
+        '
+        'StrainTextBox
+        '
+        Me.StrainTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "Strain", True))
+        Me.StrainTextBox.Location = New System.Drawing.Point(680, 20)
+        Me.StrainTextBox.Name = "StrainTextBox"
+        Me.StrainTextBox.ReadOnly = True
+        Me.StrainTextBox.Size = New System.Drawing.Size(270, 20)
+        Me.StrainTextBox.TabIndex = 2
+        '
+        'PerfRatingCaptionLabel
+        '
+        Me.PerfRatingCaptionLabel.AutoSize = True
+        Me.PerfRatingCaptionLabel.Location = New System.Drawing.Point(576, 49)
+        Me.PerfRatingCaptionLabel.Name = "PerfRatingCaptionLabel"
+        Me.PerfRatingCaptionLabel.TabIndex = 3
+        Me.PerfRatingCaptionLabel.Text = "Fancier Rating:"
+        '
+        'FancierRaceRatingTextBox1
+        '
+        Me.FancierRaceRatingTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "FancierRaceRating", True))
+        Me.FancierRaceRatingTextBox1.Location = New System.Drawing.Point(680, 46)
+        Me.FancierRaceRatingTextBox1.Name = "FancierRaceRatingTextBox1"
+        Me.FancierRaceRatingTextBox1.Size = New System.Drawing.Size(50, 20)
+        Me.FancierRaceRatingTextBox1.TabIndex = 4
+        '
+        'PerfSpecialNoteCaptionLabel
+        '
+        Me.PerfSpecialNoteCaptionLabel.AutoSize = True
+        Me.PerfSpecialNoteCaptionLabel.Location = New System.Drawing.Point(576, 75)
+        Me.PerfSpecialNoteCaptionLabel.Name = "PerfSpecialNoteCaptionLabel"
+        Me.PerfSpecialNoteCaptionLabel.TabIndex = 5
+        Me.PerfSpecialNoteCaptionLabel.Text = "Special Note:"
+        '
+        'SpecialNoteTextBox1
+        '
+        Me.SpecialNoteTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "SpecialNote", True))
+        Me.SpecialNoteTextBox1.MaxLength = 30
+        Me.SpecialNoteTextBox1.Location = New System.Drawing.Point(680, 72)
+        Me.SpecialNoteTextBox1.Name = "SpecialNoteTextBox1"
+        Me.SpecialNoteTextBox1.Size = New System.Drawing.Size(270, 20)
+        Me.SpecialNoteTextBox1.TabIndex = 6
+        '
+        'GenNotesTextBox1
+        '
+        Me.GenNotesTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "GenNotes", True))
+        Me.GenNotesTextBox1.Multiline = True
+        Me.GenNotesTextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.GenNotesTextBox1.Location = New System.Drawing.Point(576, 100)
+        Me.GenNotesTextBox1.Name = "GenNotesTextBox1"
+        Me.GenNotesTextBox1.Size = New System.Drawing.Size(374, 130)
+        Me.GenNotesTextBox1.TabIndex = 7
         '
         'TabPage5
         '
@@ -752,6 +1142,21 @@ Partial Class Form1
         '
         'TabPage6
         '
+        Me.TabPage6.Controls.Add(Me.TemperatureTextBox1)
+        Me.TabPage6.Controls.Add(Me.HistoryTemperatureCaptionLabel)
+        Me.TabPage6.Controls.Add(Me.DistanceTextBox)
+        Me.TabPage6.Controls.Add(Me.HistoryDistanceCaptionLabel)
+        Me.TabPage6.Controls.Add(Me.RaceDateTextBox1)
+        Me.TabPage6.Controls.Add(Me.HistoryDateCaptionLabel)
+        Me.TabPage6.Controls.Add(Me.RaceHistoryDataGridView)
+        Me.TabPage6.Controls.Add(Me.GetRaceHistoryBtn)
+        Me.TabPage6.Controls.Add(Me.RaceNameComboBox)
+        Me.TabPage6.Controls.Add(Me.HistoryRaceCaptionLabel)
+        Me.TabPage6.Controls.Add(Me.GroupBox26)
+        Me.TabPage6.Controls.Add(Me.BirdColourTextBox1)
+        Me.TabPage6.Controls.Add(Me.SexTextBox2)
+        Me.TabPage6.Controls.Add(Me.BirdNameTextBox1)
+        Me.TabPage6.Controls.Add(Me.BandNoTextBox2)
         Me.TabPage6.Location = New System.Drawing.Point(4, 22)
         Me.TabPage6.Name = "TabPage6"
         Me.TabPage6.Padding = New System.Windows.Forms.Padding(3)
@@ -759,6 +1164,336 @@ Partial Class Form1
         Me.TabPage6.TabIndex = 5
         Me.TabPage6.Text = "Results"
         Me.TabPage6.UseVisualStyleBackColor = True
+        '
+        'Mono empties the DataMember of a BindingSource on another BindingSource while that one initializes: named again.
+        '
+        Me.RacesFlownBindingSource.DataMember = "FK_Birds_RacesFlown"
+        '
+        'BandNoTextBox2
+        '
+        Me.BandNoTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "BandNo", True))
+        Me.BandNoTextBox2.Location = New System.Drawing.Point(8, 10)
+        Me.BandNoTextBox2.Name = "BandNoTextBox2"
+        Me.BandNoTextBox2.ReadOnly = True
+        Me.BandNoTextBox2.Size = New System.Drawing.Size(110, 20)
+        Me.BandNoTextBox2.TabIndex = 0
+        '
+        'BirdNameTextBox1
+        '
+        Me.BirdNameTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "BirdName", True))
+        Me.BirdNameTextBox1.Location = New System.Drawing.Point(124, 10)
+        Me.BirdNameTextBox1.Name = "BirdNameTextBox1"
+        Me.BirdNameTextBox1.ReadOnly = True
+        Me.BirdNameTextBox1.Size = New System.Drawing.Size(180, 20)
+        Me.BirdNameTextBox1.TabIndex = 1
+        '
+        'SexTextBox2
+        '
+        Me.SexTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "Sex", True))
+        Me.SexTextBox2.Location = New System.Drawing.Point(310, 10)
+        Me.SexTextBox2.Name = "SexTextBox2"
+        Me.SexTextBox2.ReadOnly = True
+        Me.SexTextBox2.Size = New System.Drawing.Size(30, 20)
+        Me.SexTextBox2.TabIndex = 2
+        '
+        'BirdColourTextBox1
+        '
+        Me.BirdColourTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "BirdColour", True))
+        Me.BirdColourTextBox1.Location = New System.Drawing.Point(346, 10)
+        Me.BirdColourTextBox1.Name = "BirdColourTextBox1"
+        Me.BirdColourTextBox1.ReadOnly = True
+        Me.BirdColourTextBox1.Size = New System.Drawing.Size(60, 20)
+        Me.BirdColourTextBox1.TabIndex = 3
+        '
+        'GroupBox26
+        '
+        Me.GroupBox26.Controls.Add(Me.TemperatureTextBox)
+        Me.GroupBox26.Controls.Add(Me.FlownTemperatureCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.WeatherTextBox1)
+        Me.GroupBox26.Controls.Add(Me.FlownWeatherCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.UnionPosTextBox)
+        Me.GroupBox26.Controls.Add(Me.FlownUnionPosCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.FedPosTextBox)
+        Me.GroupBox26.Controls.Add(Me.FlownFedPosCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.ClubPosTextBox)
+        Me.GroupBox26.Controls.Add(Me.FlownClubPosCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.LoftPosTextBox)
+        Me.GroupBox26.Controls.Add(Me.FlownLoftPosCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.VelocityTextBox)
+        Me.GroupBox26.Controls.Add(Me.FlownVelocityCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.RaceDistanceTextBox)
+        Me.GroupBox26.Controls.Add(Me.FlownDistanceCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.RaceDateTextBox)
+        Me.GroupBox26.Controls.Add(Me.FlownDateCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.RaceNameTextBox)
+        Me.GroupBox26.Controls.Add(Me.FlownRaceCaptionLabel)
+        Me.GroupBox26.Controls.Add(Me.RacesFlownDataGridView)
+        Me.GroupBox26.Location = New System.Drawing.Point(8, 38)
+        Me.GroupBox26.Name = "GroupBox26"
+        Me.GroupBox26.Size = New System.Drawing.Size(560, 568)
+        Me.GroupBox26.TabIndex = 4
+        Me.GroupBox26.TabStop = False
+        Me.GroupBox26.Text = "Races Flown"
+        '
+        'RacesFlownDataGridView
+        '
+        Me.RacesFlownDataGridView.AllowUserToAddRows = False
+        Me.RacesFlownDataGridView.AllowUserToDeleteRows = False
+        Me.RacesFlownDataGridView.DataSource = Me.RacesFlownBindingSource
+        Me.RacesFlownDataGridView.Location = New System.Drawing.Point(8, 18)
+        Me.RacesFlownDataGridView.Name = "RacesFlownDataGridView"
+        Me.RacesFlownDataGridView.ReadOnly = True
+        Me.RacesFlownDataGridView.Size = New System.Drawing.Size(544, 360)
+        Me.RacesFlownDataGridView.TabIndex = 0
+        '
+        'FlownRaceCaptionLabel
+        '
+        Me.FlownRaceCaptionLabel.AutoSize = True
+        Me.FlownRaceCaptionLabel.Location = New System.Drawing.Point(8, 395)
+        Me.FlownRaceCaptionLabel.Name = "FlownRaceCaptionLabel"
+        Me.FlownRaceCaptionLabel.TabIndex = 1
+        Me.FlownRaceCaptionLabel.Text = "Race:"
+        '
+        'RaceNameTextBox
+        '
+        Me.RaceNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "RaceName", True))
+        Me.RaceNameTextBox.Location = New System.Drawing.Point(82, 392)
+        Me.RaceNameTextBox.Name = "RaceNameTextBox"
+        Me.RaceNameTextBox.ReadOnly = True
+        Me.RaceNameTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.RaceNameTextBox.TabIndex = 2
+        '
+        'FlownDateCaptionLabel
+        '
+        Me.FlownDateCaptionLabel.AutoSize = True
+        Me.FlownDateCaptionLabel.Location = New System.Drawing.Point(280, 395)
+        Me.FlownDateCaptionLabel.Name = "FlownDateCaptionLabel"
+        Me.FlownDateCaptionLabel.TabIndex = 3
+        Me.FlownDateCaptionLabel.Text = "Date:"
+        '
+        'RaceDateTextBox
+        '
+        Me.RaceDateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "RaceDate", True))
+        Me.RaceDateTextBox.Location = New System.Drawing.Point(354, 392)
+        Me.RaceDateTextBox.Name = "RaceDateTextBox"
+        Me.RaceDateTextBox.ReadOnly = True
+        Me.RaceDateTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.RaceDateTextBox.TabIndex = 4
+        '
+        'FlownDistanceCaptionLabel
+        '
+        Me.FlownDistanceCaptionLabel.AutoSize = True
+        Me.FlownDistanceCaptionLabel.Location = New System.Drawing.Point(8, 421)
+        Me.FlownDistanceCaptionLabel.Name = "FlownDistanceCaptionLabel"
+        Me.FlownDistanceCaptionLabel.TabIndex = 5
+        Me.FlownDistanceCaptionLabel.Text = "Distance:"
+        '
+        'RaceDistanceTextBox
+        '
+        Me.RaceDistanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "Distance", True))
+        Me.RaceDistanceTextBox.Location = New System.Drawing.Point(82, 418)
+        Me.RaceDistanceTextBox.Name = "RaceDistanceTextBox"
+        Me.RaceDistanceTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.RaceDistanceTextBox.TabIndex = 6
+        '
+        'FlownVelocityCaptionLabel
+        '
+        Me.FlownVelocityCaptionLabel.AutoSize = True
+        Me.FlownVelocityCaptionLabel.Location = New System.Drawing.Point(280, 421)
+        Me.FlownVelocityCaptionLabel.Name = "FlownVelocityCaptionLabel"
+        Me.FlownVelocityCaptionLabel.TabIndex = 7
+        Me.FlownVelocityCaptionLabel.Text = "Velocity:"
+        '
+        'VelocityTextBox
+        '
+        Me.VelocityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "Velocity", True))
+        Me.VelocityTextBox.Location = New System.Drawing.Point(354, 418)
+        Me.VelocityTextBox.Name = "VelocityTextBox"
+        Me.VelocityTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.VelocityTextBox.TabIndex = 8
+        '
+        'FlownLoftPosCaptionLabel
+        '
+        Me.FlownLoftPosCaptionLabel.AutoSize = True
+        Me.FlownLoftPosCaptionLabel.Location = New System.Drawing.Point(8, 447)
+        Me.FlownLoftPosCaptionLabel.Name = "FlownLoftPosCaptionLabel"
+        Me.FlownLoftPosCaptionLabel.TabIndex = 9
+        Me.FlownLoftPosCaptionLabel.Text = "Loft Pos:"
+        '
+        'LoftPosTextBox
+        '
+        Me.LoftPosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "LoftPos", True))
+        Me.LoftPosTextBox.Location = New System.Drawing.Point(82, 444)
+        Me.LoftPosTextBox.Name = "LoftPosTextBox"
+        Me.LoftPosTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.LoftPosTextBox.TabIndex = 10
+        '
+        'FlownClubPosCaptionLabel
+        '
+        Me.FlownClubPosCaptionLabel.AutoSize = True
+        Me.FlownClubPosCaptionLabel.Location = New System.Drawing.Point(280, 447)
+        Me.FlownClubPosCaptionLabel.Name = "FlownClubPosCaptionLabel"
+        Me.FlownClubPosCaptionLabel.TabIndex = 11
+        Me.FlownClubPosCaptionLabel.Text = "Club Pos:"
+        '
+        'ClubPosTextBox
+        '
+        Me.ClubPosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "ClubPos", True))
+        Me.ClubPosTextBox.Location = New System.Drawing.Point(354, 444)
+        Me.ClubPosTextBox.Name = "ClubPosTextBox"
+        Me.ClubPosTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.ClubPosTextBox.TabIndex = 12
+        '
+        'FlownFedPosCaptionLabel
+        '
+        Me.FlownFedPosCaptionLabel.AutoSize = True
+        Me.FlownFedPosCaptionLabel.Location = New System.Drawing.Point(8, 473)
+        Me.FlownFedPosCaptionLabel.Name = "FlownFedPosCaptionLabel"
+        Me.FlownFedPosCaptionLabel.TabIndex = 13
+        Me.FlownFedPosCaptionLabel.Text = "Fed Pos:"
+        '
+        'FedPosTextBox
+        '
+        Me.FedPosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "FedPos", True))
+        Me.FedPosTextBox.Location = New System.Drawing.Point(82, 470)
+        Me.FedPosTextBox.Name = "FedPosTextBox"
+        Me.FedPosTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.FedPosTextBox.TabIndex = 14
+        '
+        'FlownUnionPosCaptionLabel
+        '
+        Me.FlownUnionPosCaptionLabel.AutoSize = True
+        Me.FlownUnionPosCaptionLabel.Location = New System.Drawing.Point(280, 473)
+        Me.FlownUnionPosCaptionLabel.Name = "FlownUnionPosCaptionLabel"
+        Me.FlownUnionPosCaptionLabel.TabIndex = 15
+        Me.FlownUnionPosCaptionLabel.Text = "Union Pos:"
+        '
+        'UnionPosTextBox
+        '
+        Me.UnionPosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "UnionPos", True))
+        Me.UnionPosTextBox.Location = New System.Drawing.Point(354, 470)
+        Me.UnionPosTextBox.Name = "UnionPosTextBox"
+        Me.UnionPosTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.UnionPosTextBox.TabIndex = 16
+        '
+        'FlownWeatherCaptionLabel
+        '
+        Me.FlownWeatherCaptionLabel.AutoSize = True
+        Me.FlownWeatherCaptionLabel.Location = New System.Drawing.Point(8, 499)
+        Me.FlownWeatherCaptionLabel.Name = "FlownWeatherCaptionLabel"
+        Me.FlownWeatherCaptionLabel.TabIndex = 17
+        Me.FlownWeatherCaptionLabel.Text = "Weather:"
+        '
+        'WeatherTextBox1
+        '
+        Me.WeatherTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "Weather", True))
+        Me.WeatherTextBox1.Location = New System.Drawing.Point(82, 496)
+        Me.WeatherTextBox1.Name = "WeatherTextBox1"
+        Me.WeatherTextBox1.Size = New System.Drawing.Size(180, 20)
+        Me.WeatherTextBox1.TabIndex = 18
+        '
+        'FlownTemperatureCaptionLabel
+        '
+        Me.FlownTemperatureCaptionLabel.AutoSize = True
+        Me.FlownTemperatureCaptionLabel.Location = New System.Drawing.Point(280, 499)
+        Me.FlownTemperatureCaptionLabel.Name = "FlownTemperatureCaptionLabel"
+        Me.FlownTemperatureCaptionLabel.TabIndex = 19
+        Me.FlownTemperatureCaptionLabel.Text = "Temperature:"
+        '
+        'TemperatureTextBox
+        '
+        Me.TemperatureTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource, "Temperature", True))
+        Me.TemperatureTextBox.Location = New System.Drawing.Point(354, 496)
+        Me.TemperatureTextBox.Name = "TemperatureTextBox"
+        Me.TemperatureTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.TemperatureTextBox.TabIndex = 20
+        '
+        'HistoryRaceCaptionLabel
+        '
+        Me.HistoryRaceCaptionLabel.AutoSize = True
+        Me.HistoryRaceCaptionLabel.Location = New System.Drawing.Point(576, 13)
+        Me.HistoryRaceCaptionLabel.Name = "HistoryRaceCaptionLabel"
+        Me.HistoryRaceCaptionLabel.TabIndex = 5
+        Me.HistoryRaceCaptionLabel.Text = "Race History:"
+        '
+        'RaceNameComboBox
+        '
+        Me.RaceNameComboBox.FormattingEnabled = True
+        Me.RaceNameComboBox.Location = New System.Drawing.Point(660, 10)
+        Me.RaceNameComboBox.Name = "RaceNameComboBox"
+        Me.RaceNameComboBox.Size = New System.Drawing.Size(180, 21)
+        Me.RaceNameComboBox.TabIndex = 6
+        '
+        'GetRaceHistoryBtn
+        '
+        Me.GetRaceHistoryBtn.Location = New System.Drawing.Point(846, 9)
+        Me.GetRaceHistoryBtn.Name = "GetRaceHistoryBtn"
+        Me.GetRaceHistoryBtn.Size = New System.Drawing.Size(122, 23)
+        Me.GetRaceHistoryBtn.TabIndex = 7
+        Me.GetRaceHistoryBtn.Text = "Get Race History"
+        Me.GetRaceHistoryBtn.UseVisualStyleBackColor = True
+        '
+        'RaceHistoryDataGridView
+        '
+        Me.RaceHistoryDataGridView.AllowUserToAddRows = False
+        Me.RaceHistoryDataGridView.AllowUserToDeleteRows = False
+        Me.RaceHistoryDataGridView.DataSource = Me.RacesFlownBindingSource1
+        Me.RaceHistoryDataGridView.Location = New System.Drawing.Point(576, 40)
+        Me.RaceHistoryDataGridView.Name = "RaceHistoryDataGridView"
+        Me.RaceHistoryDataGridView.ReadOnly = True
+        Me.RaceHistoryDataGridView.Size = New System.Drawing.Size(392, 480)
+        Me.RaceHistoryDataGridView.TabIndex = 8
+        '
+        'HistoryDateCaptionLabel
+        '
+        Me.HistoryDateCaptionLabel.AutoSize = True
+        Me.HistoryDateCaptionLabel.Location = New System.Drawing.Point(576, 533)
+        Me.HistoryDateCaptionLabel.Name = "HistoryDateCaptionLabel"
+        Me.HistoryDateCaptionLabel.TabIndex = 9
+        Me.HistoryDateCaptionLabel.Text = "Date:"
+        '
+        'RaceDateTextBox1
+        '
+        Me.RaceDateTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource1, "RaceDate", True))
+        Me.RaceDateTextBox1.Location = New System.Drawing.Point(660, 530)
+        Me.RaceDateTextBox1.Name = "RaceDateTextBox1"
+        Me.RaceDateTextBox1.ReadOnly = True
+        Me.RaceDateTextBox1.Size = New System.Drawing.Size(180, 20)
+        Me.RaceDateTextBox1.TabIndex = 10
+        '
+        'HistoryDistanceCaptionLabel
+        '
+        Me.HistoryDistanceCaptionLabel.AutoSize = True
+        Me.HistoryDistanceCaptionLabel.Location = New System.Drawing.Point(576, 559)
+        Me.HistoryDistanceCaptionLabel.Name = "HistoryDistanceCaptionLabel"
+        Me.HistoryDistanceCaptionLabel.TabIndex = 11
+        Me.HistoryDistanceCaptionLabel.Text = "Distance:"
+        '
+        'DistanceTextBox
+        '
+        Me.DistanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource1, "Distance", True))
+        Me.DistanceTextBox.Location = New System.Drawing.Point(660, 556)
+        Me.DistanceTextBox.Name = "DistanceTextBox"
+        Me.DistanceTextBox.ReadOnly = True
+        Me.DistanceTextBox.Size = New System.Drawing.Size(180, 20)
+        Me.DistanceTextBox.TabIndex = 12
+        '
+        'HistoryTemperatureCaptionLabel
+        '
+        Me.HistoryTemperatureCaptionLabel.AutoSize = True
+        Me.HistoryTemperatureCaptionLabel.Location = New System.Drawing.Point(576, 585)
+        Me.HistoryTemperatureCaptionLabel.Name = "HistoryTemperatureCaptionLabel"
+        Me.HistoryTemperatureCaptionLabel.TabIndex = 13
+        Me.HistoryTemperatureCaptionLabel.Text = "Temperature:"
+        '
+        'TemperatureTextBox1
+        '
+        Me.TemperatureTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RacesFlownBindingSource1, "Temperature", True))
+        Me.TemperatureTextBox1.Location = New System.Drawing.Point(660, 582)
+        Me.TemperatureTextBox1.Name = "TemperatureTextBox1"
+        Me.TemperatureTextBox1.ReadOnly = True
+        Me.TemperatureTextBox1.Size = New System.Drawing.Size(180, 20)
+        Me.TemperatureTextBox1.TabIndex = 14
         '
         'TabPage7
         '
@@ -772,6 +1507,9 @@ Partial Class Form1
         '
         'TabPage8
         '
+        Me.TabPage8.Controls.Add(Me.Chart5)
+        Me.TabPage8.Controls.Add(Me.Chart4)
+        Me.TabPage8.Controls.Add(Me.Chart3)
         Me.TabPage8.Location = New System.Drawing.Point(4, 22)
         Me.TabPage8.Name = "TabPage8"
         Me.TabPage8.Padding = New System.Windows.Forms.Padding(3)
@@ -779,6 +1517,42 @@ Partial Class Form1
         Me.TabPage8.TabIndex = 7
         Me.TabPage8.Text = "Pairs and Stock Birds"
         Me.TabPage8.UseVisualStyleBackColor = True
+        '
+        'Chart3
+        '
+        ChartArea3.Name = "ChartArea1"
+        Me.Chart3.ChartAreas.Add(ChartArea3)
+        Me.Chart3.Location = New System.Drawing.Point(660, 8)
+        Me.Chart3.Name = "Chart3"
+        Series3.ChartArea = "ChartArea1"
+        Series3.Name = "Series1"
+        Me.Chart3.Series.Add(Series3)
+        Me.Chart3.Size = New System.Drawing.Size(308, 196)
+        Me.Chart3.TabIndex = 20
+        '
+        'Chart4
+        '
+        ChartArea4.Name = "ChartArea1"
+        Me.Chart4.ChartAreas.Add(ChartArea4)
+        Me.Chart4.Location = New System.Drawing.Point(660, 208)
+        Me.Chart4.Name = "Chart4"
+        Series4.ChartArea = "ChartArea1"
+        Series4.Name = "Series1"
+        Me.Chart4.Series.Add(Series4)
+        Me.Chart4.Size = New System.Drawing.Size(308, 196)
+        Me.Chart4.TabIndex = 21
+        '
+        'Chart5
+        '
+        ChartArea5.Name = "ChartArea1"
+        Me.Chart5.ChartAreas.Add(ChartArea5)
+        Me.Chart5.Location = New System.Drawing.Point(660, 408)
+        Me.Chart5.Name = "Chart5"
+        Series5.ChartArea = "ChartArea1"
+        Series5.Name = "Series1"
+        Me.Chart5.Series.Add(Series5)
+        Me.Chart5.Size = New System.Drawing.Size(308, 196)
+        Me.Chart5.TabIndex = 22
         '
         'GroupBox1
         '
@@ -1414,10 +2188,26 @@ Partial Class Form1
         Me.TabPage2.ResumeLayout(False)
         Me.TabPage3.ResumeLayout(False)
         Me.TabPage4.ResumeLayout(False)
+        Me.TabPage4.PerformLayout()
+        Me.GroupBox17.ResumeLayout(False)
+        Me.GroupBox27.ResumeLayout(False)
+        Me.GroupBox27.PerformLayout()
+        Me.GroupBox34.ResumeLayout(False)
+        Me.GroupBox34.PerformLayout()
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Chart2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage5.ResumeLayout(False)
         Me.TabPage6.ResumeLayout(False)
+        Me.TabPage6.PerformLayout()
+        Me.GroupBox26.ResumeLayout(False)
+        Me.GroupBox26.PerformLayout()
+        CType(Me.RacesFlownDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RaceHistoryDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage7.ResumeLayout(False)
         Me.TabPage8.ResumeLayout(False)
+        CType(Me.Chart3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Chart4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Chart5, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)

@@ -59,6 +59,9 @@ Public Class RacersRatingsReportLayout
 
     Protected Overrides Sub DefineLayout()
         DetailTable = "RacersRatings"
+        AddText("Title1", "RACE BIRD RATINGS")
+        AddFormula("Season")
+        AddFormula("Team")
         AddField("BandNo1", "RacersRatings.BandNo")
         AddField("RatedYear1", "RacersRatings.RatedYear")
         AddField("Rating1", "RacersRatings.Rating")
@@ -73,12 +76,18 @@ Public Class BirdRaceRecordReportLayout
 
     Protected Overrides Sub DefineLayout()
         DetailTable = "RacesFlownTemp"
+        AddText("Title1", "BIRD RACE RECORD")
+        AddFormula("Season")
         AddField("BandNo1", "RacesFlownTemp.BandNo")
         AddField("RaceName1", "RacesFlownTemp.RaceName")
         AddField("RaceDate1", "RacesFlownTemp.RaceDate")
         AddField("Distance1", "RacesFlownTemp.Distance")
         AddField("Velocity1", "RacesFlownTemp.Velocity")
         AddField("LoftPos1", "RacesFlownTemp.LoftPos")
+        AddField("ClubPos1", "RacesFlownTemp.ClubPos")
+        AddField("FedPos1", "RacesFlownTemp.FedPos")
+        AddField("UnionPos1", "RacesFlownTemp.UnionPos")
+        AddField("BirdsCompeting1", "RacesFlownTemp.BirdsCompeting")
         AddField("LoftPoints1", "RacesFlownTemp.LoftPoints")
     End Sub
 End Class
