@@ -44,6 +44,18 @@ Partial Class Form1
         Me.CreateChipringFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.GroupBox37 = New System.Windows.Forms.GroupBox()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.RaceDistanceTextBox1 = New System.Windows.Forms.TextBox()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.Button23 = New System.Windows.Forms.Button()
+        Me.Button24 = New System.Windows.Forms.Button()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.Button7 = New System.Windows.Forms.Button()
         Me.PrintPedBtn = New System.Windows.Forms.Button()
@@ -262,6 +274,7 @@ Partial Class Form1
         Me.MenuStrip1.SuspendLayout()
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
+        Me.GroupBox37.SuspendLayout()
         Me.TabPage2.SuspendLayout()
         Me.TabPage3.SuspendLayout()
         Me.GroupBox16.SuspendLayout()
@@ -775,6 +788,7 @@ Partial Class Form1
         '
         'TabPage1
         '
+        Me.TabPage1.Controls.Add(Me.GroupBox37)
         Me.TabPage1.Controls.Add(Me.EmailPedBtn)
         Me.TabPage1.Controls.Add(Me.PrintPedBtn)
         Me.TabPage1.Controls.Add(Me.Button7)
@@ -799,6 +813,108 @@ Partial Class Form1
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "Birds"
         Me.TabPage1.UseVisualStyleBackColor = True
+        '
+        'GroupBox37
+        '
+        Me.GroupBox37.Controls.Add(Me.Button24)
+        Me.GroupBox37.Controls.Add(Me.Button23)
+        Me.GroupBox37.Controls.Add(Me.TextBox8)
+        Me.GroupBox37.Controls.Add(Me.Label30)
+        Me.GroupBox37.Controls.Add(Me.TextBox7)
+        Me.GroupBox37.Controls.Add(Me.Label29)
+        Me.GroupBox37.Controls.Add(Me.DateTimePicker1)
+        Me.GroupBox37.Controls.Add(Me.Label28)
+        Me.GroupBox37.Controls.Add(Me.RaceDistanceTextBox1)
+        Me.GroupBox37.Controls.Add(Me.Label27)
+        Me.GroupBox37.Location = New System.Drawing.Point(654, 448)
+        Me.GroupBox37.Name = "GroupBox37"
+        Me.GroupBox37.Size = New System.Drawing.Size(300, 112)
+        Me.GroupBox37.TabIndex = 17
+        Me.GroupBox37.TabStop = False
+        Me.GroupBox37.Text = "Vinyl Labels"
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.Location = New System.Drawing.Point(8, 21)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(49, 13)
+        Me.Label27.TabIndex = 0
+        Me.Label27.Text = "Distance"
+        '
+        'RaceDistanceTextBox1
+        '
+        Me.RaceDistanceTextBox1.Location = New System.Drawing.Point(64, 18)
+        Me.RaceDistanceTextBox1.Name = "RaceDistanceTextBox1"
+        Me.RaceDistanceTextBox1.Size = New System.Drawing.Size(70, 20)
+        Me.RaceDistanceTextBox1.TabIndex = 1
+        '
+        'Label28
+        '
+        Me.Label28.AutoSize = True
+        Me.Label28.Location = New System.Drawing.Point(144, 21)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(30, 13)
+        Me.Label28.TabIndex = 2
+        Me.Label28.Text = "Date"
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DateTimePicker1.Location = New System.Drawing.Point(190, 18)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Size = New System.Drawing.Size(100, 20)
+        Me.DateTimePicker1.TabIndex = 3
+        '
+        'Label29
+        '
+        Me.Label29.AutoSize = True
+        Me.Label29.Location = New System.Drawing.Point(8, 49)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(44, 13)
+        Me.Label29.TabIndex = 4
+        Me.Label29.Text = "Position"
+        '
+        'TextBox7
+        '
+        Me.TextBox7.Location = New System.Drawing.Point(64, 46)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.Size = New System.Drawing.Size(70, 20)
+        Me.TextBox7.TabIndex = 5
+        '
+        'Label30
+        '
+        Me.Label30.AutoSize = True
+        Me.Label30.Location = New System.Drawing.Point(144, 49)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(28, 13)
+        Me.Label30.TabIndex = 6
+        Me.Label30.Text = "Text"
+        '
+        'TextBox8
+        '
+        Me.TextBox8.Location = New System.Drawing.Point(190, 46)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox8.TabIndex = 7
+        '
+        'Button23
+        '
+        Me.Button23.Location = New System.Drawing.Point(8, 78)
+        Me.Button23.Name = "Button23"
+        Me.Button23.Size = New System.Drawing.Size(100, 25)
+        Me.Button23.TabIndex = 8
+        Me.Button23.Text = "Print Label"
+        Me.Button23.UseVisualStyleBackColor = True
+        '
+        'Button24
+        '
+        Me.Button24.Location = New System.Drawing.Point(114, 78)
+        Me.Button24.Name = "Button24"
+        Me.Button24.Size = New System.Drawing.Size(100, 25)
+        Me.Button24.TabIndex = 9
+        Me.Button24.Text = "Siblings"
+        Me.Button24.UseVisualStyleBackColor = True
         '
         'Button5
         '
@@ -2235,6 +2351,8 @@ Partial Class Form1
         Me.MenuStrip1.PerformLayout()
         Me.TabControl1.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)
+        Me.GroupBox37.ResumeLayout(False)
+        Me.GroupBox37.PerformLayout()
         Me.TabPage2.ResumeLayout(False)
         Me.TabPage3.ResumeLayout(False)
         Me.GroupBox16.ResumeLayout(False)

@@ -325,6 +325,11 @@ Public Class VinylLabelsReportLayout
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Protected Overrides Sub DefineLayout()
+        ' The race result typed under Vinyl Labels, printed with the bird's band and name.
+        AddFormula("Distance")
+        AddFormula("RaceDate")
+        AddFormula("Position")
+        AddFormula("LabelText")
         DetailTable = "Birds"
         AddField("BandNo1", "Birds.BandNo")
         AddField("BirdName1", "Birds.BirdName")
@@ -336,10 +341,12 @@ Public Class SiblingsReportLayout
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Protected Overrides Sub DefineLayout()
+        AddFormula("Title")
         DetailTable = "Offspring"
         AddField("BandNo1", "Offspring.BandNo")
         AddField("BirdName1", "Offspring.BirdName")
         AddField("BirdColour1", "Offspring.BirdColour")
         AddField("Sex1", "Offspring.Sex")
+        AddField("HatchDate1", "Offspring.HatchDate")
     End Sub
 End Class

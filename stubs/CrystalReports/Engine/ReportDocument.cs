@@ -51,6 +51,9 @@ namespace CrystalDecisions.CrystalReports.Engine
             }
         }
 
+        /// <summary>Picks the records exported, e.g. {Birds.BandNo} = 'GB-1'; empty exports every record.</summary>
+        public string RecordSelectionFormula { get; set; } = "";
+
         /// <summary>Overridden by a report's layout class to add its objects and formula fields.</summary>
         protected virtual void DefineLayout() { }
 
@@ -101,7 +104,7 @@ namespace CrystalDecisions.CrystalReports.Engine
             this.dataSource = dataSource;
         }
 
-        /// <summary>Drops the layout, the data source, the formula texts and every font and colour set.</summary>
+        /// <summary>Drops the layout, the data source, the formula texts, the record selection and every font and colour set.</summary>
         public void Close()
         {
             Reset();
@@ -113,17 +116,17 @@ namespace CrystalDecisions.CrystalReports.Engine
             base.Dispose(disposing);
         }
 
-        /// <summary>Writes the report's plain text (UTF-8), all records, whatever the format.</summary>
+        /// <summary>Writes the report's plain text (UTF-8), the records RecordSelectionFormula picks, whatever the format.</summary>
         public void ExportToDisk(ExportFormatType formatType, string fileName)
         {
             if (string.IsNullOrEmpty(fileName)) throw new ArgumentException("A file name is needed.", nameof(fileName));
-            File.WriteAllText(fileName, RenderText(""), Utf8NoMark);
+            File.WriteAllText(fileName, RenderText(RecordSelectionFormula), Utf8NoMark);
         }
 
-        /// <summary>The report's plain text (UTF-8), all records, whatever the format, from position 0.</summary>
+        /// <summary>The report's plain text (UTF-8), the records RecordSelectionFormula picks, whatever the format, from position 0.</summary>
         public Stream ExportToStream(ExportFormatType formatType)
         {
-            return new MemoryStream(Utf8NoMark.GetBytes(RenderText("")), false);
+            return new MemoryStream(Utf8NoMark.GetBytes(RenderText(RecordSelectionFormula)), false);
         }
 
         /// <summary>The report as plain text for the records the selection formula picks.</summary>
@@ -294,6 +297,7 @@ namespace CrystalDecisions.CrystalReports.Engine
             dataDefinition = null;
             detailTable = null;
             dataSource = null;
+            RecordSelectionFormula = "";
         }
     }
 
