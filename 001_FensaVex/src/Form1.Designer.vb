@@ -1513,10 +1513,6 @@ Partial Class Form1
         Me.TabPage4.Text = "Performance"
         Me.TabPage4.UseVisualStyleBackColor = True
         '
-        'Mono empties the DataMember of a BindingSource on another BindingSource while that one initializes: named again.
-        '
-        Me.BirdsRacersRatingsBindingSource.DataMember = "Birds_RacersRatings"
-        '
         'GroupBox17
         '
         Me.GroupBox17.Controls.Add(Me.Button4)
@@ -2546,10 +2542,6 @@ Partial Class Form1
         Me.TabPage6.TabIndex = 5
         Me.TabPage6.Text = "Results"
         Me.TabPage6.UseVisualStyleBackColor = True
-        '
-        'Mono empties the DataMember of a BindingSource on another BindingSource while that one initializes: named again.
-        '
-        Me.RacesFlownBindingSource.DataMember = "FK_Birds_RacesFlown"
         '
         'BandNoTextBox2
         '
