@@ -423,7 +423,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SloganTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SloganTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SloganTextBox.Leave
 
         ' The slogan is saved to settings each time the box loses focus.
         Settings2.Default.Slogan = SloganTextBox.Text
@@ -431,7 +431,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
 
 
         SpecialContactInfo.Show()

@@ -45,6 +45,92 @@ Partial Class Form1
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox()
+        Me.BirdColourDataGridView = New System.Windows.Forms.DataGridView()
+        Me.BirdColourDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NewBirdColourTxt = New System.Windows.Forms.TextBox()
+        Me.AddColourBtn = New System.Windows.Forms.Button()
+        Me.DelColourBtn = New System.Windows.Forms.Button()
+        Me.GroupBox12 = New System.Windows.Forms.GroupBox()
+        Me.EyeColourDataGridView = New System.Windows.Forms.DataGridView()
+        Me.EyeColourDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NewEyeColourTxt = New System.Windows.Forms.TextBox()
+        Me.AddEyeColourBtn = New System.Windows.Forms.Button()
+        Me.DelEyeColourBtn = New System.Windows.Forms.Button()
+        Me.GroupBox13 = New System.Windows.Forms.GroupBox()
+        Me.BirdStrainDataGridView = New System.Windows.Forms.DataGridView()
+        Me.StrainDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NewStrainTxt = New System.Windows.Forms.TextBox()
+        Me.AddStrainBtn = New System.Windows.Forms.Button()
+        Me.DelStrainBtn = New System.Windows.Forms.Button()
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox()
+        Me.RaceTeamDataGridView = New System.Windows.Forms.DataGridView()
+        Me.TeamNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NewTeamTxt = New System.Windows.Forms.TextBox()
+        Me.AddTeamBtn = New System.Windows.Forms.Button()
+        Me.DelTeamBtn = New System.Windows.Forms.Button()
+        Me.GroupBox38 = New System.Windows.Forms.GroupBox()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.LiveIdTextBox = New System.Windows.Forms.TextBox()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.LiveTokenTextBox = New System.Windows.Forms.TextBox()
+        Me.UpdateFromLiveButton = New System.Windows.Forms.Button()
+        Me.ImportBirdButton = New System.Windows.Forms.Button()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.UnionCaptionLabel = New System.Windows.Forms.Label()
+        Me.UnionNameTextBox = New System.Windows.Forms.TextBox()
+        Me.ClubCaptionLabel = New System.Windows.Forms.Label()
+        Me.ClubNameTextBox = New System.Windows.Forms.TextBox()
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox()
+        Me.AddressCaptionLabel = New System.Windows.Forms.Label()
+        Me.Adres1TextBox = New System.Windows.Forms.TextBox()
+        Me.Adres2TextBox = New System.Windows.Forms.TextBox()
+        Me.TownCaptionLabel = New System.Windows.Forms.Label()
+        Me.TownTextBox = New System.Windows.Forms.TextBox()
+        Me.ZipCodeCaptionLabel = New System.Windows.Forms.Label()
+        Me.ZipCodeTextBox = New System.Windows.Forms.TextBox()
+        Me.TelCaptionLabel = New System.Windows.Forms.Label()
+        Me.TelTextBox = New System.Windows.Forms.TextBox()
+        Me.CellCaptionLabel = New System.Windows.Forms.Label()
+        Me.CellTextBox = New System.Windows.Forms.TextBox()
+        Me.EmailCaptionLabel = New System.Windows.Forms.Label()
+        Me.EmailTextBox = New System.Windows.Forms.TextBox()
+        Me.GroupBox15 = New System.Windows.Forms.GroupBox()
+        Me.Pool1CaptionLabel = New System.Windows.Forms.Label()
+        Me.Pool1NameTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool1ValTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool2CaptionLabel = New System.Windows.Forms.Label()
+        Me.Pool2NameTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool2ValTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool3CaptionLabel = New System.Windows.Forms.Label()
+        Me.Pool3NameTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool3ValTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool4CaptionLabel = New System.Windows.Forms.Label()
+        Me.Pool4NameTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool4ValTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool5CaptionLabel = New System.Windows.Forms.Label()
+        Me.Pool5NameTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool5ValTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool6CaptionLabel = New System.Windows.Forms.Label()
+        Me.Pool6NameTextBox = New System.Windows.Forms.TextBox()
+        Me.Pool6ValTextBox = New System.Windows.Forms.TextBox()
+        Me.GroupBox36 = New System.Windows.Forms.GroupBox()
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
+        Me.Button20 = New System.Windows.Forms.Button()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Button21 = New System.Windows.Forms.Button()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Button22 = New System.Windows.Forms.Button()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.SloganCaptionLabel = New System.Windows.Forms.Label()
+        Me.SloganTextBox = New System.Windows.Forms.TextBox()
+        Me.Button25 = New System.Windows.Forms.Button()
+        Me.FontDialog1 = New System.Windows.Forms.FontDialog()
+        Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        Me.OpenFileDialog3 = New System.Windows.Forms.OpenFileDialog()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
         Me.TabPage5 = New System.Windows.Forms.TabPage()
@@ -186,6 +272,19 @@ Partial Class Form1
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
         Me.TabPage2.SuspendLayout()
+        Me.GroupBox11.SuspendLayout()
+        Me.GroupBox12.SuspendLayout()
+        Me.GroupBox13.SuspendLayout()
+        Me.GroupBox14.SuspendLayout()
+        Me.GroupBox38.SuspendLayout()
+        Me.GroupBox9.SuspendLayout()
+        Me.GroupBox10.SuspendLayout()
+        Me.GroupBox15.SuspendLayout()
+        Me.GroupBox36.SuspendLayout()
+        CType(Me.BirdColourDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EyeColourDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BirdStrainDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RaceTeamDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage3.SuspendLayout()
         Me.TabPage4.SuspendLayout()
         Me.TabPage5.SuspendLayout()
@@ -712,6 +811,19 @@ Partial Class Form1
         '
         'TabPage2
         '
+        Me.TabPage2.Controls.Add(Me.Button25)
+        Me.TabPage2.Controls.Add(Me.SloganTextBox)
+        Me.TabPage2.Controls.Add(Me.SloganCaptionLabel)
+        Me.TabPage2.Controls.Add(Me.GroupBox36)
+        Me.TabPage2.Controls.Add(Me.GroupBox15)
+        Me.TabPage2.Controls.Add(Me.GroupBox10)
+        Me.TabPage2.Controls.Add(Me.GroupBox9)
+        Me.TabPage2.Controls.Add(Me.ImportBirdButton)
+        Me.TabPage2.Controls.Add(Me.GroupBox38)
+        Me.TabPage2.Controls.Add(Me.GroupBox14)
+        Me.TabPage2.Controls.Add(Me.GroupBox13)
+        Me.TabPage2.Controls.Add(Me.GroupBox12)
+        Me.TabPage2.Controls.Add(Me.GroupBox11)
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
@@ -719,6 +831,836 @@ Partial Class Form1
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "Settings"
         Me.TabPage2.UseVisualStyleBackColor = True
+        '
+        'GroupBox11
+        '
+        Me.GroupBox11.Controls.Add(Me.DelColourBtn)
+        Me.GroupBox11.Controls.Add(Me.AddColourBtn)
+        Me.GroupBox11.Controls.Add(Me.NewBirdColourTxt)
+        Me.GroupBox11.Controls.Add(Me.BirdColourDataGridView)
+        Me.GroupBox11.Location = New System.Drawing.Point(8, 8)
+        Me.GroupBox11.Name = "GroupBox11"
+        Me.GroupBox11.Size = New System.Drawing.Size(236, 200)
+        Me.GroupBox11.TabIndex = 0
+        Me.GroupBox11.TabStop = False
+        Me.GroupBox11.Text = "Bird Colours"
+        '
+        'BirdColourDataGridView
+        '
+        Me.BirdColourDataGridView.AllowUserToAddRows = False
+        Me.BirdColourDataGridView.AllowUserToDeleteRows = False
+        Me.BirdColourDataGridView.AutoGenerateColumns = False
+        Me.BirdColourDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.BirdColourDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.BirdColourDataGridViewTextBoxColumn})
+        Me.BirdColourDataGridView.DataSource = Me.BirdColourBindingSource1
+        Me.BirdColourDataGridView.Location = New System.Drawing.Point(6, 19)
+        Me.BirdColourDataGridView.MultiSelect = False
+        Me.BirdColourDataGridView.Name = "BirdColourDataGridView"
+        Me.BirdColourDataGridView.ReadOnly = True
+        Me.BirdColourDataGridView.RowHeadersVisible = False
+        Me.BirdColourDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.BirdColourDataGridView.Size = New System.Drawing.Size(130, 172)
+        Me.BirdColourDataGridView.TabIndex = 0
+        '
+        'BirdColourDataGridViewTextBoxColumn
+        '
+        Me.BirdColourDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.BirdColourDataGridViewTextBoxColumn.DataPropertyName = "BirdColour"
+        Me.BirdColourDataGridViewTextBoxColumn.HeaderText = "Colour"
+        Me.BirdColourDataGridViewTextBoxColumn.Name = "BirdColourDataGridViewTextBoxColumn"
+        Me.BirdColourDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'NewBirdColourTxt
+        '
+        Me.NewBirdColourTxt.Location = New System.Drawing.Point(142, 19)
+        Me.NewBirdColourTxt.MaxLength = 5
+        Me.NewBirdColourTxt.Name = "NewBirdColourTxt"
+        Me.NewBirdColourTxt.Size = New System.Drawing.Size(88, 20)
+        Me.NewBirdColourTxt.TabIndex = 1
+        '
+        'AddColourBtn
+        '
+        Me.AddColourBtn.Location = New System.Drawing.Point(142, 45)
+        Me.AddColourBtn.Name = "AddColourBtn"
+        Me.AddColourBtn.Size = New System.Drawing.Size(88, 23)
+        Me.AddColourBtn.TabIndex = 2
+        Me.AddColourBtn.Text = "Add"
+        Me.AddColourBtn.UseVisualStyleBackColor = True
+        '
+        'DelColourBtn
+        '
+        Me.DelColourBtn.Location = New System.Drawing.Point(142, 74)
+        Me.DelColourBtn.Name = "DelColourBtn"
+        Me.DelColourBtn.Size = New System.Drawing.Size(88, 23)
+        Me.DelColourBtn.TabIndex = 3
+        Me.DelColourBtn.Text = "Delete"
+        Me.DelColourBtn.UseVisualStyleBackColor = True
+        '
+        'GroupBox12
+        '
+        Me.GroupBox12.Controls.Add(Me.DelEyeColourBtn)
+        Me.GroupBox12.Controls.Add(Me.AddEyeColourBtn)
+        Me.GroupBox12.Controls.Add(Me.NewEyeColourTxt)
+        Me.GroupBox12.Controls.Add(Me.EyeColourDataGridView)
+        Me.GroupBox12.Location = New System.Drawing.Point(250, 8)
+        Me.GroupBox12.Name = "GroupBox12"
+        Me.GroupBox12.Size = New System.Drawing.Size(236, 200)
+        Me.GroupBox12.TabIndex = 1
+        Me.GroupBox12.TabStop = False
+        Me.GroupBox12.Text = "Eye Colours"
+        '
+        'EyeColourDataGridView
+        '
+        Me.EyeColourDataGridView.AllowUserToAddRows = False
+        Me.EyeColourDataGridView.AllowUserToDeleteRows = False
+        Me.EyeColourDataGridView.AutoGenerateColumns = False
+        Me.EyeColourDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.EyeColourDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.EyeColourDataGridViewTextBoxColumn})
+        Me.EyeColourDataGridView.DataSource = Me.EyeColourBindingSource1
+        Me.EyeColourDataGridView.Location = New System.Drawing.Point(6, 19)
+        Me.EyeColourDataGridView.MultiSelect = False
+        Me.EyeColourDataGridView.Name = "EyeColourDataGridView"
+        Me.EyeColourDataGridView.ReadOnly = True
+        Me.EyeColourDataGridView.RowHeadersVisible = False
+        Me.EyeColourDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.EyeColourDataGridView.Size = New System.Drawing.Size(130, 172)
+        Me.EyeColourDataGridView.TabIndex = 0
+        '
+        'EyeColourDataGridViewTextBoxColumn
+        '
+        Me.EyeColourDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.EyeColourDataGridViewTextBoxColumn.DataPropertyName = "EyeColour"
+        Me.EyeColourDataGridViewTextBoxColumn.HeaderText = "Eye Colour"
+        Me.EyeColourDataGridViewTextBoxColumn.Name = "EyeColourDataGridViewTextBoxColumn"
+        Me.EyeColourDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'NewEyeColourTxt
+        '
+        Me.NewEyeColourTxt.Location = New System.Drawing.Point(142, 19)
+        Me.NewEyeColourTxt.MaxLength = 10
+        Me.NewEyeColourTxt.Name = "NewEyeColourTxt"
+        Me.NewEyeColourTxt.Size = New System.Drawing.Size(88, 20)
+        Me.NewEyeColourTxt.TabIndex = 1
+        '
+        'AddEyeColourBtn
+        '
+        Me.AddEyeColourBtn.Location = New System.Drawing.Point(142, 45)
+        Me.AddEyeColourBtn.Name = "AddEyeColourBtn"
+        Me.AddEyeColourBtn.Size = New System.Drawing.Size(88, 23)
+        Me.AddEyeColourBtn.TabIndex = 2
+        Me.AddEyeColourBtn.Text = "Add"
+        Me.AddEyeColourBtn.UseVisualStyleBackColor = True
+        '
+        'DelEyeColourBtn
+        '
+        Me.DelEyeColourBtn.Location = New System.Drawing.Point(142, 74)
+        Me.DelEyeColourBtn.Name = "DelEyeColourBtn"
+        Me.DelEyeColourBtn.Size = New System.Drawing.Size(88, 23)
+        Me.DelEyeColourBtn.TabIndex = 3
+        Me.DelEyeColourBtn.Text = "Delete"
+        Me.DelEyeColourBtn.UseVisualStyleBackColor = True
+        '
+        'GroupBox13
+        '
+        Me.GroupBox13.Controls.Add(Me.DelStrainBtn)
+        Me.GroupBox13.Controls.Add(Me.AddStrainBtn)
+        Me.GroupBox13.Controls.Add(Me.NewStrainTxt)
+        Me.GroupBox13.Controls.Add(Me.BirdStrainDataGridView)
+        Me.GroupBox13.Location = New System.Drawing.Point(8, 214)
+        Me.GroupBox13.Name = "GroupBox13"
+        Me.GroupBox13.Size = New System.Drawing.Size(236, 200)
+        Me.GroupBox13.TabIndex = 2
+        Me.GroupBox13.TabStop = False
+        Me.GroupBox13.Text = "Strains"
+        '
+        'BirdStrainDataGridView
+        '
+        Me.BirdStrainDataGridView.AllowUserToAddRows = False
+        Me.BirdStrainDataGridView.AllowUserToDeleteRows = False
+        Me.BirdStrainDataGridView.AutoGenerateColumns = False
+        Me.BirdStrainDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.BirdStrainDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.StrainDataGridViewTextBoxColumn})
+        Me.BirdStrainDataGridView.DataSource = Me.BirdStrainBindingSource1
+        Me.BirdStrainDataGridView.Location = New System.Drawing.Point(6, 19)
+        Me.BirdStrainDataGridView.MultiSelect = False
+        Me.BirdStrainDataGridView.Name = "BirdStrainDataGridView"
+        Me.BirdStrainDataGridView.ReadOnly = True
+        Me.BirdStrainDataGridView.RowHeadersVisible = False
+        Me.BirdStrainDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.BirdStrainDataGridView.Size = New System.Drawing.Size(130, 172)
+        Me.BirdStrainDataGridView.TabIndex = 0
+        '
+        'StrainDataGridViewTextBoxColumn
+        '
+        Me.StrainDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.StrainDataGridViewTextBoxColumn.DataPropertyName = "Strain"
+        Me.StrainDataGridViewTextBoxColumn.HeaderText = "Strain"
+        Me.StrainDataGridViewTextBoxColumn.Name = "StrainDataGridViewTextBoxColumn"
+        Me.StrainDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'NewStrainTxt
+        '
+        Me.NewStrainTxt.Location = New System.Drawing.Point(142, 19)
+        Me.NewStrainTxt.MaxLength = 40
+        Me.NewStrainTxt.Name = "NewStrainTxt"
+        Me.NewStrainTxt.Size = New System.Drawing.Size(88, 20)
+        Me.NewStrainTxt.TabIndex = 1
+        '
+        'AddStrainBtn
+        '
+        Me.AddStrainBtn.Location = New System.Drawing.Point(142, 45)
+        Me.AddStrainBtn.Name = "AddStrainBtn"
+        Me.AddStrainBtn.Size = New System.Drawing.Size(88, 23)
+        Me.AddStrainBtn.TabIndex = 2
+        Me.AddStrainBtn.Text = "Add"
+        Me.AddStrainBtn.UseVisualStyleBackColor = True
+        '
+        'DelStrainBtn
+        '
+        Me.DelStrainBtn.Location = New System.Drawing.Point(142, 74)
+        Me.DelStrainBtn.Name = "DelStrainBtn"
+        Me.DelStrainBtn.Size = New System.Drawing.Size(88, 23)
+        Me.DelStrainBtn.TabIndex = 3
+        Me.DelStrainBtn.Text = "Delete"
+        Me.DelStrainBtn.UseVisualStyleBackColor = True
+        '
+        'GroupBox14
+        '
+        Me.GroupBox14.Controls.Add(Me.DelTeamBtn)
+        Me.GroupBox14.Controls.Add(Me.AddTeamBtn)
+        Me.GroupBox14.Controls.Add(Me.NewTeamTxt)
+        Me.GroupBox14.Controls.Add(Me.RaceTeamDataGridView)
+        Me.GroupBox14.Location = New System.Drawing.Point(250, 214)
+        Me.GroupBox14.Name = "GroupBox14"
+        Me.GroupBox14.Size = New System.Drawing.Size(236, 200)
+        Me.GroupBox14.TabIndex = 3
+        Me.GroupBox14.TabStop = False
+        Me.GroupBox14.Text = "Race Teams"
+        '
+        'RaceTeamDataGridView
+        '
+        Me.RaceTeamDataGridView.AllowUserToAddRows = False
+        Me.RaceTeamDataGridView.AllowUserToDeleteRows = False
+        Me.RaceTeamDataGridView.AutoGenerateColumns = False
+        Me.RaceTeamDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.RaceTeamDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TeamNameDataGridViewTextBoxColumn})
+        Me.RaceTeamDataGridView.DataSource = Me.RaceTeamBindingSource1
+        Me.RaceTeamDataGridView.Location = New System.Drawing.Point(6, 19)
+        Me.RaceTeamDataGridView.MultiSelect = False
+        Me.RaceTeamDataGridView.Name = "RaceTeamDataGridView"
+        Me.RaceTeamDataGridView.ReadOnly = True
+        Me.RaceTeamDataGridView.RowHeadersVisible = False
+        Me.RaceTeamDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.RaceTeamDataGridView.Size = New System.Drawing.Size(130, 172)
+        Me.RaceTeamDataGridView.TabIndex = 0
+        '
+        'TeamNameDataGridViewTextBoxColumn
+        '
+        Me.TeamNameDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.TeamNameDataGridViewTextBoxColumn.DataPropertyName = "TeamName"
+        Me.TeamNameDataGridViewTextBoxColumn.HeaderText = "Team"
+        Me.TeamNameDataGridViewTextBoxColumn.Name = "TeamNameDataGridViewTextBoxColumn"
+        Me.TeamNameDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'NewTeamTxt
+        '
+        Me.NewTeamTxt.Location = New System.Drawing.Point(142, 19)
+        Me.NewTeamTxt.MaxLength = 30
+        Me.NewTeamTxt.Name = "NewTeamTxt"
+        Me.NewTeamTxt.Size = New System.Drawing.Size(88, 20)
+        Me.NewTeamTxt.TabIndex = 1
+        '
+        'AddTeamBtn
+        '
+        Me.AddTeamBtn.Location = New System.Drawing.Point(142, 45)
+        Me.AddTeamBtn.Name = "AddTeamBtn"
+        Me.AddTeamBtn.Size = New System.Drawing.Size(88, 23)
+        Me.AddTeamBtn.TabIndex = 2
+        Me.AddTeamBtn.Text = "Add"
+        Me.AddTeamBtn.UseVisualStyleBackColor = True
+        '
+        'DelTeamBtn
+        '
+        Me.DelTeamBtn.Location = New System.Drawing.Point(142, 74)
+        Me.DelTeamBtn.Name = "DelTeamBtn"
+        Me.DelTeamBtn.Size = New System.Drawing.Size(88, 23)
+        Me.DelTeamBtn.TabIndex = 3
+        Me.DelTeamBtn.Text = "Delete"
+        Me.DelTeamBtn.UseVisualStyleBackColor = True
+        '
+        'GroupBox38
+        '
+        Me.GroupBox38.Controls.Add(Me.UpdateFromLiveButton)
+        Me.GroupBox38.Controls.Add(Me.LiveTokenTextBox)
+        Me.GroupBox38.Controls.Add(Me.Label32)
+        Me.GroupBox38.Controls.Add(Me.LiveIdTextBox)
+        Me.GroupBox38.Controls.Add(Me.Label31)
+        Me.GroupBox38.Location = New System.Drawing.Point(8, 420)
+        Me.GroupBox38.Name = "GroupBox38"
+        Me.GroupBox38.Size = New System.Drawing.Size(478, 76)
+        Me.GroupBox38.TabIndex = 4
+        Me.GroupBox38.TabStop = False
+        Me.GroupBox38.Text = "Bradedex Live"
+        '
+        'Label31
+        '
+        Me.Label31.AutoSize = True
+        Me.Label31.Location = New System.Drawing.Point(6, 22)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(49, 13)
+        Me.Label31.TabIndex = 0
+        Me.Label31.Text = "User Id"
+        '
+        'LiveIdTextBox
+        '
+        Me.LiveIdTextBox.Location = New System.Drawing.Point(80, 19)
+        Me.LiveIdTextBox.Name = "LiveIdTextBox"
+        Me.LiveIdTextBox.Size = New System.Drawing.Size(150, 20)
+        Me.LiveIdTextBox.TabIndex = 0
+        '
+        'Label32
+        '
+        Me.Label32.AutoSize = True
+        Me.Label32.Location = New System.Drawing.Point(6, 48)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(70, 13)
+        Me.Label32.TabIndex = 0
+        Me.Label32.Text = "User Token"
+        '
+        'LiveTokenTextBox
+        '
+        Me.LiveTokenTextBox.Location = New System.Drawing.Point(80, 45)
+        Me.LiveTokenTextBox.Name = "LiveTokenTextBox"
+        Me.LiveTokenTextBox.Size = New System.Drawing.Size(300, 20)
+        Me.LiveTokenTextBox.TabIndex = 1
+        '
+        'UpdateFromLiveButton
+        '
+        Me.UpdateFromLiveButton.Location = New System.Drawing.Point(386, 43)
+        Me.UpdateFromLiveButton.Name = "UpdateFromLiveButton"
+        Me.UpdateFromLiveButton.Size = New System.Drawing.Size(86, 23)
+        Me.UpdateFromLiveButton.TabIndex = 2
+        Me.UpdateFromLiveButton.Text = "Update"
+        Me.UpdateFromLiveButton.UseVisualStyleBackColor = True
+        '
+        'ImportBirdButton
+        '
+        Me.ImportBirdButton.Location = New System.Drawing.Point(8, 504)
+        Me.ImportBirdButton.Name = "ImportBirdButton"
+        Me.ImportBirdButton.Size = New System.Drawing.Size(150, 23)
+        Me.ImportBirdButton.TabIndex = 5
+        Me.ImportBirdButton.Text = "Import Birds..."
+        Me.ImportBirdButton.UseVisualStyleBackColor = True
+        '
+        'GroupBox9
+        '
+        Me.GroupBox9.Controls.Add(Me.ClubNameTextBox)
+        Me.GroupBox9.Controls.Add(Me.ClubCaptionLabel)
+        Me.GroupBox9.Controls.Add(Me.UnionNameTextBox)
+        Me.GroupBox9.Controls.Add(Me.UnionCaptionLabel)
+        Me.GroupBox9.Location = New System.Drawing.Point(494, 8)
+        Me.GroupBox9.Name = "GroupBox9"
+        Me.GroupBox9.Size = New System.Drawing.Size(474, 74)
+        Me.GroupBox9.TabIndex = 6
+        Me.GroupBox9.TabStop = False
+        Me.GroupBox9.Text = "Club"
+        '
+        'UnionCaptionLabel
+        '
+        Me.UnionCaptionLabel.AutoSize = True
+        Me.UnionCaptionLabel.Location = New System.Drawing.Point(6, 22)
+        Me.UnionCaptionLabel.Name = "UnionCaptionLabel"
+        Me.UnionCaptionLabel.Size = New System.Drawing.Size(35, 13)
+        Me.UnionCaptionLabel.TabIndex = 0
+        Me.UnionCaptionLabel.Text = "Union"
+        '
+        'UnionNameTextBox
+        '
+        Me.UnionNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "UnionName", True))
+        Me.UnionNameTextBox.Location = New System.Drawing.Point(80, 19)
+        Me.UnionNameTextBox.MaxLength = 40
+        Me.UnionNameTextBox.Name = "UnionNameTextBox"
+        Me.UnionNameTextBox.Size = New System.Drawing.Size(384, 20)
+        Me.UnionNameTextBox.TabIndex = 0
+        '
+        'ClubCaptionLabel
+        '
+        Me.ClubCaptionLabel.AutoSize = True
+        Me.ClubCaptionLabel.Location = New System.Drawing.Point(6, 48)
+        Me.ClubCaptionLabel.Name = "ClubCaptionLabel"
+        Me.ClubCaptionLabel.Size = New System.Drawing.Size(28, 13)
+        Me.ClubCaptionLabel.TabIndex = 0
+        Me.ClubCaptionLabel.Text = "Club"
+        '
+        'ClubNameTextBox
+        '
+        Me.ClubNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "ClubName", True))
+        Me.ClubNameTextBox.Location = New System.Drawing.Point(80, 45)
+        Me.ClubNameTextBox.MaxLength = 40
+        Me.ClubNameTextBox.Name = "ClubNameTextBox"
+        Me.ClubNameTextBox.Size = New System.Drawing.Size(384, 20)
+        Me.ClubNameTextBox.TabIndex = 1
+        '
+        'GroupBox10
+        '
+        Me.GroupBox10.Controls.Add(Me.EmailTextBox)
+        Me.GroupBox10.Controls.Add(Me.EmailCaptionLabel)
+        Me.GroupBox10.Controls.Add(Me.CellTextBox)
+        Me.GroupBox10.Controls.Add(Me.CellCaptionLabel)
+        Me.GroupBox10.Controls.Add(Me.TelTextBox)
+        Me.GroupBox10.Controls.Add(Me.TelCaptionLabel)
+        Me.GroupBox10.Controls.Add(Me.ZipCodeTextBox)
+        Me.GroupBox10.Controls.Add(Me.ZipCodeCaptionLabel)
+        Me.GroupBox10.Controls.Add(Me.TownTextBox)
+        Me.GroupBox10.Controls.Add(Me.TownCaptionLabel)
+        Me.GroupBox10.Controls.Add(Me.Adres2TextBox)
+        Me.GroupBox10.Controls.Add(Me.Adres1TextBox)
+        Me.GroupBox10.Controls.Add(Me.AddressCaptionLabel)
+        Me.GroupBox10.Location = New System.Drawing.Point(494, 86)
+        Me.GroupBox10.Name = "GroupBox10"
+        Me.GroupBox10.Size = New System.Drawing.Size(474, 150)
+        Me.GroupBox10.TabIndex = 7
+        Me.GroupBox10.TabStop = False
+        Me.GroupBox10.Text = "Fancier"
+        '
+        'AddressCaptionLabel
+        '
+        Me.AddressCaptionLabel.AutoSize = True
+        Me.AddressCaptionLabel.Location = New System.Drawing.Point(6, 22)
+        Me.AddressCaptionLabel.Name = "AddressCaptionLabel"
+        Me.AddressCaptionLabel.Size = New System.Drawing.Size(49, 13)
+        Me.AddressCaptionLabel.TabIndex = 0
+        Me.AddressCaptionLabel.Text = "Address"
+        '
+        'Adres1TextBox
+        '
+        Me.Adres1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Adres1", True))
+        Me.Adres1TextBox.Location = New System.Drawing.Point(80, 19)
+        Me.Adres1TextBox.MaxLength = 50
+        Me.Adres1TextBox.Name = "Adres1TextBox"
+        Me.Adres1TextBox.Size = New System.Drawing.Size(384, 20)
+        Me.Adres1TextBox.TabIndex = 0
+        '
+        'Adres2TextBox
+        '
+        Me.Adres2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Adres2", True))
+        Me.Adres2TextBox.Location = New System.Drawing.Point(80, 45)
+        Me.Adres2TextBox.MaxLength = 50
+        Me.Adres2TextBox.Name = "Adres2TextBox"
+        Me.Adres2TextBox.Size = New System.Drawing.Size(384, 20)
+        Me.Adres2TextBox.TabIndex = 1
+        '
+        'TownCaptionLabel
+        '
+        Me.TownCaptionLabel.AutoSize = True
+        Me.TownCaptionLabel.Location = New System.Drawing.Point(6, 74)
+        Me.TownCaptionLabel.Name = "TownCaptionLabel"
+        Me.TownCaptionLabel.Size = New System.Drawing.Size(28, 13)
+        Me.TownCaptionLabel.TabIndex = 0
+        Me.TownCaptionLabel.Text = "Town"
+        '
+        'TownTextBox
+        '
+        Me.TownTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Town", True))
+        Me.TownTextBox.Location = New System.Drawing.Point(80, 71)
+        Me.TownTextBox.MaxLength = 40
+        Me.TownTextBox.Name = "TownTextBox"
+        Me.TownTextBox.Size = New System.Drawing.Size(200, 20)
+        Me.TownTextBox.TabIndex = 2
+        '
+        'ZipCodeCaptionLabel
+        '
+        Me.ZipCodeCaptionLabel.AutoSize = True
+        Me.ZipCodeCaptionLabel.Location = New System.Drawing.Point(290, 74)
+        Me.ZipCodeCaptionLabel.Name = "ZipCodeCaptionLabel"
+        Me.ZipCodeCaptionLabel.Size = New System.Drawing.Size(28, 13)
+        Me.ZipCodeCaptionLabel.TabIndex = 0
+        Me.ZipCodeCaptionLabel.Text = "Code"
+        '
+        'ZipCodeTextBox
+        '
+        Me.ZipCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "ZipCode", True))
+        Me.ZipCodeTextBox.Location = New System.Drawing.Point(344, 71)
+        Me.ZipCodeTextBox.MaxLength = 10
+        Me.ZipCodeTextBox.Name = "ZipCodeTextBox"
+        Me.ZipCodeTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.ZipCodeTextBox.TabIndex = 3
+        '
+        'TelCaptionLabel
+        '
+        Me.TelCaptionLabel.AutoSize = True
+        Me.TelCaptionLabel.Location = New System.Drawing.Point(6, 100)
+        Me.TelCaptionLabel.Name = "TelCaptionLabel"
+        Me.TelCaptionLabel.Size = New System.Drawing.Size(21, 13)
+        Me.TelCaptionLabel.TabIndex = 0
+        Me.TelCaptionLabel.Text = "Tel"
+        '
+        'TelTextBox
+        '
+        Me.TelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Tel", True))
+        Me.TelTextBox.Location = New System.Drawing.Point(80, 97)
+        Me.TelTextBox.MaxLength = 15
+        Me.TelTextBox.Name = "TelTextBox"
+        Me.TelTextBox.Size = New System.Drawing.Size(140, 20)
+        Me.TelTextBox.TabIndex = 4
+        '
+        'CellCaptionLabel
+        '
+        Me.CellCaptionLabel.AutoSize = True
+        Me.CellCaptionLabel.Location = New System.Drawing.Point(290, 100)
+        Me.CellCaptionLabel.Name = "CellCaptionLabel"
+        Me.CellCaptionLabel.Size = New System.Drawing.Size(28, 13)
+        Me.CellCaptionLabel.TabIndex = 0
+        Me.CellCaptionLabel.Text = "Cell"
+        '
+        'CellTextBox
+        '
+        Me.CellTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Cell", True))
+        Me.CellTextBox.Location = New System.Drawing.Point(344, 97)
+        Me.CellTextBox.MaxLength = 15
+        Me.CellTextBox.Name = "CellTextBox"
+        Me.CellTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.CellTextBox.TabIndex = 5
+        '
+        'EmailCaptionLabel
+        '
+        Me.EmailCaptionLabel.AutoSize = True
+        Me.EmailCaptionLabel.Location = New System.Drawing.Point(6, 126)
+        Me.EmailCaptionLabel.Name = "EmailCaptionLabel"
+        Me.EmailCaptionLabel.Size = New System.Drawing.Size(35, 13)
+        Me.EmailCaptionLabel.TabIndex = 0
+        Me.EmailCaptionLabel.Text = "Email"
+        '
+        'EmailTextBox
+        '
+        Me.EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Email", True))
+        Me.EmailTextBox.Location = New System.Drawing.Point(80, 123)
+        Me.EmailTextBox.MaxLength = 50
+        Me.EmailTextBox.Name = "EmailTextBox"
+        Me.EmailTextBox.Size = New System.Drawing.Size(384, 20)
+        Me.EmailTextBox.TabIndex = 6
+        '
+        'GroupBox15
+        '
+        Me.GroupBox15.Controls.Add(Me.Pool6ValTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool6NameTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool6CaptionLabel)
+        Me.GroupBox15.Controls.Add(Me.Pool5ValTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool5NameTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool5CaptionLabel)
+        Me.GroupBox15.Controls.Add(Me.Pool4ValTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool4NameTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool4CaptionLabel)
+        Me.GroupBox15.Controls.Add(Me.Pool3ValTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool3NameTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool3CaptionLabel)
+        Me.GroupBox15.Controls.Add(Me.Pool2ValTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool2NameTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool2CaptionLabel)
+        Me.GroupBox15.Controls.Add(Me.Pool1ValTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool1NameTextBox)
+        Me.GroupBox15.Controls.Add(Me.Pool1CaptionLabel)
+        Me.GroupBox15.Location = New System.Drawing.Point(494, 240)
+        Me.GroupBox15.Name = "GroupBox15"
+        Me.GroupBox15.Size = New System.Drawing.Size(474, 100)
+        Me.GroupBox15.TabIndex = 8
+        Me.GroupBox15.TabStop = False
+        Me.GroupBox15.Text = "Pools (Name and Value)"
+        '
+        'Pool1CaptionLabel
+        '
+        Me.Pool1CaptionLabel.AutoSize = True
+        Me.Pool1CaptionLabel.Location = New System.Drawing.Point(6, 22)
+        Me.Pool1CaptionLabel.Name = "Pool1CaptionLabel"
+        Me.Pool1CaptionLabel.Size = New System.Drawing.Size(42, 13)
+        Me.Pool1CaptionLabel.TabIndex = 0
+        Me.Pool1CaptionLabel.Text = "Pool 1"
+        '
+        'Pool1NameTextBox
+        '
+        Me.Pool1NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool1Name", True))
+        Me.Pool1NameTextBox.Location = New System.Drawing.Point(60, 19)
+        Me.Pool1NameTextBox.MaxLength = 10
+        Me.Pool1NameTextBox.Name = "Pool1NameTextBox"
+        Me.Pool1NameTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.Pool1NameTextBox.TabIndex = 0
+        '
+        'Pool1ValTextBox
+        '
+        Me.Pool1ValTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool1Val", True))
+        Me.Pool1ValTextBox.Location = New System.Drawing.Point(166, 19)
+        Me.Pool1ValTextBox.Name = "Pool1ValTextBox"
+        Me.Pool1ValTextBox.Size = New System.Drawing.Size(60, 20)
+        Me.Pool1ValTextBox.TabIndex = 1
+        '
+        'Pool2CaptionLabel
+        '
+        Me.Pool2CaptionLabel.AutoSize = True
+        Me.Pool2CaptionLabel.Location = New System.Drawing.Point(6, 48)
+        Me.Pool2CaptionLabel.Name = "Pool2CaptionLabel"
+        Me.Pool2CaptionLabel.Size = New System.Drawing.Size(42, 13)
+        Me.Pool2CaptionLabel.TabIndex = 0
+        Me.Pool2CaptionLabel.Text = "Pool 2"
+        '
+        'Pool2NameTextBox
+        '
+        Me.Pool2NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool2Name", True))
+        Me.Pool2NameTextBox.Location = New System.Drawing.Point(60, 45)
+        Me.Pool2NameTextBox.MaxLength = 10
+        Me.Pool2NameTextBox.Name = "Pool2NameTextBox"
+        Me.Pool2NameTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.Pool2NameTextBox.TabIndex = 2
+        '
+        'Pool2ValTextBox
+        '
+        Me.Pool2ValTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool2Val", True))
+        Me.Pool2ValTextBox.Location = New System.Drawing.Point(166, 45)
+        Me.Pool2ValTextBox.Name = "Pool2ValTextBox"
+        Me.Pool2ValTextBox.Size = New System.Drawing.Size(60, 20)
+        Me.Pool2ValTextBox.TabIndex = 3
+        '
+        'Pool3CaptionLabel
+        '
+        Me.Pool3CaptionLabel.AutoSize = True
+        Me.Pool3CaptionLabel.Location = New System.Drawing.Point(6, 74)
+        Me.Pool3CaptionLabel.Name = "Pool3CaptionLabel"
+        Me.Pool3CaptionLabel.Size = New System.Drawing.Size(42, 13)
+        Me.Pool3CaptionLabel.TabIndex = 0
+        Me.Pool3CaptionLabel.Text = "Pool 3"
+        '
+        'Pool3NameTextBox
+        '
+        Me.Pool3NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool3Name", True))
+        Me.Pool3NameTextBox.Location = New System.Drawing.Point(60, 71)
+        Me.Pool3NameTextBox.MaxLength = 10
+        Me.Pool3NameTextBox.Name = "Pool3NameTextBox"
+        Me.Pool3NameTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.Pool3NameTextBox.TabIndex = 4
+        '
+        'Pool3ValTextBox
+        '
+        Me.Pool3ValTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool3Val", True))
+        Me.Pool3ValTextBox.Location = New System.Drawing.Point(166, 71)
+        Me.Pool3ValTextBox.Name = "Pool3ValTextBox"
+        Me.Pool3ValTextBox.Size = New System.Drawing.Size(60, 20)
+        Me.Pool3ValTextBox.TabIndex = 5
+        '
+        'Pool4CaptionLabel
+        '
+        Me.Pool4CaptionLabel.AutoSize = True
+        Me.Pool4CaptionLabel.Location = New System.Drawing.Point(244, 22)
+        Me.Pool4CaptionLabel.Name = "Pool4CaptionLabel"
+        Me.Pool4CaptionLabel.Size = New System.Drawing.Size(42, 13)
+        Me.Pool4CaptionLabel.TabIndex = 0
+        Me.Pool4CaptionLabel.Text = "Pool 4"
+        '
+        'Pool4NameTextBox
+        '
+        Me.Pool4NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool4Name", True))
+        Me.Pool4NameTextBox.Location = New System.Drawing.Point(298, 19)
+        Me.Pool4NameTextBox.MaxLength = 10
+        Me.Pool4NameTextBox.Name = "Pool4NameTextBox"
+        Me.Pool4NameTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.Pool4NameTextBox.TabIndex = 6
+        '
+        'Pool4ValTextBox
+        '
+        Me.Pool4ValTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool4Val", True))
+        Me.Pool4ValTextBox.Location = New System.Drawing.Point(404, 19)
+        Me.Pool4ValTextBox.Name = "Pool4ValTextBox"
+        Me.Pool4ValTextBox.Size = New System.Drawing.Size(60, 20)
+        Me.Pool4ValTextBox.TabIndex = 7
+        '
+        'Pool5CaptionLabel
+        '
+        Me.Pool5CaptionLabel.AutoSize = True
+        Me.Pool5CaptionLabel.Location = New System.Drawing.Point(244, 48)
+        Me.Pool5CaptionLabel.Name = "Pool5CaptionLabel"
+        Me.Pool5CaptionLabel.Size = New System.Drawing.Size(42, 13)
+        Me.Pool5CaptionLabel.TabIndex = 0
+        Me.Pool5CaptionLabel.Text = "Pool 5"
+        '
+        'Pool5NameTextBox
+        '
+        Me.Pool5NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool5Name", True))
+        Me.Pool5NameTextBox.Location = New System.Drawing.Point(298, 45)
+        Me.Pool5NameTextBox.MaxLength = 10
+        Me.Pool5NameTextBox.Name = "Pool5NameTextBox"
+        Me.Pool5NameTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.Pool5NameTextBox.TabIndex = 8
+        '
+        'Pool5ValTextBox
+        '
+        Me.Pool5ValTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool5Val", True))
+        Me.Pool5ValTextBox.Location = New System.Drawing.Point(404, 45)
+        Me.Pool5ValTextBox.Name = "Pool5ValTextBox"
+        Me.Pool5ValTextBox.Size = New System.Drawing.Size(60, 20)
+        Me.Pool5ValTextBox.TabIndex = 9
+        '
+        'Pool6CaptionLabel
+        '
+        Me.Pool6CaptionLabel.AutoSize = True
+        Me.Pool6CaptionLabel.Location = New System.Drawing.Point(244, 74)
+        Me.Pool6CaptionLabel.Name = "Pool6CaptionLabel"
+        Me.Pool6CaptionLabel.Size = New System.Drawing.Size(42, 13)
+        Me.Pool6CaptionLabel.TabIndex = 0
+        Me.Pool6CaptionLabel.Text = "Pool 6"
+        '
+        'Pool6NameTextBox
+        '
+        Me.Pool6NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool6Name", True))
+        Me.Pool6NameTextBox.Location = New System.Drawing.Point(298, 71)
+        Me.Pool6NameTextBox.MaxLength = 10
+        Me.Pool6NameTextBox.Name = "Pool6NameTextBox"
+        Me.Pool6NameTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.Pool6NameTextBox.TabIndex = 10
+        '
+        'Pool6ValTextBox
+        '
+        Me.Pool6ValTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "Pool6Val", True))
+        Me.Pool6ValTextBox.Location = New System.Drawing.Point(404, 71)
+        Me.Pool6ValTextBox.Name = "Pool6ValTextBox"
+        Me.Pool6ValTextBox.Size = New System.Drawing.Size(60, 20)
+        Me.Pool6ValTextBox.TabIndex = 11
+        '
+        'GroupBox36
+        '
+        Me.GroupBox36.Controls.Add(Me.Label25)
+        Me.GroupBox36.Controls.Add(Me.Label24)
+        Me.GroupBox36.Controls.Add(Me.Button22)
+        Me.GroupBox36.Controls.Add(Me.Label23)
+        Me.GroupBox36.Controls.Add(Me.Button21)
+        Me.GroupBox36.Controls.Add(Me.Label22)
+        Me.GroupBox36.Controls.Add(Me.Button20)
+        Me.GroupBox36.Controls.Add(Me.RadioButton2)
+        Me.GroupBox36.Controls.Add(Me.RadioButton1)
+        Me.GroupBox36.Location = New System.Drawing.Point(494, 344)
+        Me.GroupBox36.Name = "GroupBox36"
+        Me.GroupBox36.Size = New System.Drawing.Size(474, 176)
+        Me.GroupBox36.TabIndex = 9
+        Me.GroupBox36.TabStop = False
+        Me.GroupBox36.Text = "Pedigree"
+        '
+        'RadioButton1
+        '
+        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Location = New System.Drawing.Point(10, 20)
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Size = New System.Drawing.Size(110, 17)
+        Me.RadioButton1.TabIndex = 0
+        Me.RadioButton1.TabStop = True
+        Me.RadioButton1.Text = "Four Generations"
+        Me.RadioButton1.UseVisualStyleBackColor = True
+        '
+        'RadioButton2
+        '
+        Me.RadioButton2.AutoSize = True
+        Me.RadioButton2.Location = New System.Drawing.Point(160, 20)
+        Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Size = New System.Drawing.Size(110, 17)
+        Me.RadioButton2.TabIndex = 1
+        Me.RadioButton2.TabStop = True
+        Me.RadioButton2.Text = "Three Generations"
+        Me.RadioButton2.UseVisualStyleBackColor = True
+        '
+        'Button20
+        '
+        Me.Button20.Location = New System.Drawing.Point(6, 46)
+        Me.Button20.Name = "Button20"
+        Me.Button20.Size = New System.Drawing.Size(120, 23)
+        Me.Button20.TabIndex = 2
+        Me.Button20.Text = "Loft Name Font..."
+        Me.Button20.UseVisualStyleBackColor = True
+        '
+        'Label22
+        '
+        Me.Label22.Location = New System.Drawing.Point(132, 44)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(336, 36)
+        Me.Label22.TabIndex = 0
+        Me.Label22.Text = "Loft Name"
+        '
+        'Button21
+        '
+        Me.Button21.Location = New System.Drawing.Point(6, 86)
+        Me.Button21.Name = "Button21"
+        Me.Button21.Size = New System.Drawing.Size(120, 23)
+        Me.Button21.TabIndex = 3
+        Me.Button21.Text = "Heading Colour..."
+        Me.Button21.UseVisualStyleBackColor = True
+        '
+        'Label23
+        '
+        Me.Label23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label23.Location = New System.Drawing.Point(132, 86)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(150, 23)
+        Me.Label23.TabIndex = 0
+        Me.Label23.Text = "Heading"
+        Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Button22
+        '
+        Me.Button22.Location = New System.Drawing.Point(6, 115)
+        Me.Button22.Name = "Button22"
+        Me.Button22.Size = New System.Drawing.Size(120, 23)
+        Me.Button22.TabIndex = 4
+        Me.Button22.Text = "Body Colour..."
+        Me.Button22.UseVisualStyleBackColor = True
+        '
+        'Label24
+        '
+        Me.Label24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label24.Location = New System.Drawing.Point(132, 115)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(150, 23)
+        Me.Label24.TabIndex = 0
+        Me.Label24.Text = "Body"
+        Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label25
+        '
+        Me.Label25.Location = New System.Drawing.Point(6, 146)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(462, 22)
+        Me.Label25.TabIndex = 0
+        Me.Label25.Text = "Pedigree Notes (Tools, Settings, Pedigree Notes)"
+        '
+        'SloganCaptionLabel
+        '
+        Me.SloganCaptionLabel.AutoSize = True
+        Me.SloganCaptionLabel.Location = New System.Drawing.Point(494, 531)
+        Me.SloganCaptionLabel.Name = "SloganCaptionLabel"
+        Me.SloganCaptionLabel.Size = New System.Drawing.Size(42, 13)
+        Me.SloganCaptionLabel.TabIndex = 0
+        Me.SloganCaptionLabel.Text = "Slogan"
+        '
+        'SloganTextBox
+        '
+        Me.SloganTextBox.Location = New System.Drawing.Point(550, 528)
+        Me.SloganTextBox.Name = "SloganTextBox"
+        Me.SloganTextBox.Size = New System.Drawing.Size(270, 20)
+        Me.SloganTextBox.TabIndex = 10
+        '
+        'Button25
+        '
+        Me.Button25.Location = New System.Drawing.Point(828, 526)
+        Me.Button25.Name = "Button25"
+        Me.Button25.Size = New System.Drawing.Size(140, 23)
+        Me.Button25.TabIndex = 11
+        Me.Button25.Text = "Special Contact..."
+        Me.Button25.UseVisualStyleBackColor = True
+        '
+        'SaveFileDialog1
+        '
+        Me.SaveFileDialog1.DefaultExt = "sdf"
+        Me.SaveFileDialog1.FileName = "EldaVexData Backup.sdf"
+        Me.SaveFileDialog1.Filter = "EldaVex database|*.sdf|All files|*.*"
+        '
+        'OpenFileDialog3
+        '
+        Me.OpenFileDialog3.DefaultExt = "sdf"
+        Me.OpenFileDialog3.Filter = "EldaVex database|*.sdf|All files|*.*"
         '
         'TabPage3
         '
@@ -1412,6 +2354,28 @@ Partial Class Form1
         Me.TabControl1.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)
         Me.TabPage2.ResumeLayout(False)
+        Me.GroupBox11.ResumeLayout(False)
+        Me.GroupBox11.PerformLayout()
+        Me.GroupBox12.ResumeLayout(False)
+        Me.GroupBox12.PerformLayout()
+        Me.GroupBox13.ResumeLayout(False)
+        Me.GroupBox13.PerformLayout()
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox14.PerformLayout()
+        Me.GroupBox38.ResumeLayout(False)
+        Me.GroupBox38.PerformLayout()
+        Me.GroupBox9.ResumeLayout(False)
+        Me.GroupBox9.PerformLayout()
+        Me.GroupBox10.ResumeLayout(False)
+        Me.GroupBox10.PerformLayout()
+        Me.GroupBox15.ResumeLayout(False)
+        Me.GroupBox15.PerformLayout()
+        Me.GroupBox36.ResumeLayout(False)
+        Me.GroupBox36.PerformLayout()
+        CType(Me.BirdColourDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EyeColourDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BirdStrainDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RaceTeamDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage3.ResumeLayout(False)
         Me.TabPage4.ResumeLayout(False)
         Me.TabPage5.ResumeLayout(False)
