@@ -449,7 +449,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub UserClockComboBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UserClockComboBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles UserClockComboBox.SelectedIndexChanged
 
         ' The chosen clock is saved at once, and the update button's text follows it.
         Settings2.Default.ClockUsed = UserClockComboBox.Text
@@ -463,7 +463,7 @@ Partial Public Class Form1
     ''' After confirmation, deletes the race with the event number in the hidden box, together with
     ''' its flown rows.
     ''' </summary>
-    Private Sub Button26_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button26_Click(sender As System.Object, e As System.EventArgs) Handles Button26.Click
         Dim EventNo As String = ""
         Dim ans = MsgBox("Are You Sure you want to permanently delete the selected Race ?", MsgBoxStyle.YesNo)
         If ans = MsgBoxResult.Yes Then

@@ -50,6 +50,31 @@ Partial Class Form1
         Me.TabPage5 = New System.Windows.Forms.TabPage()
         Me.TabPage6 = New System.Windows.Forms.TabPage()
         Me.TabPage7 = New System.Windows.Forms.TabPage()
+        Me.UserClockComboBox = New System.Windows.Forms.ComboBox()
+        Me.UpdateM1HistoryBtn = New System.Windows.Forms.Button()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.GroupBox29 = New System.Windows.Forms.GroupBox()
+        Me.M1RacesFlownDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.EventNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.HiddenEventNoTextBox = New System.Windows.Forms.TextBox()
+        Me.GroupBox30 = New System.Windows.Forms.GroupBox()
+        Me.M1RaceInfoDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn21 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Button26 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.PrintM1HistoryRprtBtn = New System.Windows.Forms.Button()
+        Me.Button18 = New System.Windows.Forms.Button()
+        Me.OpenFileDialog3 = New System.Windows.Forms.OpenFileDialog()
         Me.TabPage8 = New System.Windows.Forms.TabPage()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.BandNoTextBox = New System.Windows.Forms.TextBox()
@@ -191,6 +216,10 @@ Partial Class Form1
         Me.TabPage5.SuspendLayout()
         Me.TabPage6.SuspendLayout()
         Me.TabPage7.SuspendLayout()
+        Me.GroupBox29.SuspendLayout()
+        CType(Me.M1RacesFlownDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox30.SuspendLayout()
+        CType(Me.M1RaceInfoDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage8.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -762,6 +791,18 @@ Partial Class Form1
         '
         'TabPage7
         '
+        Me.TabPage7.Controls.Add(Me.RichTextBox1)
+        Me.TabPage7.Controls.Add(Me.Button18)
+        Me.TabPage7.Controls.Add(Me.PrintM1HistoryRprtBtn)
+        Me.TabPage7.Controls.Add(Me.Button6)
+        Me.TabPage7.Controls.Add(Me.Button26)
+        Me.TabPage7.Controls.Add(Me.Label18)
+        Me.TabPage7.Controls.Add(Me.GroupBox30)
+        Me.TabPage7.Controls.Add(Me.GroupBox29)
+        Me.TabPage7.Controls.Add(Me.Label17)
+        Me.TabPage7.Controls.Add(Me.UpdateM1HistoryBtn)
+        Me.TabPage7.Controls.Add(Me.UserClockComboBox)
+        Me.TabPage7.Controls.Add(Me.Label16)
         Me.TabPage7.Location = New System.Drawing.Point(4, 22)
         Me.TabPage7.Name = "TabPage7"
         Me.TabPage7.Padding = New System.Windows.Forms.Padding(3)
@@ -769,6 +810,233 @@ Partial Class Form1
         Me.TabPage7.TabIndex = 6
         Me.TabPage7.Text = "Clock"
         Me.TabPage7.UseVisualStyleBackColor = True
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Location = New System.Drawing.Point(8, 14)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(63, 13)
+        Me.Label16.TabIndex = 0
+        Me.Label16.Text = "Clock used:"
+        '
+        'UserClockComboBox
+        '
+        Me.UserClockComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.UserClockComboBox.FormattingEnabled = True
+        Me.UserClockComboBox.Items.AddRange(New Object() {"Bradedex M1"})
+        Me.UserClockComboBox.Location = New System.Drawing.Point(80, 10)
+        Me.UserClockComboBox.Name = "UserClockComboBox"
+        Me.UserClockComboBox.Size = New System.Drawing.Size(150, 21)
+        Me.UserClockComboBox.TabIndex = 1
+        '
+        'UpdateM1HistoryBtn
+        '
+        Me.UpdateM1HistoryBtn.Location = New System.Drawing.Point(240, 8)
+        Me.UpdateM1HistoryBtn.Name = "UpdateM1HistoryBtn"
+        Me.UpdateM1HistoryBtn.Size = New System.Drawing.Size(300, 25)
+        Me.UpdateM1HistoryBtn.TabIndex = 2
+        Me.UpdateM1HistoryBtn.Text = "Load New Race Data From XL File"
+        Me.UpdateM1HistoryBtn.UseVisualStyleBackColor = True
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Location = New System.Drawing.Point(550, 14)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(330, 13)
+        Me.Label17.TabIndex = 3
+        Me.Label17.Text = "Save a race from the clock as an .xlsx file, then load it here."
+        '
+        'GroupBox29
+        '
+        Me.GroupBox29.Controls.Add(Me.HiddenEventNoTextBox)
+        Me.GroupBox29.Controls.Add(Me.M1RacesFlownDataGridView)
+        Me.GroupBox29.Location = New System.Drawing.Point(8, 44)
+        Me.GroupBox29.Name = "GroupBox29"
+        Me.GroupBox29.Size = New System.Drawing.Size(360, 480)
+        Me.GroupBox29.TabIndex = 4
+        Me.GroupBox29.TabStop = False
+        Me.GroupBox29.Text = "Races From The Clock"
+        '
+        'M1RacesFlownDataGridView
+        '
+        Me.M1RacesFlownDataGridView.AllowUserToAddRows = False
+        Me.M1RacesFlownDataGridView.AllowUserToDeleteRows = False
+        Me.M1RacesFlownDataGridView.AutoGenerateColumns = False
+        Me.M1RacesFlownDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.EventNo})
+        Me.M1RacesFlownDataGridView.DataSource = Me.M1RacesFlownBindingSource
+        Me.M1RacesFlownDataGridView.Location = New System.Drawing.Point(6, 19)
+        Me.M1RacesFlownDataGridView.Name = "M1RacesFlownDataGridView"
+        Me.M1RacesFlownDataGridView.ReadOnly = True
+        Me.M1RacesFlownDataGridView.RowHeadersWidth = 24
+        Me.M1RacesFlownDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.M1RacesFlownDataGridView.Size = New System.Drawing.Size(348, 455)
+        Me.M1RacesFlownDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn11
+        '
+        Me.DataGridViewTextBoxColumn11.DataPropertyName = "RaceType"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "RaceType"
+        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
+        Me.DataGridViewTextBoxColumn11.ReadOnly = True
+        Me.DataGridViewTextBoxColumn11.Width = 100
+        '
+        'DataGridViewTextBoxColumn12
+        '
+        Me.DataGridViewTextBoxColumn12.DataPropertyName = "DateFlown"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "DateFlown"
+        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
+        Me.DataGridViewTextBoxColumn12.ReadOnly = True
+        Me.DataGridViewTextBoxColumn12.Width = 100
+        '
+        'EventNo
+        '
+        Me.EventNo.DataPropertyName = "EventNo"
+        Me.EventNo.HeaderText = "EventNo"
+        Me.EventNo.Name = "EventNo"
+        Me.EventNo.ReadOnly = True
+        Me.EventNo.Width = 80
+        '
+        'HiddenEventNoTextBox
+        '
+        Me.HiddenEventNoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.M1RacesFlownBindingSource, "EventNo", True))
+        Me.HiddenEventNoTextBox.Location = New System.Drawing.Point(290, 0)
+        Me.HiddenEventNoTextBox.Name = "HiddenEventNoTextBox"
+        Me.HiddenEventNoTextBox.Size = New System.Drawing.Size(60, 20)
+        Me.HiddenEventNoTextBox.TabIndex = 1
+        Me.HiddenEventNoTextBox.Visible = False
+        '
+        'GroupBox30
+        '
+        Me.GroupBox30.Controls.Add(Me.M1RaceInfoDataGridView)
+        Me.GroupBox30.Location = New System.Drawing.Point(376, 44)
+        Me.GroupBox30.Name = "GroupBox30"
+        Me.GroupBox30.Size = New System.Drawing.Size(592, 480)
+        Me.GroupBox30.TabIndex = 5
+        Me.GroupBox30.TabStop = False
+        Me.GroupBox30.Text = "Birds Clocked In The Selected Race"
+        '
+        'M1RaceInfoDataGridView
+        '
+        Me.M1RaceInfoDataGridView.AllowUserToAddRows = False
+        Me.M1RaceInfoDataGridView.AllowUserToDeleteRows = False
+        Me.M1RaceInfoDataGridView.AutoGenerateColumns = False
+        Me.M1RaceInfoDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21})
+        Me.M1RaceInfoDataGridView.DataSource = Me.M1RacesFlownM1RaceInfoBindingSource
+        Me.M1RaceInfoDataGridView.Location = New System.Drawing.Point(6, 19)
+        Me.M1RaceInfoDataGridView.Name = "M1RaceInfoDataGridView"
+        Me.M1RaceInfoDataGridView.ReadOnly = True
+        Me.M1RaceInfoDataGridView.RowHeadersWidth = 24
+        Me.M1RaceInfoDataGridView.Size = New System.Drawing.Size(580, 455)
+        Me.M1RaceInfoDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn16
+        '
+        Me.DataGridViewTextBoxColumn16.DataPropertyName = "BandNo"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "BandNo"
+        Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
+        Me.DataGridViewTextBoxColumn16.ReadOnly = True
+        Me.DataGridViewTextBoxColumn16.Width = 130
+        '
+        'DataGridViewTextBoxColumn17
+        '
+        Me.DataGridViewTextBoxColumn17.DataPropertyName = "ClockDate"
+        Me.DataGridViewTextBoxColumn17.HeaderText = "ClockDate"
+        Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
+        Me.DataGridViewTextBoxColumn17.ReadOnly = True
+        Me.DataGridViewTextBoxColumn17.Width = 90
+        '
+        'DataGridViewTextBoxColumn18
+        '
+        Me.DataGridViewTextBoxColumn18.DataPropertyName = "ClockTime"
+        Me.DataGridViewTextBoxColumn18.HeaderText = "ClockTime"
+        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
+        Me.DataGridViewTextBoxColumn18.ReadOnly = True
+        Me.DataGridViewTextBoxColumn18.Width = 90
+        '
+        'DataGridViewTextBoxColumn19
+        '
+        Me.DataGridViewTextBoxColumn19.DataPropertyName = "Colour"
+        Me.DataGridViewTextBoxColumn19.HeaderText = "Colour"
+        Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
+        Me.DataGridViewTextBoxColumn19.ReadOnly = True
+        Me.DataGridViewTextBoxColumn19.Width = 70
+        '
+        'DataGridViewTextBoxColumn20
+        '
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "Sex"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "Sex"
+        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
+        Me.DataGridViewTextBoxColumn20.ReadOnly = True
+        Me.DataGridViewTextBoxColumn20.Width = 50
+        '
+        'DataGridViewTextBoxColumn21
+        '
+        Me.DataGridViewTextBoxColumn21.DataPropertyName = "Position"
+        Me.DataGridViewTextBoxColumn21.HeaderText = "Position"
+        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
+        Me.DataGridViewTextBoxColumn21.ReadOnly = True
+        Me.DataGridViewTextBoxColumn21.Width = 70
+        '
+        'RichTextBox1
+        '
+        Me.RichTextBox1.Location = New System.Drawing.Point(376, 44)
+        Me.RichTextBox1.Name = "RichTextBox1"
+        Me.RichTextBox1.ReadOnly = True
+        Me.RichTextBox1.Size = New System.Drawing.Size(592, 480)
+        Me.RichTextBox1.TabIndex = 11
+        Me.RichTextBox1.Text = ""
+        Me.RichTextBox1.Visible = False
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.Location = New System.Drawing.Point(8, 568)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(400, 13)
+        Me.Label18.TabIndex = 10
+        Me.Label18.Text = "Select a race to see the birds clocked in it; Delete removes the race with its birds."
+        '
+        'Button26
+        '
+        Me.Button26.Location = New System.Drawing.Point(8, 534)
+        Me.Button26.Name = "Button26"
+        Me.Button26.Size = New System.Drawing.Size(160, 25)
+        Me.Button26.TabIndex = 6
+        Me.Button26.Text = "Delete Selected Race"
+        Me.Button26.UseVisualStyleBackColor = True
+        '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(176, 534)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(160, 25)
+        Me.Button6.TabIndex = 7
+        Me.Button6.Text = "Print Selected Race"
+        Me.Button6.UseVisualStyleBackColor = True
+        '
+        'PrintM1HistoryRprtBtn
+        '
+        Me.PrintM1HistoryRprtBtn.Location = New System.Drawing.Point(344, 534)
+        Me.PrintM1HistoryRprtBtn.Name = "PrintM1HistoryRprtBtn"
+        Me.PrintM1HistoryRprtBtn.Size = New System.Drawing.Size(160, 25)
+        Me.PrintM1HistoryRprtBtn.TabIndex = 8
+        Me.PrintM1HistoryRprtBtn.Text = "Print Clock History"
+        Me.PrintM1HistoryRprtBtn.UseVisualStyleBackColor = True
+        '
+        'Button18
+        '
+        Me.Button18.Location = New System.Drawing.Point(808, 534)
+        Me.Button18.Name = "Button18"
+        Me.Button18.Size = New System.Drawing.Size(160, 25)
+        Me.Button18.TabIndex = 9
+        Me.Button18.Text = "How To Load A Race"
+        Me.Button18.UseVisualStyleBackColor = True
+        '
+        'OpenFileDialog3
+        '
+        Me.OpenFileDialog3.Filter = "Excel files|*.xlsx|All files|*.*"
         '
         'TabPage8
         '
@@ -1417,6 +1685,12 @@ Partial Class Form1
         Me.TabPage5.ResumeLayout(False)
         Me.TabPage6.ResumeLayout(False)
         Me.TabPage7.ResumeLayout(False)
+        Me.TabPage7.PerformLayout()
+        Me.GroupBox29.ResumeLayout(False)
+        Me.GroupBox29.PerformLayout()
+        CType(Me.M1RacesFlownDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox30.ResumeLayout(False)
+        CType(Me.M1RaceInfoDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage8.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()

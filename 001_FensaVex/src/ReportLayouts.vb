@@ -36,6 +36,8 @@ Public Class M1HistoryReportLayout
         AddField("BandNo1", "M1RaceInfo.BandNo")
         AddField("ClockDate1", "M1RaceInfo.ClockDate")
         AddField("ClockTime1", "M1RaceInfo.ClockTime")
+        AddField("Colour1", "M1RaceInfo.Colour")
+        AddField("Sex1", "M1RaceInfo.Sex")
         AddField("Position1", "M1RaceInfo.Position")
     End Sub
 End Class
