@@ -16,12 +16,12 @@ Partial Public Class Form1
             MsgBox("you have to select the clock you use !")
             Exit Sub
         End If
-        If OpenFileDialog3.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If OpenFileDialog4.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Dim XL As New Microsoft.Office.Interop.Excel.Application
         Dim Book As Microsoft.Office.Interop.Excel.Workbook
         Try
-            Book = XL.Workbooks.Open(OpenFileDialog3.FileName)
+            Book = XL.Workbooks.Open(OpenFileDialog4.FileName)
         Catch ex As System.Runtime.InteropServices.COMException
             XL.Quit()
             MsgBox("This is not a " & Settings2.Default.ClockUsed & " XL File !")

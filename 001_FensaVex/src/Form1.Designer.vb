@@ -92,6 +92,7 @@ Partial Class Form1
         Me.LiveTokenTextBox = New System.Windows.Forms.TextBox()
         Me.UpdateFromLiveButton = New System.Windows.Forms.Button()
         Me.ImportBirdButton = New System.Windows.Forms.Button()
+        Me.ExportBirdButton = New System.Windows.Forms.Button()
         Me.GroupBox9 = New System.Windows.Forms.GroupBox()
         Me.UnionCaptionLabel = New System.Windows.Forms.Label()
         Me.UnionNameTextBox = New System.Windows.Forms.TextBox()
@@ -145,8 +146,8 @@ Partial Class Form1
         Me.Button25 = New System.Windows.Forms.Button()
         Me.FontDialog1 = New System.Windows.Forms.FontDialog()
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
-        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.OpenFileDialog3 = New System.Windows.Forms.OpenFileDialog()
+        Me.OpenFileDialog4 = New System.Windows.Forms.OpenFileDialog()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
         Me.GroupBox16 = New System.Windows.Forms.GroupBox()
         Me.RacesDataGridView = New System.Windows.Forms.DataGridView()
@@ -357,7 +358,6 @@ Partial Class Form1
         Me.Button6 = New System.Windows.Forms.Button()
         Me.PrintM1HistoryRprtBtn = New System.Windows.Forms.Button()
         Me.Button18 = New System.Windows.Forms.Button()
-        Me.OpenFileDialog3 = New System.Windows.Forms.OpenFileDialog()
         Me.TabPage8 = New System.Windows.Forms.TabPage()
         Me.GroupBox31 = New System.Windows.Forms.GroupBox()
         Me.PairsDataGridView = New System.Windows.Forms.DataGridView()
@@ -1261,6 +1261,7 @@ Partial Class Form1
         Me.TabPage2.Controls.Add(Me.GroupBox10)
         Me.TabPage2.Controls.Add(Me.GroupBox9)
         Me.TabPage2.Controls.Add(Me.ImportBirdButton)
+        Me.TabPage2.Controls.Add(Me.ExportBirdButton)
         Me.TabPage2.Controls.Add(Me.GroupBox38)
         Me.TabPage2.Controls.Add(Me.GroupBox14)
         Me.TabPage2.Controls.Add(Me.GroupBox13)
@@ -1593,6 +1594,15 @@ Partial Class Form1
         Me.ImportBirdButton.TabIndex = 5
         Me.ImportBirdButton.Text = "Import Birds..."
         Me.ImportBirdButton.UseVisualStyleBackColor = True
+        '
+        'ExportBirdButton
+        '
+        Me.ExportBirdButton.Location = New System.Drawing.Point(164, 504)
+        Me.ExportBirdButton.Name = "ExportBirdButton"
+        Me.ExportBirdButton.Size = New System.Drawing.Size(150, 23)
+        Me.ExportBirdButton.TabIndex = 6
+        Me.ExportBirdButton.Text = "Export Birds..."
+        Me.ExportBirdButton.UseVisualStyleBackColor = True
         '
         'GroupBox9
         '
@@ -4085,9 +4095,9 @@ Partial Class Form1
         Me.Button18.Text = "How To Load A Race"
         Me.Button18.UseVisualStyleBackColor = True
         '
-        'OpenFileDialog3
+        'OpenFileDialog4
         '
-        Me.OpenFileDialog3.Filter = "Excel files|*.xlsx|All files|*.*"
+        Me.OpenFileDialog4.Filter = "Excel files|*.xlsx|All files|*.*"
         '
         'TabPage8
         '
