@@ -114,7 +114,7 @@ Public Class ClockPageTests
         Assert.Equal({"2025/06/07", "09:31:05", "BC", "C", "2"}, {Bird.ClockDate, Bird.ClockTime, Bird.Colour, Bird.Sex, CStr(Bird.Position)})
         Assert.Equal("7", Form.HiddenEventNoTextBox.Text)
         Application.DoEvents()
-        Assert.Equal(2, Form.M1RaceInfoDataGridView.Rows.Count)
+        Assert.Equal({"ZA 25 10", "ZA 25 11"}, Form.M1RaceInfoDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray)
 
         Using Answer As New DialogAnswerer(DialogResult.OK, FileName)
             Form.UpdateM1HistoryBtn.PerformClick()
