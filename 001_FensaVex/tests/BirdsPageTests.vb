@@ -1,5 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-
 ' The Birds page (TabPage1), through the program's own Form1 as My.Forms holds it.
 Public Class BirdsPageTests
     Implements IDisposable

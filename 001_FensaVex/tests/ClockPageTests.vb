@@ -1,5 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-
 ' The Clock page (TabPage7), through the program's own Form1 as My.Forms holds it.
 Public Class ClockPageTests
     Implements IDisposable

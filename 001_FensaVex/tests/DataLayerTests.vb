@@ -1,5 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-
 ' The data layer: a new database made from the schema, and table adapters' round trips.
 Public Class DataLayerTests
 

@@ -1,7 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-Imports FensaVex.DataSet1TableAdapters
-
 ' The emailed pedigree (to a small SMTP listener on 127.0.0.1), the Vinyl Labels box of the Birds
 ' page, and the User Defined and chip-ring file reports, through Form1.
 ' The loft: Storm (ZA 24 5) and his sister ZA 24 6 out of ZA 22 3 and ZA 22 4, a half-brother

@@ -1,5 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-
 ' Birds and their races exported to XML and imported back (ExportBirdButton, ImportBirdButton).
 Public Class ExportImportTests
     Implements IDisposable

@@ -1,6 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-Imports System.Windows.Forms.DataVisualization.Charting
-
 ' The Pairs and Stock Birds page (TabPage8) and its reports, through the program's own Form1.
 ' The loft: stock cock C1 (sire S1 by SS1, dam D1 out of DD1) and stock hen H1 (sire HS); their
 ' young Y1, and Y2 of C1 and a hen X from elsewhere; the pair C1 x H1.

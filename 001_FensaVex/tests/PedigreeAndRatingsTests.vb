@@ -1,5 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-
 ' Form1's GetPedigree and ReUpdateRatings.
 Public Class PedigreeAndRatingsTests
 

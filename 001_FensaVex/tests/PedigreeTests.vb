@@ -1,6 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-Imports CrystalDecisions.CrystalReports.Engine
-
 ' The pedigree screen, Offspring, the printed pedigree and the Reports window, through Form1.
 ' The loft: Storm (ZA 24 5) out of Blue Boy and Daisy, who share their sire Grandsire (ZA 18 1, no
 ' parents); Blue Boy's dam has both parents in the loft, Daisy's dam only a sire.

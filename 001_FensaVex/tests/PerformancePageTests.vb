@@ -1,5 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-
 ' The Performance page (TabPage4) and the Results page (TabPage6), through the program's own
 ' Form1 as My.Forms holds it. Bird A (team Widowhood) flew R1 and R2 in 2024 and R1 in 2025,
 ' bird B (team Young Birds) flew R1 in 2024, bird C flew nothing and S is a stock bird.

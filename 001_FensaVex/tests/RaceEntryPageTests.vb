@@ -1,5 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-
 ' The Race Entry page (TabPage5), through the program's own Form1 as My.Forms holds it; the live
 ' basketing service is its stand-in (stubs/LiveServer) on 127.0.0.1.
 Public Class RaceEntryPageTests

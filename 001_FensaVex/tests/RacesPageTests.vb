@@ -1,5 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-
 ' The Races page (TabPage3), through the program's own Form1 as My.Forms holds it.
 Public Class RacesPageTests
     Implements IDisposable

@@ -1,5 +1,3 @@
-Imports FensaVex.DataSet1TableAdapters
-
 ' The Settings page (TabPage2) and the File and Tools menus, through the program's own Form1.
 Public Class SettingsPageTests
     Implements IDisposable
