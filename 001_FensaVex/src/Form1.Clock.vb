@@ -66,18 +66,14 @@ Partial Public Class Form1
     ' The history of every race loaded from the clock.
     Private Sub PrintM1HistoryRprtBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintM1HistoryRprtBtn.Click
         M1HistoryReport.SetDataSource(DataSet1)
-        Reports.CrystalReportViewer1.SelectionFormula = ""
-        Reports.CrystalReportViewer1.ReportSource = M1HistoryReport
-        Reports.Show()
+        ShowReport(M1HistoryReport)
     End Sub
 
     ' The history report for the selected race only.
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If HiddenEventNoTextBox.Text = "" Then Exit Sub
         M1HistoryReport.SetDataSource(DataSet1)
-        Reports.CrystalReportViewer1.SelectionFormula = "{M1RaceInfo.EventNo} = " & HiddenEventNoTextBox.Text
-        Reports.CrystalReportViewer1.ReportSource = M1HistoryReport
-        Reports.Show()
+        ShowReport(M1HistoryReport, "{M1RaceInfo.EventNo} = " & HiddenEventNoTextBox.Text)
     End Sub
 
     ' Shows (or hides again) how to load a race: the layout of the clock's file.

@@ -93,9 +93,7 @@ Partial Public Class Form1
     Private Sub PrintBirdRaceRecordBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintBirdRaceRecordBtn.Click
         BirdRaceRecordReport.SetDataSource(DataSet1)
         BirdRaceRecordReport.DataDefinition.FormulaFields("Season").Text = "'" & PickYear1ComboBox.Text & "'"
-        Reports.CrystalReportViewer1.SelectionFormula = "{RacesFlownTemp.BandNo} = '" & BandNoTextBox.Text.Replace("'", "''") & "'"
-        Reports.CrystalReportViewer1.ReportSource = BirdRaceRecordReport
-        Reports.Show()
+        ShowReport(BirdRaceRecordReport, "{RacesFlownTemp.BandNo} = " & Quoted(BandNoTextBox.Text))
     End Sub
 
     ''' <summary>
@@ -112,10 +110,8 @@ Partial Public Class Form1
         Next
         RacersRatingsReport.SetDataSource(Rated)
         RacersRatingsReport.DataDefinition.FormulaFields("Season").Text = "'" & PickYear1ComboBox.Text & "'"
-        RacersRatingsReport.DataDefinition.FormulaFields("Team").Text = "'" & Team.Replace("'", "''") & "'"
-        Reports.CrystalReportViewer1.SelectionFormula = If(PickYear1ComboBox.Text = "", "", "{RacersRatings.RatedYear} = '" & PickYear1ComboBox.Text & "'")
-        Reports.CrystalReportViewer1.ReportSource = RacersRatingsReport
-        Reports.Show()
+        RacersRatingsReport.DataDefinition.FormulaFields("Team").Text = Quoted(Team)
+        ShowReport(RacersRatingsReport, If(PickYear1ComboBox.Text = "", "", "{RacersRatings.RatedYear} = '" & PickYear1ComboBox.Text & "'"))
     End Sub
 
     Private Sub TabPage6_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage6.Enter
@@ -127,7 +123,7 @@ Partial Public Class Form1
 
     ''' <summary>Every bird's results in the races of the chosen name, newest first; no name lists all races flown.</summary>
     Private Sub GetRaceHistoryBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetRaceHistoryBtn.Click
-        RacesFlownBindingSource1.Filter = If(RaceNameComboBox.Text = "", Nothing, "RaceName = '" & RaceNameComboBox.Text.Replace("'", "''") & "'")
+        RacesFlownBindingSource1.Filter = If(RaceNameComboBox.Text = "", Nothing, "RaceName = " & Quoted(RaceNameComboBox.Text))
         RacesFlownBindingSource1.Sort = "RaceDate DESC, LoftPos"
     End Sub
 

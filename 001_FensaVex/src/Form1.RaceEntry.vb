@@ -172,8 +172,7 @@ Partial Public Class Form1
             Entries.ImportRow(Entry.Row)
         Next
         RaceEntryFormRprt.SetDataSource(Entries)
-        Reports.CrystalReportViewer1.ReportSource = RaceEntryFormRprt
-        Reports.Show()
+        ShowReport(RaceEntryFormRprt)
     End Sub
 
     ''' <summary>

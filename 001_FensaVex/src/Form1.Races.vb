@@ -152,9 +152,7 @@ Partial Public Class Form1
         If RacesBindingSource.Current Is Nothing Then Exit Sub
         Dim Race = CType(CType(RacesBindingSource.Current, DataRowView).Row, DataSet1.RacesRow)
         LoftRaceReport.SetDataSource(DataSet1)
-        Reports.CrystalReportViewer1.SelectionFormula = "{RacesFlown.RaceName} = '" & Replace(Race.RaceName, "'", "''") & "' and {RacesFlown.RaceDate} = '" & Race.RaceDate.ToString(Globalization.CultureInfo.InvariantCulture) & "'"
-        Reports.CrystalReportViewer1.ReportSource = LoftRaceReport
-        Reports.Show()
+        ShowReport(LoftRaceReport, "{RacesFlown.RaceName} = " & Quoted(Race.RaceName) & " and {RacesFlown.RaceDate} = '" & Race.RaceDate.ToString(Globalization.CultureInfo.InvariantCulture) & "'")
     End Sub
 
 End Class
