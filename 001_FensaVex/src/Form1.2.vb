@@ -25,6 +25,16 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' A radio button's binding writes only when that button is validated, so a click writes the
+    ''' three, and the team and reason that they cleared.
+    ''' </summary>
+    Private Sub StatusRadioButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StockBirdRadioButton.Click, RaceBirdRadioButton.Click, NotInLoftRadioButton.Click
+        For Each Ctl As Control In {StockBirdRadioButton, RaceBirdRadioButton, NotInLoftRadioButton, TeamComboBox, NotInLoftReasonTextBox}
+            Ctl.DataBindings(0).WriteValue()
+        Next
+    End Sub
+
     Private Sub NormalRatingsCheckBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NormalRatingsCheckBox.Click
         ' Recalculate is offered only when the bird has races flown. RatingsHasChanged marks a
         ' recalculation as still pending.
