@@ -321,6 +321,7 @@ Partial Public Class Form1
             Flown.BandNo = Bird.BandNo
         Next
         SaveBird()
+        BirdsBindingSource1.ResetBindings(False)
         Try
             RacesFlownTableAdapter.Update(DataSet1.RacesFlown)
         Catch ex As Exception

@@ -23,6 +23,7 @@ Public Class SearchBird
             If Form1.BirdsBindingSource1.Current Is Nothing Then Exit Sub
             CType(Form1.BirdsBindingSource1.Current, DataRowView)(SearchFor) = Band
             Form1.BirdsBindingSource1.EndEdit()
+            Form1.BirdsBindingSource1.ResetBindings(False)
             Try
                 Form1.BirdsTableAdapter.Update(Form1.DataSet1.Birds)
             Catch ex As Exception
