@@ -4575,7 +4575,7 @@ Partial Class Form1
         'BirdColourComboBox
         '
         Me.BirdColourComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "BirdColour", True))
-        Me.BirdColourComboBox.DataSource = Me.BirdColourBindingSource1
+        Me.BirdColourComboBox.DataSource = Me.DataSet1.BirdColour
         Me.BirdColourComboBox.DisplayMember = "BirdColour"
         Me.BirdColourComboBox.ValueMember = "BirdColour"
         Me.BirdColourComboBox.Location = New System.Drawing.Point(90, 20)
@@ -4586,7 +4586,7 @@ Partial Class Form1
         'EyeColourComboBox
         '
         Me.EyeColourComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "EyeColour", True))
-        Me.EyeColourComboBox.DataSource = Me.EyeColourBindingSource1
+        Me.EyeColourComboBox.DataSource = Me.DataSet1.EyeColour
         Me.EyeColourComboBox.DisplayMember = "EyeColour"
         Me.EyeColourComboBox.ValueMember = "EyeColour"
         Me.EyeColourComboBox.Location = New System.Drawing.Point(90, 47)
@@ -4597,7 +4597,7 @@ Partial Class Form1
         'StrainComboBox
         '
         Me.StrainComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "Strain", True))
-        Me.StrainComboBox.DataSource = Me.BirdStrainBindingSource1
+        Me.StrainComboBox.DataSource = Me.DataSet1.BirdStrain
         Me.StrainComboBox.DisplayMember = "Strain"
         Me.StrainComboBox.ValueMember = "Strain"
         Me.StrainComboBox.Location = New System.Drawing.Point(90, 74)
@@ -4669,7 +4669,7 @@ Partial Class Form1
         'TeamComboBox
         '
         Me.TeamComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BirdsBindingSource1, "Team", True))
-        Me.TeamComboBox.DataSource = Me.RaceTeamBindingSource1
+        Me.TeamComboBox.DataSource = Me.RaceTeamBindingSource
         Me.TeamComboBox.DisplayMember = "TeamName"
         Me.TeamComboBox.ValueMember = "TeamName"
         Me.TeamComboBox.Location = New System.Drawing.Point(90, 72)

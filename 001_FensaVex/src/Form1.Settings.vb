@@ -63,6 +63,8 @@ Partial Public Class Form1
         End Try
         SaveLoftList(L.Save)
         L.List.Position = L.List.Find(Table.Columns(0).ColumnName, Entry)
+        ' A Birds page list that was empty shows its first entry: the bird's own values show again.
+        BirdsBindingSource1.ResetBindings(False)
         L.Entry.Text = ""
     End Sub
 
