@@ -8,7 +8,7 @@ Public Class BirdsPageTests
     Public Sub New()
         Folder = TestLoft.NewDataDirectory()
         Dim Data As New FensaVex.DataSet1
-        TestLoft.AddBird(Data, "ZA 24 1", "", "", "C")
+        TestLoft.AddBird(Data, "ZA 24 1", "", "", "C").Team = "Widowhood"
         TestLoft.AddBird(Data, "ZA 24 2", "", "", "H")
         TestLoft.AddBird(Data, "ZA 24 3", "", "", "C")
         Data.BirdColour.AddBirdColourRow("BC")
@@ -82,6 +82,10 @@ Public Class BirdsPageTests
         Using New FormDriver(GetType(FensaVex.SearchBird), Sub(f) CType(f, FensaVex.SearchBird).SelectBtn.PerformClick())
             Form.SearchDamBtn.PerformClick()
         End Using
+        Assert.Equal({"ZA 24 1", "ZA 24 2"}, {Form.CocksComboBox.Text, Form.HensComboBox.Text})
+        Raise.Validating(Form.CocksComboBox)
+        Raise.Validating(Form.HensComboBox)
+        Form.Button2.PerformClick()
         Dim Bird = Saved().Single(Function(b) b.BandNo = "ZA 24 3")
         Assert.Equal("ZA 24 1", Bird.Sire)
         Assert.Equal("ZA 24 2", Bird.Dam)
@@ -126,6 +130,19 @@ Public Class BirdsPageTests
         Assert.True(Form.NotInLoftReasonTextBox.ReadOnly)
         Form.NotInLoftRadioButton.Checked = True
         Assert.False(Form.NotInLoftReasonTextBox.ReadOnly)
+    End Sub
+
+    ' Only the chosen button is validated, as when the user clicks it and then Save.
+    <Fact>
+    Public Sub TheStatusChosenIsTheOneSavedWithTheTeamItCleared()
+        For Each Chosen In {Form.StockBirdRadioButton, Form.NotInLoftRadioButton, Form.RaceBirdRadioButton}
+            Chosen.PerformClick()
+            Raise.Validating(Chosen)
+            Form.Button2.PerformClick()
+            Dim Bird = Saved().Single(Function(b) b.BandNo = "ZA 24 1")
+            Assert.Equal({Chosen Is Form.StockBirdRadioButton, Chosen Is Form.RaceBirdRadioButton, Chosen Is Form.NotInLoftRadioButton}, {Bird.StockBird, Bird.RaceBird, Bird.NotInLoft})
+            Assert.Equal("", Bird("Team").ToString)
+        Next
     End Sub
 
     <Fact>
@@ -174,11 +191,33 @@ Public Class BirdsPageTests
         Form.BirdsBindingSource1.Position = 2
         CType(Form.BirdsBindingSource1.Current, DataRowView)("Sire") = "ZA 24 1"
         Form.BirdsBindingSource1.Position = 0
+        Form.BirdNameTextBox.Text = "Rocket"
+        Raise.Validating(Form.BirdNameTextBox)
         Using New DialogAnswerer(DialogResult.OK, "ZA 20 11")
             Form.ChangeBandNoBtn.PerformClick()
         End Using
+        Assert.Equal("ZA 20 11", Form.BandNoTextBox.Text)
+        Raise.Validating(Form.BandNoTextBox)
+        Form.Button2.PerformClick()
         Dim Birds = Saved()
         Assert.Equal("ZA 20 11", Birds.Single(Function(b) b.BandNo = "ZA 24 3").Sire)
         Assert.Equal(11, Birds.Single(Function(b) b.BandNo = "ZA 20 11").RingNoVal)
+    End Sub
+
+    ' The Settings page's lists keep a current row of their own.
+    <Fact>
+    Public Sub SettingsListsLeaveTheBirdsValuesAsTheyWere()
+        Form.TabControl1.SelectedTab = Form.TabPage2
+        For Each L In {(Form.NewBirdColourTxt, Form.AddColourBtn, Form.BirdColourDataGridView), (Form.NewEyeColourTxt, Form.AddEyeColourBtn, Form.EyeColourDataGridView),
+                       (Form.NewStrainTxt, Form.AddStrainBtn, Form.BirdStrainDataGridView), (Form.NewTeamTxt, Form.AddTeamBtn, Form.RaceTeamDataGridView)}
+            L.Item1.Text = "ZZ"
+            L.Item2.PerformClick()
+            L.Item3.CurrentCell = L.Item3.Rows(L.Item3.RowCount - 1).Cells(0)
+        Next
+        Form.TabControl1.SelectedTab = Form.TabPage1
+        Form.ValidateChildren()
+        Form.Button2.PerformClick()
+        Dim Bird = Saved().Single(Function(b) b.BandNo = "ZA 24 1")
+        Assert.Equal({"BC", "", "", "Widowhood"}, {Bird.BirdColour, Bird("EyeColour").ToString, Bird("Strain").ToString, Bird.Team})
     End Sub
 End Class
