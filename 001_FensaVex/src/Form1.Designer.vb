@@ -4104,9 +4104,6 @@ Partial Class Form1
         Me.TabPage8.Controls.Add(Me.GroupBox33)
         Me.TabPage8.Controls.Add(Me.GroupBox32)
         Me.TabPage8.Controls.Add(Me.GroupBox31)
-        Me.TabPage8.Controls.Add(Me.Chart5)
-        Me.TabPage8.Controls.Add(Me.Chart4)
-        Me.TabPage8.Controls.Add(Me.Chart3)
         Me.TabPage8.Location = New System.Drawing.Point(4, 22)
         Me.TabPage8.Name = "TabPage8"
         Me.TabPage8.Padding = New System.Windows.Forms.Padding(3)
@@ -4289,6 +4286,7 @@ Partial Class Form1
         '
         'GroupBox32
         '
+        Me.GroupBox32.Controls.Add(Me.Chart5)
         Me.GroupBox32.Location = New System.Drawing.Point(616, 8)
         Me.GroupBox32.Name = "GroupBox32"
         Me.GroupBox32.Size = New System.Drawing.Size(352, 300)
@@ -4298,6 +4296,8 @@ Partial Class Form1
         '
         'GroupBox33
         '
+        Me.GroupBox33.Controls.Add(Me.Chart4)
+        Me.GroupBox33.Controls.Add(Me.Chart3)
         Me.GroupBox33.Controls.Add(Me.DDDBandNoTextBox)
         Me.GroupBox33.Controls.Add(Me.DDSBandNoTextBox)
         Me.GroupBox33.Controls.Add(Me.DSDBandNoTextBox)
@@ -4464,36 +4464,36 @@ Partial Class Form1
         '
         ChartArea3.Name = "ChartArea1"
         Me.Chart3.ChartAreas.Add(ChartArea3)
-        Me.Chart3.Location = New System.Drawing.Point(660, 8)
+        Me.Chart3.Location = New System.Drawing.Point(270, 50)
         Me.Chart3.Name = "Chart3"
         Series3.ChartArea = "ChartArea1"
         Series3.Name = "Series1"
         Me.Chart3.Series.Add(Series3)
-        Me.Chart3.Size = New System.Drawing.Size(308, 196)
+        Me.Chart3.Size = New System.Drawing.Size(210, 230)
         Me.Chart3.TabIndex = 20
         '
         'Chart4
         '
         ChartArea4.Name = "ChartArea1"
         Me.Chart4.ChartAreas.Add(ChartArea4)
-        Me.Chart4.Location = New System.Drawing.Point(660, 208)
+        Me.Chart4.Location = New System.Drawing.Point(750, 50)
         Me.Chart4.Name = "Chart4"
         Series4.ChartArea = "ChartArea1"
         Series4.Name = "Series1"
         Me.Chart4.Series.Add(Series4)
-        Me.Chart4.Size = New System.Drawing.Size(308, 196)
+        Me.Chart4.Size = New System.Drawing.Size(200, 230)
         Me.Chart4.TabIndex = 21
         '
         'Chart5
         '
         ChartArea5.Name = "ChartArea1"
         Me.Chart5.ChartAreas.Add(ChartArea5)
-        Me.Chart5.Location = New System.Drawing.Point(660, 408)
+        Me.Chart5.Location = New System.Drawing.Point(8, 20)
         Me.Chart5.Name = "Chart5"
         Series5.ChartArea = "ChartArea1"
         Series5.Name = "Series1"
         Me.Chart5.Series.Add(Series5)
-        Me.Chart5.Size = New System.Drawing.Size(308, 196)
+        Me.Chart5.Size = New System.Drawing.Size(336, 272)
         Me.Chart5.TabIndex = 22
         '
         'GroupBox1

@@ -180,6 +180,19 @@ Public Class PairsPageTests
     End Sub
 
     <Fact>
+    Public Sub EachChartShowsWholeInItsGroupBoxAndTakesTheMouseAtItsCentre()
+        For Each Chart In {Form.Chart3, Form.Chart4, Form.Chart5}
+            Assert.True(Chart.Parent.ClientRectangle.Contains(Chart.Bounds))
+            Dim Centre = Chart.PointToScreen(New Drawing.Point(Chart.Width \ 2, Chart.Height \ 2))
+            Dim Hit As Control = Form.TabPage8
+            Do While Hit.GetChildAtPoint(Hit.PointToClient(Centre)) IsNot Nothing
+                Hit = Hit.GetChildAtPoint(Hit.PointToClient(Centre))
+            Loop
+            Assert.Same(Chart, Hit)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ChosenStockBirdsShowTheirAncestorsAndRatingsAndAClickedAncestorIsCharted()
         Raise.Event(Form.TabPage8, "Enter")
         Form.StockCockComboBox.Text = "C1"
