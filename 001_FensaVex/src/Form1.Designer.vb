@@ -112,6 +112,8 @@ Partial Class Form1
         Me.CellTextBox = New System.Windows.Forms.TextBox()
         Me.EmailCaptionLabel = New System.Windows.Forms.Label()
         Me.EmailTextBox = New System.Windows.Forms.TextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.GroupBox15 = New System.Windows.Forms.GroupBox()
         Me.Pool1CaptionLabel = New System.Windows.Forms.Label()
         Me.Pool1NameTextBox = New System.Windows.Forms.TextBox()
@@ -1655,6 +1657,8 @@ Partial Class Form1
         '
         'GroupBox10
         '
+        Me.GroupBox10.Controls.Add(Me.TextBox1)
+        Me.GroupBox10.Controls.Add(Me.Label1)
         Me.GroupBox10.Controls.Add(Me.EmailTextBox)
         Me.GroupBox10.Controls.Add(Me.EmailCaptionLabel)
         Me.GroupBox10.Controls.Add(Me.CellTextBox)
@@ -1670,7 +1674,7 @@ Partial Class Form1
         Me.GroupBox10.Controls.Add(Me.AddressCaptionLabel)
         Me.GroupBox10.Location = New System.Drawing.Point(494, 86)
         Me.GroupBox10.Name = "GroupBox10"
-        Me.GroupBox10.Size = New System.Drawing.Size(474, 150)
+        Me.GroupBox10.Size = New System.Drawing.Size(474, 176)
         Me.GroupBox10.TabIndex = 7
         Me.GroupBox10.TabStop = False
         Me.GroupBox10.Text = "Fancier"
@@ -1792,6 +1796,24 @@ Partial Class Form1
         Me.EmailTextBox.Size = New System.Drawing.Size(384, 20)
         Me.EmailTextBox.TabIndex = 6
         '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(6, 152)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(55, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Loft Name"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FancierInfoBindingSource1, "FancierName", True))
+        Me.TextBox1.Location = New System.Drawing.Point(80, 149)
+        Me.TextBox1.MaxLength = 50
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(384, 20)
+        Me.TextBox1.TabIndex = 7
+        '
         'GroupBox15
         '
         Me.GroupBox15.Controls.Add(Me.Pool6ValTextBox)
@@ -1812,7 +1834,7 @@ Partial Class Form1
         Me.GroupBox15.Controls.Add(Me.Pool1ValTextBox)
         Me.GroupBox15.Controls.Add(Me.Pool1NameTextBox)
         Me.GroupBox15.Controls.Add(Me.Pool1CaptionLabel)
-        Me.GroupBox15.Location = New System.Drawing.Point(494, 240)
+        Me.GroupBox15.Location = New System.Drawing.Point(494, 266)
         Me.GroupBox15.Name = "GroupBox15"
         Me.GroupBox15.Size = New System.Drawing.Size(474, 100)
         Me.GroupBox15.TabIndex = 8
@@ -1986,7 +2008,7 @@ Partial Class Form1
         Me.GroupBox36.Controls.Add(Me.Button20)
         Me.GroupBox36.Controls.Add(Me.RadioButton2)
         Me.GroupBox36.Controls.Add(Me.RadioButton1)
-        Me.GroupBox36.Location = New System.Drawing.Point(494, 344)
+        Me.GroupBox36.Location = New System.Drawing.Point(494, 370)
         Me.GroupBox36.Name = "GroupBox36"
         Me.GroupBox36.Size = New System.Drawing.Size(474, 176)
         Me.GroupBox36.TabIndex = 9
@@ -2081,7 +2103,7 @@ Partial Class Form1
         'SloganCaptionLabel
         '
         Me.SloganCaptionLabel.AutoSize = True
-        Me.SloganCaptionLabel.Location = New System.Drawing.Point(494, 531)
+        Me.SloganCaptionLabel.Location = New System.Drawing.Point(494, 557)
         Me.SloganCaptionLabel.Name = "SloganCaptionLabel"
         Me.SloganCaptionLabel.Size = New System.Drawing.Size(42, 13)
         Me.SloganCaptionLabel.TabIndex = 0
@@ -2089,14 +2111,14 @@ Partial Class Form1
         '
         'SloganTextBox
         '
-        Me.SloganTextBox.Location = New System.Drawing.Point(550, 528)
+        Me.SloganTextBox.Location = New System.Drawing.Point(550, 554)
         Me.SloganTextBox.Name = "SloganTextBox"
         Me.SloganTextBox.Size = New System.Drawing.Size(270, 20)
         Me.SloganTextBox.TabIndex = 10
         '
         'Button25
         '
-        Me.Button25.Location = New System.Drawing.Point(828, 526)
+        Me.Button25.Location = New System.Drawing.Point(828, 552)
         Me.Button25.Name = "Button25"
         Me.Button25.Size = New System.Drawing.Size(140, 23)
         Me.Button25.TabIndex = 11

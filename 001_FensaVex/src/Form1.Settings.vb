@@ -96,6 +96,7 @@ Partial Public Class Form1
         Try
             FancierInfoBindingSource1.EndEdit()
             FancierInfoTableAdapter1.Update(DataSet1.FancierInfo)
+            LoftName = FancierRow()("FancierName").ToString
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

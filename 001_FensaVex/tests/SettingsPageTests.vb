@@ -140,6 +140,18 @@ Public Class SettingsPageTests
     End Sub
 
     <Fact>
+    Public Sub TheLoftNameTypedIsSavedAndOnTheNextNestboxCard()
+        Raise.Event(Form.GroupBox10, "Enter")
+        Typed(Form.TextBox1, "Blue Sky Loft")
+        Raise.Event(Form.GroupBox10, "Validated")
+        Assert.Equal("Blue Sky Loft", Saved().FancierInfo.Single.FancierName)
+        Form.NestboxCardToolStripMenuItem.PerformClick()
+        Dim Shown = FensaVex.My.MyProject.Forms.Reports.CrystalReportViewer1.ShownText
+        FensaVex.My.MyProject.Forms.Reports.Close()
+        Assert.Contains("LoftName: Blue Sky Loft", Shown)
+    End Sub
+
+    <Fact>
     Public Sub LayoutFontsAndColoursAreKeptForThePrintedPedigree()
         Dim Heading = FensaVex.Settings1.Default.HeadingColour
         Form.RadioButton2.Checked = True
