@@ -91,6 +91,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CreateChipringFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateChipringFileToolStripMenuItem.Click
         SaveFileDialog1.Filter = "csv files (*.csv)|*.csv"
+        SaveFileDialog1.DefaultExt = "csv"
+        SaveFileDialog1.FileName = "Chipring.csv"
         If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
         Dim RaceBirds = New DataView(DataSet1.Birds, "RaceBird = True", "BandNo", DataViewRowState.CurrentRows).ToTable

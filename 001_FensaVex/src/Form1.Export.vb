@@ -7,6 +7,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ExportBirdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportBirdButton.Click
         SaveFileDialog1.Filter = "xml files (*.xml)|*.xml"
+        SaveFileDialog1.DefaultExt = "xml"
+        SaveFileDialog1.FileName = "Birds.xml"
         If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
         Dim FileName As String = SaveFileDialog1.FileName

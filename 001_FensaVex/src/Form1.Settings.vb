@@ -198,6 +198,9 @@ Partial Public Class Form1
     End Function
 
     Private Sub BackupDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupDatabaseToolStripMenuItem.Click
+        SaveFileDialog1.Filter = "EldaVex database|*.sdf|All files|*.*"
+        SaveFileDialog1.DefaultExt = "sdf"
+        SaveFileDialog1.FileName = "EldaVexData Backup.sdf"
         If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Try
             IO.File.Copy(DatabaseFile(), SaveFileDialog1.FileName, True)

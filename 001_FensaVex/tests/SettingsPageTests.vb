@@ -152,6 +152,22 @@ Public Class SettingsPageTests
     End Sub
 
     <Fact>
+    Public Sub BackupExportAndChipringFileEachOfferTheirOwnFileAfterTheOthers()
+        Dim Folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "FensaVexSave" & Guid.NewGuid.ToString("N"))).FullName
+        Using New DialogAnswerer(DialogResult.OK, Path.Combine(Folder, "Loft.xml"))
+            Form.ExportBirdButton.PerformClick()
+        End Using
+        Dim Offered As New List(Of String)
+        For Each Job In New Action() {AddressOf Form.BackupDatabaseToolStripMenuItem.PerformClick, AddressOf Form.CreateChipringFileToolStripMenuItem.PerformClick, AddressOf Form.ExportBirdButton.PerformClick}
+            Using New DialogAnswerer(DialogResult.Cancel)
+                Job()
+            End Using
+            Offered.Add(Form.SaveFileDialog1.FileName & " " & Form.SaveFileDialog1.DefaultExt & " " & Form.SaveFileDialog1.Filter)
+        Next
+        Assert.Equal({"EldaVexData Backup.sdf sdf EldaVex database|*.sdf|All files|*.*", "Chipring.csv csv csv files (*.csv)|*.csv", "Birds.xml xml xml files (*.xml)|*.xml"}, Offered)
+    End Sub
+
+    <Fact>
     Public Sub LayoutFontsAndColoursAreKeptForThePrintedPedigree()
         Dim Heading = FensaVex.Settings1.Default.HeadingColour
         Form.RadioButton2.Checked = True
