@@ -303,7 +303,7 @@ Partial Public Class Form1
         For Each item In items
             ' A header is never searched for in the last two lines.
             If ct + 2 > items.Length - 1 Then Exit For
-            If items(ct).Contains(str) Then
+            If items(ct).EndsWith(str) Then
                 For i = ct + 1 To 1000
                     ' Bird lines start with two spaces. The first line that does not ends the
                     ' block.

@@ -184,15 +184,15 @@ Public Class RaceEntryPageTests
         Assert.Equal({"SP", "SP", "SP", "ZA"}, Data.Birds.OrderBy(Function(b) b.BandNo).Select(Function(b) b.LettersAbrev).ToArray)
     End Sub
 
-    ''' <summary>A basketing file of the loft (id 77, token T1) for the race's week: flights 1 and 2.</summary>
+    ''' <summary>A basketing file of the loft (id 77, token T1) for the race's week: flights 12 and 1.</summary>
     Private Shared Function ServeBasketing() As LiveServer.BasketingService
         Dim Folder = Path.Combine(Path.GetTempPath(), "FensaVexLive" & Guid.NewGuid.ToString("N"), "77")
         Directory.CreateDirectory(Folder)
         File.WriteAllText(Path.Combine(Folder, "token"), "T1")
         Dim Line = Function(Year As String, Letters As String, Band As String) "  01" & Year & Letters.PadRight(4) & Band.PadRight(7) & "C" & Space(24) & "BC"
         File.WriteAllText(Path.Combine(Folder, "2024-05-03 basketing.txt"), String.Join(vbCrLf,
-            "FLIGHT NUMBER 1", Line("24", "SA", "103"),
-            "FLIGHT NUMBER 2", Line("24", "SA", "101"), Line("24", "SA", "102"), Line("24", "SA", "999"), Line("24", "SA", "103"), Line("24", "ZA", "101"),
+            "FLIGHT NUMBER 12", Line("23", "SA", "103"),
+            "FLIGHT NUMBER 1", Line("24", "SA", "101"), Line("24", "SA", "102"), Line("24", "SA", "999"), Line("24", "SA", "103"), Line("24", "ZA", "101"),
             "END", ""))
         Dim Free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         Free.Start()
@@ -207,7 +207,7 @@ Public Class RaceEntryPageTests
     <Fact>
     Public Sub AddFromLiveEntersTheLoftsMatchingBirdsOfTheFlightAndSkipsTheOthers()
         Using ServeBasketing()
-            Form.RaceNoNumericUpDown.Value = 2
+            Form.RaceNoNumericUpDown.Value = 1
             Form.AddFomLiveButton.PerformClick()
         End Using
         Assert.Equal({"SAPRA 24 101", "SAPRA 24 102"}, Saved().Select(Function(r) r.BandNo).OrderBy(Function(b) b).ToArray)
