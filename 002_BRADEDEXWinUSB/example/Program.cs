@@ -1,4 +1,4 @@
-// Waits for the clock, lists its files, reads the first to disk, writes it back as COPY_<name>, deletes the first.
+// Waits for the clock, lists its files, reads the first to disk, writes it back as COPY_<name>, deletes the first once the copy is written.
 using System;
 using System.Windows.Forms;
 using BRADEDEX.WinUSB;
@@ -16,7 +16,8 @@ static class Program
       if (files.Length == 0) return;
       string name = files[0];
       Console.WriteLine("Read " + name + " to disk: " + usb.Read_File(name, name));
-      Console.WriteLine("Write COPY_" + name + ": " + usb.Write_File(name, "COPY_" + name));
-      Console.WriteLine("Delete " + name + ": " + usb.Delete_File(name));
+      bool copied = usb.Write_File(name, "COPY_" + name);
+      Console.WriteLine("Write COPY_" + name + ": " + copied);
+      if (copied) Console.WriteLine("Delete " + name + ": " + usb.Delete_File(name));
    }
 }

@@ -1,6 +1,7 @@
 // Each test gives the stand-in clock a store of its own: a new folder named by WINUSB_CLOCK_DIR.
 using System;
 using System.IO;
+using System.Reflection;
 using System.Threading;
 using System.Windows.Forms;
 using BRADEDEX.WinUSB;
@@ -94,6 +95,18 @@ public class USBCommanderTests : IDisposable
       finally { Console.SetOut(console); }
       Assert.Contains("Not enough space", said.ToString());
       Assert.False(File.Exists(Path.Combine(store, "B.TXT")));
+   }
+
+   [Fact]
+   public void TheExampleKeepsTheOriginalWhenTheCopyCannotBeWritten()
+   {
+      Environment.SetEnvironmentVariable("WINUSB_CLOCK_BYTES", "10");
+      Clock("A.TXT", "12345678");
+      string here = Environment.CurrentDirectory;
+      Environment.CurrentDirectory = Directory.CreateDirectory(store + ".run").FullName;
+      try { Type.GetType("Program, Example").GetMethod("Main", BindingFlags.Static | BindingFlags.NonPublic).Invoke(null, null); }
+      finally { Environment.CurrentDirectory = here; Directory.Delete(store + ".run", true); }
+      Assert.True(File.Exists(Path.Combine(store, "A.TXT")));
    }
 
    [Fact]
