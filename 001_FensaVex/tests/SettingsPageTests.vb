@@ -140,6 +140,34 @@ Public Class SettingsPageTests
     End Sub
 
     <Fact>
+    Public Sub TheLoftNameTypedIsSavedAndOnTheNextNestboxCard()
+        Raise.Event(Form.GroupBox10, "Enter")
+        Typed(Form.TextBox1, "Blue Sky Loft")
+        Raise.Event(Form.GroupBox10, "Validated")
+        Assert.Equal("Blue Sky Loft", Saved().FancierInfo.Single.FancierName)
+        Form.NestboxCardToolStripMenuItem.PerformClick()
+        Dim Shown = FensaVex.My.MyProject.Forms.Reports.CrystalReportViewer1.ShownText
+        FensaVex.My.MyProject.Forms.Reports.Close()
+        Assert.Contains("LoftName: Blue Sky Loft", Shown)
+    End Sub
+
+    <Fact>
+    Public Sub BackupExportAndChipringFileEachOfferTheirOwnFileAfterTheOthers()
+        Dim Folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "FensaVexSave" & Guid.NewGuid.ToString("N"))).FullName
+        Using New DialogAnswerer(DialogResult.OK, Path.Combine(Folder, "Loft.xml"))
+            Form.ExportBirdButton.PerformClick()
+        End Using
+        Dim Offered As New List(Of String)
+        For Each Job In New Action() {AddressOf Form.BackupDatabaseToolStripMenuItem.PerformClick, AddressOf Form.CreateChipringFileToolStripMenuItem.PerformClick, AddressOf Form.ExportBirdButton.PerformClick}
+            Using New DialogAnswerer(DialogResult.Cancel)
+                Job()
+            End Using
+            Offered.Add(Form.SaveFileDialog1.FileName & " " & Form.SaveFileDialog1.DefaultExt & " " & Form.SaveFileDialog1.Filter)
+        Next
+        Assert.Equal({"EldaVexData Backup.sdf sdf EldaVex database|*.sdf|All files|*.*", "Chipring.csv csv csv files (*.csv)|*.csv", "Birds.xml xml xml files (*.xml)|*.xml"}, Offered)
+    End Sub
+
+    <Fact>
     Public Sub LayoutFontsAndColoursAreKeptForThePrintedPedigree()
         Dim Heading = FensaVex.Settings1.Default.HeadingColour
         Form.RadioButton2.Checked = True
