@@ -134,6 +134,24 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Mono tells a child list (a relation's rows) of its parent's current row only when the parent
+    ''' had one before, and a grid finds its columns' fields only in the list it is bound to first:
+    ''' a child looked up while its parent was empty keeps its placeholder list when the parent gets
+    ''' its first row, and a grid bound to it shows empty cells. The child then looks up its list
+    ''' again (as at the end of its initialization) and its grids are bound to it again.
+    ''' </summary>
+    Private Sub ParentList_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RacesBindingSource.PositionChanged, BirdsBindingSource1.PositionChanged, PairsBindingSource.PositionChanged, M1RacesFlownBindingSource.PositionChanged
+        If CType(sender, BindingSource).Position < 0 Then Exit Sub
+        For Each Child In components.Components.OfType(Of BindingSource).Where(Function(c) c.DataSource Is sender AndAlso TypeOf c.List IsNot DataView).ToList
+            CType(Child, System.ComponentModel.ISupportInitialize).EndInit()
+            For Each Grid In {DataGridView1, DataGridView2, RacesFlownDataGridView, M1RaceInfoDataGridView}.Where(Function(g) g.DataSource Is Child)
+                Grid.DataSource = Nothing
+                Grid.DataSource = Child
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Writes the current bird's pending edits to the database; a refused save is shown, not thrown.
     ''' </summary>
     Private Sub SaveBird()

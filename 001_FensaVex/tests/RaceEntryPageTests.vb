@@ -94,6 +94,26 @@ Public Class RaceEntryPageTests
     End Sub
 
     <Fact>
+    Public Sub ARaceAddedToALoftThatHadNoneTakesEntries()
+        Dim Data As New FensaVex.DataSet1
+        Call New RacesTableAdapter().Fill(Data.Races)
+        Data.Races(0).Delete()
+        Call New RacesTableAdapter().Update(Data.Races)
+        Dispose()
+        Form = FensaVex.My.MyProject.Forms.Form1
+        Form.Show()
+        Form.TabControl1.SelectedTab = Form.TabPage5
+        Form.TabControl1.SelectedTab = Form.TabPage3
+        Form.RaceNameTxt.Text = "Bethlehem"
+        Form.Button9.PerformClick()
+        Form.TabControl1.SelectedTab = Form.TabPage5
+        Form.Button17.PerformClick()
+        Assert.Equal(3, Saved().Count)
+        Assert.Equal({"SAPRA 23 103", "SAPRA 24 101", "SAPRA 24 102"}, Form.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray)
+        Assert.Equal("3", Form.TotBirdsEnteredTxt.Text)
+    End Sub
+
+    <Fact>
     Public Sub EntryNeedsARaceAndFindNeedsABirdOfTheLoft()
         Form.RaceNameLabel2.Text = ""
         Form.TextBox2.Text = "ZA 99 1"
