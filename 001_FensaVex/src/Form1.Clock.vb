@@ -50,19 +50,6 @@ Partial Public Class Form1
         XL.Quit()
     End Sub
 
-    ''' <summary>
-    ''' Mono looks up the birds' list (through the race's relation) only when it is bound, while the
-    ''' races are still empty, and then lists the races themselves: it is looked up afresh for each
-    ''' race that becomes current and each change of the races, and the grid is bound to it again
-    ''' (its columns find their fields only in the list they are bound to first).
-    ''' </summary>
-    Private Sub ListBirdsOfCurrentRace(ByVal sender As Object, ByVal e As System.EventArgs) Handles M1RacesFlownBindingSource.CurrentChanged, M1RacesFlownBindingSource.ListChanged
-        M1RacesFlownM1RaceInfoBindingSource.DataMember = ""
-        M1RacesFlownM1RaceInfoBindingSource.DataMember = "M1RacesFlown_M1RaceInfo"
-        M1RaceInfoDataGridView.DataSource = Nothing
-        M1RaceInfoDataGridView.DataSource = M1RacesFlownM1RaceInfoBindingSource
-    End Sub
-
     ' The history of every race loaded from the clock.
     Private Sub PrintM1HistoryRprtBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintM1HistoryRprtBtn.Click
         M1HistoryReport.SetDataSource(DataSet1)
