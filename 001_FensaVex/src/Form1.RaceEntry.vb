@@ -11,15 +11,18 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Shows the race picked in the list on the labels that the entries take their race from, and
-    ''' its birds competing.
+    ''' its birds competing; with no race they are empty.
     ''' </summary>
     Private Sub RacesDataGridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RacesDataGridView1.Click
+        RaceNameLabel2.Text = ""
+        RaceDateLabel2.Text = ""
+        RaceDistanceLabel2.Text = ""
+        BirdsInRaceTxt.Text = ""
         If RacesBindingSource.Current Is Nothing Then Exit Sub
         Dim Race = CType(CType(RacesBindingSource.Current, DataRowView).Row, DataSet1.RacesRow)
         RaceNameLabel2.Text = Race.RaceName
         RaceDateLabel2.Text = Race.RaceDate.ToShortDateString
         RaceDistanceLabel2.Text = If(Race.IsRaceDistanceNull, 0D, Race.RaceDistance).ToString
-        BirdsInRaceTxt.Text = ""
         For Each Entry As DataRowView In RacesRacesFlownBindingSource
             If Val(Entry("BirdsCompeting").ToString) > 0 Then BirdsInRaceTxt.Text = Entry("BirdsCompeting").ToString
         Next

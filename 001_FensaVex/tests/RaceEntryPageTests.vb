@@ -126,6 +126,22 @@ Public Class RaceEntryPageTests
     End Sub
 
     <Fact>
+    Public Sub AfterTheLastRaceIsDeletedEntryAsksForARace()
+        Form.TabControl1.SelectedTab = Form.TabPage3
+        Form.CheckBox1.Checked = True
+        Using New DialogAnswerer(DialogResult.Yes)
+            Form.DeleteRaceBtn.PerformClick()
+        End Using
+        Form.TabControl1.SelectedTab = Form.TabPage5
+        PickBird("SAPRA 24 101")
+        Using Answer As New DialogAnswerer(DialogResult.OK)
+            Form.EnterInRaceBtn.PerformClick()
+            Assert.Equal({"Select a Race first !"}, Answer.Messages.ToArray)
+        End Using
+        Assert.Empty(Saved())
+    End Sub
+
+    <Fact>
     Public Sub EnterAllTakesTheRaceBirdsAndRemoveAsksFirst()
         Form.Button17.PerformClick()
         Assert.Equal({"SAPRA 23 103", "SAPRA 24 101", "SAPRA 24 102"}, Saved().Select(Function(r) r.BandNo).OrderBy(Function(b) b).ToArray)
