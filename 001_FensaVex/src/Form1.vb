@@ -152,6 +152,17 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Mono keeps a child list's position when its parent moves to a row with fewer children, and
+    ''' the child's grid then moves to a row it no longer has: each child goes to its first row
+    ''' before its list changes.
+    ''' </summary>
+    Private Sub ParentList_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RacesBindingSource.CurrentChanged, BirdsBindingSource1.CurrentChanged, PairsBindingSource.CurrentChanged, M1RacesFlownBindingSource.CurrentChanged
+        For Each Child In components.Components.OfType(Of BindingSource).Where(Function(c) c.DataSource Is sender)
+            Child.Position = 0
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Writes the current bird's pending edits to the database; a refused save is shown, not thrown.
     ''' </summary>
     Private Sub SaveBird()

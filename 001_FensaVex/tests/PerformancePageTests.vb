@@ -93,6 +93,16 @@ Public Class PerformancePageTests
     End Sub
 
     <Fact>
+    Public Sub TheResultsGridShowsTheNextBirdsFewerRaces()
+        ShowPage(Form.TabPage6)
+        Form.RacesFlownDataGridView.CurrentCell = Form.RacesFlownDataGridView.Rows(2).Cells(0)
+        ShowPage(Form.TabPage4)
+        Form.PerfMoveNextBtn.PerformClick()
+        ShowPage(Form.TabPage6)
+        Assert.Equal({"R1"}, Form.RacesFlownDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("RaceName").Value)).ToArray)
+    End Sub
+
+    <Fact>
     Public Sub RaceHistoryListsEveryBirdInTheChosenRaceNewestFirst()
         ShowPage(Form.TabPage6)
         Assert.Equal({"R1", "R2"}, Form.RaceNameComboBox.Items.Cast(Of String).ToArray)
