@@ -81,12 +81,14 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The fancier's one FancierInfo row; a new loft has none, so it is added (with an empty
-    ''' union name, its key) the first time it is needed.
+    ''' union name, its key, and normal ratings unticked, as the Performance page shows them) the
+    ''' first time it is needed.
     ''' </summary>
     Private Function FancierRow() As DataSet1.FancierInfoRow
         If DataSet1.FancierInfo.Count = 0 Then
             Dim Fancier = DataSet1.FancierInfo.NewFancierInfoRow
             Fancier.UnionName = ""
+            Fancier.NormalRatings = False
             DataSet1.FancierInfo.AddFancierInfoRow(Fancier)
         End If
         Return DataSet1.FancierInfo(0)
@@ -101,7 +103,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub FancierGroupBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox9.Enter, GroupBox10.Enter, GroupBox15.Enter
+    Private Sub FancierGroupBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox9.Enter, GroupBox10.Enter, GroupBox15.Enter, GroupBox27.Enter
         FancierRow()
     End Sub
 

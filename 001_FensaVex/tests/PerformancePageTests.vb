@@ -181,6 +181,25 @@ Public Class PerformancePageTests
     End Sub
 
     <Fact>
+    Public Sub RatingSettingsOfALoftWithNoFancierDetailsAreKeptAndRecalculated()
+        Dim Data = Saved()
+        Data.FancierInfo(0).Delete()
+        Call New FancierInfoTableAdapter().Update(Data.FancierInfo)
+        Dispose()
+        Form = FensaVex.My.MyProject.Forms.Form1
+        Form.Show()
+        ShowPage(Form.TabPage4)
+        Raise.Event(Form.GroupBox27, "Enter")
+        Raise.Event(Form.UseDisgardingCheckBox, "Click")
+        Raise.Validating(Form.UseDisgardingCheckBox)
+        Form.RecalculateBtn.PerformClick()
+        Data = Saved()
+        Assert.True(Data.FancierInfo.Single.UseDisgarding)
+        ' A in 2024: 100 points for 1st and 70 for 4th of 10, the worst left out.
+        Assert.Equal(100D, Data.RacersRatings.Single(Function(r) r.BandNo = "A" AndAlso r.RatedYear = "2024").Rating)
+    End Sub
+
+    <Fact>
     Public Sub RecalculateAllRatingsRatesEveryRaceBird()
         Form.RecalculateAllRatingsToolStripMenuItem.PerformClick()
         Assert.Equal({"A2024", "A2025", "B2024"}, Saved().RacersRatings.Select(Function(r) r.BandNo & r.RatedYear).OrderBy(Function(k) k).ToArray)
