@@ -34,16 +34,23 @@ Partial Public Class Form1
         ElseIf DataSet1.M1RacesFlown.FindByEventNo(Sheet.Cells(2, 2).Value) IsNot Nothing Then
             MsgBox("Event " & Sheet.Cells(2, 2).Text & " has already been loaded.")
         Else
-            Dim Race = DataSet1.M1RacesFlown.AddM1RacesFlownRow(Sheet.Cells(3, 2).Text, CDate(Sheet.Cells(4, 2).Value), Sheet.Cells(2, 2).Value)
-            Dim Row = 7
-            Do While Sheet.Cells(Row, 1).Text <> ""
-                DataSet1.M1RaceInfo.AddM1RaceInfoRow(Sheet.Cells(Row, 1).Text, Sheet.Cells(Row, 2).Text, Sheet.Cells(Row, 3).Text,
-                    Sheet.Cells(Row, 4).Text, Sheet.Cells(Row, 5).Text, Sheet.Cells(Row, 6).Value, Race)
-                Row += 1
-            Loop
-            M1RacesFlownTableAdapter.Update(DataSet1.M1RacesFlown)
-            M1RaceInfoTableAdapter.Update(DataSet1.M1RaceInfo)
-            M1RacesFlownBindingSource.Position = M1RacesFlownBindingSource.Find("EventNo", Race.EventNo)
+            Try
+                Dim Race = DataSet1.M1RacesFlown.AddM1RacesFlownRow(Sheet.Cells(3, 2).Text, CDate(Sheet.Cells(4, 2).Value), Sheet.Cells(2, 2).Value)
+                Dim Row = 7
+                Do While Sheet.Cells(Row, 1).Text <> ""
+                    DataSet1.M1RaceInfo.AddM1RaceInfoRow(Sheet.Cells(Row, 1).Text, Sheet.Cells(Row, 2).Text, Sheet.Cells(Row, 3).Text,
+                        Sheet.Cells(Row, 4).Text, Sheet.Cells(Row, 5).Text, Sheet.Cells(Row, 6).Value, Race)
+                    Row += 1
+                Loop
+                M1RacesFlownTableAdapter.Update(DataSet1.M1RacesFlown)
+                M1RaceInfoTableAdapter.Update(DataSet1.M1RaceInfo)
+                M1RacesFlownBindingSource.Position = M1RacesFlownBindingSource.Find("EventNo", Race.EventNo)
+            Catch ex As Exception
+                ' A value its column can't hold loads nothing of the race.
+                DataSet1.M1RaceInfo.RejectChanges()
+                DataSet1.M1RacesFlown.RejectChanges()
+                MsgBox(ex.Message)
+            End Try
         End If
 
         Book.Close(False)

@@ -123,6 +123,22 @@ Public Class ClockPageTests
     End Sub
 
     <Fact>
+    Public Sub AValueItsColumnCantHoldLoadsNothingAndSaysSo()
+        ShowForm()
+        Dim FileName = ClockFile(Clock, 7, "ZA 25 10", "ZA 25 11")
+        Using Book As New ClosedXML.Excel.XLWorkbook(FileName)
+            Book.Worksheet(1).Cell(8, 4).Value = "Blue Bar"
+            Book.Save()
+        End Using
+        Using Answer As New DialogAnswerer(DialogResult.OK, FileName)
+            Form.UpdateM1HistoryBtn.PerformClick()
+            Assert.Contains(Answer.Messages, Function(m) m.Contains("Colour"))
+        End Using
+        Assert.Equal(0, Form.DataSet1.M1RacesFlown.Count + Form.DataSet1.M1RaceInfo.Count)
+        Assert.Equal(0, Saved.M1RacesFlown.Count + Saved.M1RaceInfo.Count)
+    End Sub
+
+    <Fact>
     Public Sub AFileThatIsNotTheClocksOrNoClockChosenLoadsNothing()
         ShowForm()
         Dim OtherClock = ClockFile("Another Clock", 8, "ZA 25 10")
