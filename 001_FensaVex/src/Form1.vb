@@ -252,7 +252,14 @@ Partial Public Class Form1
 
     Private Sub LoadPhoto(ByVal Dialog As OpenFileDialog, ByVal Column As String)
         If BirdsBindingSource1.Current Is Nothing OrElse Dialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
-        CType(BirdsBindingSource1.Current, DataRowView).Row(Column) = IO.File.ReadAllBytes(Dialog.FileName)
+        Dim Picture = IO.File.ReadAllBytes(Dialog.FileName)
+        Try
+            PhotoOf(Picture).Dispose()
+        Catch ex As ArgumentException
+            MsgBox(Dialog.FileName & " is not a picture !")
+            Exit Sub
+        End Try
+        CType(BirdsBindingSource1.Current, DataRowView).Row(Column) = Picture
         BirdsBindingSource1_CurrentChanged(BirdsBindingSource1, EventArgs.Empty)
         SaveBird()
     End Sub

@@ -119,6 +119,18 @@ Public Class BirdsPageTests
     End Sub
 
     <Fact>
+    Public Sub AFileThatIsNotAPictureLeavesThePhotoAndSaysSo()
+        Dim NotAPicture = Path.Combine(Folder, "bird.txt")
+        File.WriteAllText(NotAPicture, "Blue Bar cock")
+        Using Answer As New DialogAnswerer(DialogResult.OK, NotAPicture)
+            Form.Button1.PerformClick()
+            Assert.Contains(Answer.Messages, Function(m) m.Contains("is not a picture"))
+        End Using
+        Assert.Null(Form.PictureBox1.Image)
+        Assert.True(Form.DataSet1.Birds.Single(Function(b) b.BandNo = "ZA 24 1").IsFotoBirdNull)
+    End Sub
+
+    <Fact>
     Public Sub StockBirdClearsTeamAndLocksReasonOutOfLoftUnlocksIt()
         Form.TeamComboBox.Text = "Widowhood"
         Form.StockBirdRadioButton.Checked = True
