@@ -34,33 +34,27 @@ Partial Public Class Form1
         ElseIf DataSet1.M1RacesFlown.FindByEventNo(Sheet.Cells(2, 2).Value) IsNot Nothing Then
             MsgBox("Event " & Sheet.Cells(2, 2).Text & " has already been loaded.")
         Else
-            Dim Race = DataSet1.M1RacesFlown.AddM1RacesFlownRow(Sheet.Cells(3, 2).Text, CDate(Sheet.Cells(4, 2).Value), Sheet.Cells(2, 2).Value)
-            Dim Row = 7
-            Do While Sheet.Cells(Row, 1).Text <> ""
-                DataSet1.M1RaceInfo.AddM1RaceInfoRow(Sheet.Cells(Row, 1).Text, Sheet.Cells(Row, 2).Text, Sheet.Cells(Row, 3).Text,
-                    Sheet.Cells(Row, 4).Text, Sheet.Cells(Row, 5).Text, Sheet.Cells(Row, 6).Value, Race)
-                Row += 1
-            Loop
-            M1RacesFlownTableAdapter.Update(DataSet1.M1RacesFlown)
-            M1RaceInfoTableAdapter.Update(DataSet1.M1RaceInfo)
-            M1RacesFlownBindingSource.Position = M1RacesFlownBindingSource.Find("EventNo", Race.EventNo)
+            Try
+                Dim Race = DataSet1.M1RacesFlown.AddM1RacesFlownRow(Sheet.Cells(3, 2).Text, CDate(Sheet.Cells(4, 2).Value), Sheet.Cells(2, 2).Value)
+                Dim Row = 7
+                Do While Sheet.Cells(Row, 1).Text <> ""
+                    DataSet1.M1RaceInfo.AddM1RaceInfoRow(Sheet.Cells(Row, 1).Text, Sheet.Cells(Row, 2).Text, Sheet.Cells(Row, 3).Text,
+                        Sheet.Cells(Row, 4).Text, Sheet.Cells(Row, 5).Text, Sheet.Cells(Row, 6).Value, Race)
+                    Row += 1
+                Loop
+                M1RacesFlownTableAdapter.Update(DataSet1.M1RacesFlown)
+                M1RaceInfoTableAdapter.Update(DataSet1.M1RaceInfo)
+                M1RacesFlownBindingSource.Position = M1RacesFlownBindingSource.Find("EventNo", Race.EventNo)
+            Catch ex As Exception
+                ' A value its column can't hold loads nothing of the race.
+                DataSet1.M1RaceInfo.RejectChanges()
+                DataSet1.M1RacesFlown.RejectChanges()
+                MsgBox(ex.Message)
+            End Try
         End If
 
         Book.Close(False)
         XL.Quit()
-    End Sub
-
-    ''' <summary>
-    ''' Mono looks up the birds' list (through the race's relation) only when it is bound, while the
-    ''' races are still empty, and then lists the races themselves: it is looked up afresh for each
-    ''' race that becomes current and each change of the races, and the grid is bound to it again
-    ''' (its columns find their fields only in the list they are bound to first).
-    ''' </summary>
-    Private Sub ListBirdsOfCurrentRace(ByVal sender As Object, ByVal e As System.EventArgs) Handles M1RacesFlownBindingSource.CurrentChanged, M1RacesFlownBindingSource.ListChanged
-        M1RacesFlownM1RaceInfoBindingSource.DataMember = ""
-        M1RacesFlownM1RaceInfoBindingSource.DataMember = "M1RacesFlown_M1RaceInfo"
-        M1RaceInfoDataGridView.DataSource = Nothing
-        M1RaceInfoDataGridView.DataSource = M1RacesFlownM1RaceInfoBindingSource
     End Sub
 
     ' The history of every race loaded from the clock.

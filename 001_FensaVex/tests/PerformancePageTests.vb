@@ -93,6 +93,16 @@ Public Class PerformancePageTests
     End Sub
 
     <Fact>
+    Public Sub TheResultsGridShowsTheNextBirdsFewerRaces()
+        ShowPage(Form.TabPage6)
+        Form.RacesFlownDataGridView.CurrentCell = Form.RacesFlownDataGridView.Rows(2).Cells(0)
+        ShowPage(Form.TabPage4)
+        Form.PerfMoveNextBtn.PerformClick()
+        ShowPage(Form.TabPage6)
+        Assert.Equal({"R1"}, Form.RacesFlownDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("RaceName").Value)).ToArray)
+    End Sub
+
+    <Fact>
     Public Sub RaceHistoryListsEveryBirdInTheChosenRaceNewestFirst()
         ShowPage(Form.TabPage6)
         Assert.Equal({"R1", "R2"}, Form.RaceNameComboBox.Items.Cast(Of String).ToArray)
@@ -168,6 +178,25 @@ Public Class PerformancePageTests
         Assert.Equal(100.0, Form.Chart3.ChartAreas("ChartArea1").AxisY.Maximum)
         ' 4th of 10 birds competing: 100 * 7 / 10.
         Assert.Equal(70D, Saved().RacesFlown.Single(Function(r) r.BandNo = "A" AndAlso r.RaceName = "R2").LoftPoints)
+    End Sub
+
+    <Fact>
+    Public Sub RatingSettingsOfALoftWithNoFancierDetailsAreKeptAndRecalculated()
+        Dim Data = Saved()
+        Data.FancierInfo(0).Delete()
+        Call New FancierInfoTableAdapter().Update(Data.FancierInfo)
+        Dispose()
+        Form = FensaVex.My.MyProject.Forms.Form1
+        Form.Show()
+        ShowPage(Form.TabPage4)
+        Raise.Event(Form.GroupBox27, "Enter")
+        Raise.Event(Form.UseDisgardingCheckBox, "Click")
+        Raise.Validating(Form.UseDisgardingCheckBox)
+        Form.RecalculateBtn.PerformClick()
+        Data = Saved()
+        Assert.True(Data.FancierInfo.Single.UseDisgarding)
+        ' A in 2024: 100 points for 1st and 70 for 4th of 10, the worst left out.
+        Assert.Equal(100D, Data.RacersRatings.Single(Function(r) r.BandNo = "A" AndAlso r.RatedYear = "2024").Rating)
     End Sub
 
     <Fact>
