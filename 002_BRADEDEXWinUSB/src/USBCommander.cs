@@ -35,9 +35,9 @@ namespace BRADEDEX.WinUSB
       private System.Windows.Forms.Timer _tmr_find_device = new System.Windows.Forms.Timer();
 
       private byte[] _by_interruptpipe_data = new byte[0];
-      private bool _b_interrupt_received = false;
+      private volatile bool _b_interrupt_received = false;
 
-      private bool _b_data_received = false;
+      private volatile bool _b_data_received = false;
       private byte[] _by_datapipe_data = new byte[0];
 
       //device connected
@@ -163,6 +163,7 @@ namespace BRADEDEX.WinUSB
                if (myDeviceManagement.DeviceNameMatch(m, myDevicePathName))
                {
                   System.Console.WriteLine("Device attached!");
+                  myDeviceDetected = FindMyDevice();
                   CommanderEventArgs ey = new CommanderEventArgs(myWinUsbDevice);
                   if (DeviceAttached != null) DeviceAttached(this, ey);
                }      
@@ -173,6 +174,8 @@ namespace BRADEDEX.WinUSB
                if (myDeviceManagement.DeviceNameMatch(m, myDevicePathName))
                {
                   System.Console.WriteLine("Device detached!");                  
+                  myDeviceDetected = false;
+                  myWinUsbDevice.CloseDeviceHandle();
                   CommanderEventArgs ee = new CommanderEventArgs(myWinUsbDevice);
                   if (DeviceDetached != null) DeviceDetached(this, ee);
                }
@@ -336,8 +339,10 @@ namespace BRADEDEX.WinUSB
             if (_by_interruptpipe_data[0] == 0 && _by_interruptpipe_data[1] == 0)
             {
                //start reading bulk
+               dt_start = DateTime.Now;
                ReadDataViaBulkTransfer(4);
-               while (!_b_data_received) ;
+               while (!_b_data_received && !_timeout(dt_start, TIMEOUT)) ;
+               if (!_b_data_received) return 0;
                // Little-endian 32-bit value, e.g. bytes 10 27 00 00 give 0x2710 = 10000.
                return (_by_datapipe_data[3] << 24) | (_by_datapipe_data[2] << 16) | (_by_datapipe_data[1] << 8) | _by_datapipe_data[0];
             }
@@ -397,20 +402,26 @@ namespace BRADEDEX.WinUSB
             if (_by_interruptpipe_data[0] == 0 && _by_interruptpipe_data[1] == 0)
             {
                //start reading bulk
+               dt_start = DateTime.Now;
                ReadDataViaBulkTransfer(4);
-               while (!_b_data_received) ;
+               while (!_b_data_received && !_timeout(dt_start, TIMEOUT)) ;
+               if (!_b_data_received) return null;
                // Directory reply is three bulk reads in order: the byte length of the name
                // section, the file count, then the section itself. Each read resets the received
                // flag, so they must stay sequential.
                int filesizeSection = (_by_datapipe_data[3] << 24) | (_by_datapipe_data[2] << 16) | (_by_datapipe_data[1] << 8) | _by_datapipe_data[0];
+               dt_start = DateTime.Now;
                ReadDataViaBulkTransfer(4);
-               while (!_b_data_received) ;
+               while (!_b_data_received && !_timeout(dt_start, TIMEOUT)) ;
+               if (!_b_data_received) return null;
                int numberOfFiles = (_by_datapipe_data[3] << 24) | (_by_datapipe_data[2] << 16) | (_by_datapipe_data[1] << 8) | _by_datapipe_data[0];
                // A value with the top bit set comes out negative from the shift-and-or and is
                // rejected here before it is cast to uint.
                if (filesizeSection < 0 || numberOfFiles < 0) return null;
+               dt_start = DateTime.Now;
                ReadDataViaBulkTransfer((uint)filesizeSection);
-               while (!_b_data_received) System.Threading.Thread.Sleep(1);
+               while (!_b_data_received && !_timeout(dt_start, 100000)) System.Threading.Thread.Sleep(1);
+               if (!_b_data_received) return null;
                int pos = 0;
                // Each entry is a length byte followed by that many characters; the bounds checks
                // stop early on a truncated section, so fewer names than numberOfFiles may be
@@ -459,7 +470,7 @@ namespace BRADEDEX.WinUSB
             // its size must match the one announced in the header.
             if (_by_interruptpipe_data[0] == 0 && _by_interruptpipe_data[1] == 0)
             {
-               FileStream fs1 = File.Open(FileLocation, FileMode.Open);
+               FileStream fs1 = File.Open(FileLocation, FileMode.Open, FileAccess.Read, FileShare.ReadWrite);
                byte[] buffer2 = new byte[fs1.Length];
                fs1.Read(buffer2, 0, (int)fs1.Length);
                myWinUsbDevice.SendViaBulkTransfer(ref buffer2, (uint)fs1.Length);
