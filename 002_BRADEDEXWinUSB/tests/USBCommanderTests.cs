@@ -61,6 +61,10 @@ public class USBCommanderTests : IDisposable
       File.WriteAllText(source, "new data");
       Assert.True(Clock().Write_File(source, "NEW.TXT"));
       Assert.Equal("new data", File.ReadAllText(Path.Combine(store, "NEW.TXT")));
+      // a file that another program has open for reading uploads too
+      using (File.Open(source, FileMode.Open, FileAccess.Read, FileShare.Read))
+         Assert.True(usb.Write_File(source, "OPEN.TXT"));
+      Assert.Equal("new data", File.ReadAllText(Path.Combine(store, "OPEN.TXT")));
       File.Delete(source);
    }
 
