@@ -548,10 +548,9 @@ namespace BRADEDEX.WinUSB
       /// </summary>
       private void ReadDataViaInterruptTransfer()
       {
-         IAsyncResult IAR = null;
          byte[] buffer = new byte[2];
          uint transferred = 0;
-         uint length = Convert.ToUInt32(2);
+         uint length = 2;
          Boolean success = false;
 
          try
@@ -564,8 +563,8 @@ namespace BRADEDEX.WinUSB
             // The interrupt read is started before the control write so the device's two-byte
             // status reply cannot arrive with no read pending; swapping the order would lose the
             // answer.
-            IAR = myReadFromDeviceDelegate.BeginInvoke(Convert.ToByte(myWinUsbDevice.myDevInfo.interruptInPipe), length, ref buffer, ref transferred, ref success,
-                                                      new AsyncCallback(GetReceivedInterruptData), myReadFromDeviceDelegate);
+            myReadFromDeviceDelegate.BeginInvoke(myWinUsbDevice.myDevInfo.interruptInPipe, length, ref buffer, ref transferred, ref success,
+                                                new AsyncCallback(GetReceivedInterruptData), myReadFromDeviceDelegate);
          }
          catch (Exception)
          {
@@ -579,10 +578,8 @@ namespace BRADEDEX.WinUSB
       /// </summary>
       private void ReadDataViaBulkTransfer(uint Length)
       {
-         IAsyncResult IAR = null;
          byte[] buffer = new byte[Length];
          uint transferred = 0;
-         uint length = Convert.ToUInt32(Length);
          Boolean success = false;
          
          _b_data_received = false;
@@ -591,8 +588,8 @@ namespace BRADEDEX.WinUSB
 
          try
          {
-            IAR = myReadFromDeviceDelegate.BeginInvoke(Convert.ToByte(myWinUsbDevice.myDevInfo.bulkInPipe), length, ref buffer, ref transferred, ref success,
-                                                      new AsyncCallback(GetReceivedBulkData), myReadFromDeviceDelegate);
+            myReadFromDeviceDelegate.BeginInvoke(myWinUsbDevice.myDevInfo.bulkInPipe, Length, ref buffer, ref transferred, ref success,
+                                                new AsyncCallback(GetReceivedBulkData), myReadFromDeviceDelegate);
          }
          catch (Exception)
          {
