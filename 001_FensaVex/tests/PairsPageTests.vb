@@ -94,8 +94,8 @@ Public Class PairsPageTests
     End Function
 
     ' Runs a print job and returns what the Reports window shows. The window takes its icon from
-    ' Reports.resx (the pedigree issue's); until that is in, the window cannot be made, and the
-    ' report the job prepared is rendered as the window would show it, every record.
+    ' Reports.resx; where it can't be made, the report the job prepared is rendered as the window
+    ' would show it, every record.
     Private Shared Function Printed(ByVal Job As Action, ByVal Report As CrystalDecisions.CrystalReports.Engine.ReportDocument) As String
         Try
             Job()
