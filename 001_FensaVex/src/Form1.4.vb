@@ -335,6 +335,8 @@ Partial Public Class Form1
             ' left as they are.
             Dim duplicatestr As IEnumerable(Of String) = StringList.[Select](Function(x) x).Distinct()
 
+            ResetSlotColours(PedigreeReport2, "BandNo7", "BandNo2", "BandNo5", "SSS1", "SDS1", "DSS1", "DDS1", "BandNo9", "BandNo11", "BandNo13", "BandNo15", "BandNo17", "BandNo19", "BandNo21", "BandNo23", "BandNo8", "BandNo4", "BandNo6", "SSD1", "SDD1", "DSD1", "DDD1", "BandNo10", "BandNo12", "BandNo14", "BandNo16", "BandNo18", "BandNo20", "BandNo22", "BandNo24")
+
             ' Counts repeated bands only, not every distinct band, so colours are handed out in
             ' sequence with no gaps.
             Dim disctinctcount = 0
@@ -404,8 +406,8 @@ Partial Public Class Form1
                             ' to 23, and those ending in D map to the even BandNo10 to 24, in the
                             ' order checked.
                             PedText1 = PedigreeReport2.ReportDefinition.ReportObjects("BandNo7")
-                            ' Only slots holding a repeated band are touched here. No other slot's
-                            ' background is set in this handler.
+                            ' Slots holding a repeated band are coloured here. Every slot was first
+                            ' returned to its original background above.
                             PedText1.Border.BackgroundColor = colour
 
                         End If
@@ -862,6 +864,8 @@ Partial Public Class Form1
             Dim colour As Color
             colour = Color.White
 
+            ResetSlotColours(PedigreeReport, "BandNo7", "BandNo2", "BandNo5", "SSS1", "SDS1", "DSS1", "DDS1", "BandNo8", "BandNo4", "BandNo6", "SSD1", "SDD1", "DSD1", "DDD1")
+
             ' Each band appears once here. Bands occurring only once are skipped by the count test
             ' below.
             Dim duplicatestr As IEnumerable(Of String) = StringList.[Select](Function(x) x).Distinct()
@@ -1052,6 +1056,18 @@ Partial Public Class Form1
         End If
 
 
+    End Sub
+
+    Private SlotColours As New Dictionary(Of Tuple(Of ReportDocument, String), Color)
+
+    ' Returns each named slot to the background it had when first seen in this session.
+    Private Sub ResetSlotColours(ByVal report As ReportDocument, ByVal ParamArray slotNames() As String)
+        For Each slotName As String In slotNames
+            Dim slot As FieldObject = CType(report.ReportDefinition.ReportObjects(slotName), FieldObject)
+            Dim key = Tuple.Create(report, slotName)
+            If Not SlotColours.ContainsKey(key) Then SlotColours(key) = slot.Border.BackgroundColor
+            slot.Border.BackgroundColor = SlotColours(key)
+        Next
     End Sub
 
 End Class
