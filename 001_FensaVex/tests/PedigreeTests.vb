@@ -117,6 +117,9 @@ Public Class PedigreeTests
         Dim Coloured = Shown.Lines.Where(Function(l) Not l.BackColor.IsEmpty AndAlso Not l.ObjectName.StartsWith("Box")).ToList
         Assert.Equal({"BandNo2", "BandNo5"}, Coloured.Select(Function(l) l.ObjectName).ToArray)
         Assert.Equal(Coloured(0).BackColor, Coloured(1).BackColor)
+
+        ' Blue Boy, printed next in the same window, has no repeated ancestor: no slot keeps a colour.
+        Assert.DoesNotContain(Print(Layout, "ZA 22 3").Lines, Function(l) Not l.BackColor.IsEmpty AndAlso Not l.ObjectName.StartsWith("Box"))
     End Sub
 
     <Fact>
