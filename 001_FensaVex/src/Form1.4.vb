@@ -1063,7 +1063,7 @@ Partial Public Class Form1
     ' Returns each named slot to the background it had when first seen in this session.
     Private Sub ResetSlotColours(ByVal report As ReportDocument, ByVal ParamArray slotNames() As String)
         For Each slotName As String In slotNames
-            Dim slot As FieldObject = CType(report.ReportDefinition.ReportObjects(slotName), FieldObject)
+            Dim slot As FieldObject = report.ReportDefinition.ReportObjects(slotName)
             Dim key = Tuple.Create(report, slotName)
             If Not SlotColours.ContainsKey(key) Then SlotColours(key) = slot.Border.BackgroundColor
             slot.Border.BackgroundColor = SlotColours(key)
