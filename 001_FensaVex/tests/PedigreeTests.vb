@@ -114,12 +114,13 @@ Public Class PedigreeTests
         Assert.Equal("  BandNo6: ZA 18 5", Line("BandNo6").Text)
         Assert.Equal("  SDS1: ZA 15 3", Line("SDS1").Text)
         ' Grandsire is SS (BandNo2) and DS (BandNo5): those two alone take a colour.
-        Dim Coloured = Shown.Lines.Where(Function(l) Not l.BackColor.IsEmpty AndAlso Not l.ObjectName.StartsWith("Box")).ToList
+        Dim IsColouredSlot = Function(l As RenderedLine) Not l.BackColor.IsEmpty AndAlso Not l.ObjectName.StartsWith("Box")
+        Dim Coloured = Shown.Lines.Where(IsColouredSlot).ToList
         Assert.Equal({"BandNo2", "BandNo5"}, Coloured.Select(Function(l) l.ObjectName).ToArray)
         Assert.Equal(Coloured(0).BackColor, Coloured(1).BackColor)
 
         ' Blue Boy, printed next in the same window, has no repeated ancestor: no slot keeps a colour.
-        Assert.DoesNotContain(Print(Layout, "ZA 22 3").Lines, Function(l) Not l.BackColor.IsEmpty AndAlso Not l.ObjectName.StartsWith("Box"))
+        Assert.DoesNotContain(Print(Layout, "ZA 22 3").Lines, IsColouredSlot)
     End Sub
 
     <Fact>
