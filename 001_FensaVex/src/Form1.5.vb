@@ -40,13 +40,19 @@ Partial Public Class Form1
                 loadxml = xmlreader.Create(openFileDialog.FileName, New XmlReaderSettings())
             Catch ex As Exception
                 MsgBox(ex.Message)
-
+                Exit Sub
             End Try
 
 
             Dim ds As New DataSet()
-            ds.ReadXml(loadxml)
-            loadxml.Close()
+            Try
+                ds.ReadXml(loadxml)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            Finally
+                loadxml.Close()
+            End Try
 
 
             Dim BirdRow As DataSet1.BirdsRow
@@ -55,28 +61,28 @@ Partial Public Class Form1
             For Each datarow As DataRow In ds.Tables(0).Rows
                 BirdRow = DataSet1.Birds.NewBirdsRow
 
-                BirdRow.RingNo = CStr(datarow.Item(0))
-                BirdRow.RingLetters = CStr(datarow.Item(1))
-                BirdRow.RingYear = CStr(datarow.Item(2))
-                BirdRow.RingNoVal = (Val(datarow.Item(3)))
-                BirdRow.BirdColour = CStr(datarow.Item(5))
-                BirdRow.EyeColour = CStr(datarow.Item(6))
-                BirdRow.Sex = CStr(datarow.Item(7))
-                BirdRow.BirdName = CStr(datarow.Item(8))
-                BirdRow.Strain = CStr(datarow.Item(9))
+                BirdRow.RingNo = datarow.Item(0).ToString
+                BirdRow.RingLetters = datarow.Item(1).ToString
+                BirdRow.RingYear = datarow.Item(2).ToString
+                BirdRow.RingNoVal = (Val(datarow.Item(3).ToString))
+                BirdRow.BirdColour = datarow.Item(5).ToString
+                BirdRow.EyeColour = datarow.Item(6).ToString
+                BirdRow.Sex = datarow.Item(7).ToString
+                BirdRow.BirdName = datarow.Item(8).ToString
+                BirdRow.Strain = datarow.Item(9).ToString
                 BirdRow.StockBird = CBool(datarow.Item(11))
                 BirdRow.RaceBird = CBool(datarow.Item(12))
                 BirdRow.NotInLoft = CBool(datarow.Item(13))
-                BirdRow.NotInLoftReason = CStr(datarow.Item(14))
-                BirdRow.PedNotes = CStr(datarow.Item(15))
-                BirdRow.GenNotes = CStr(datarow.Item(16))
-                BirdRow.SpecialNote = CStr(datarow.Item(17))
-                BirdRow.Team = CStr(datarow.Item(18))
-                BirdRow.FancierStockRating = (Val(datarow.Item(19)))
-                BirdRow.FancierRaceRating = (Val(datarow.Item(20)))
-                BirdRow.BandNo = CStr(datarow.Item(21))
-                BirdRow.Sire = CStr(datarow.Item(22))
-                BirdRow.Dam = CStr(datarow.Item(23))
+                BirdRow.NotInLoftReason = datarow.Item(14).ToString
+                BirdRow.PedNotes = datarow.Item(15).ToString
+                BirdRow.GenNotes = datarow.Item(16).ToString
+                BirdRow.SpecialNote = datarow.Item(17).ToString
+                BirdRow.Team = datarow.Item(18).ToString
+                BirdRow.FancierStockRating = (Val(datarow.Item(19).ToString))
+                BirdRow.FancierRaceRating = (Val(datarow.Item(20).ToString))
+                BirdRow.BandNo = datarow.Item(21).ToString
+                BirdRow.Sire = datarow.Item(22).ToString
+                BirdRow.Dam = datarow.Item(23).ToString
 
                 ' A row that cannot be added is dropped without a message, and the import
                 ' continues.
@@ -112,13 +118,19 @@ Partial Public Class Form1
                     loadRacexml = xmlreader.Create(DirectoryName & "\" & FileName & " Races.xml", New XmlReaderSettings())
                 Catch ex As Exception
                     MsgBox(ex.Message)
-
+                    Exit Sub
                 End Try
 
 
                 Dim RaceDs As New DataSet()
-                RaceDs.ReadXml(loadRacexml)
-                loadRacexml.Close()
+                Try
+                    RaceDs.ReadXml(loadRacexml)
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                    Exit Sub
+                Finally
+                    loadRacexml.Close()
+                End Try
 
 
                 Dim RaceRow As DataSet1.RacesFlownRow
@@ -126,23 +138,23 @@ Partial Public Class Form1
                     RaceRow = DataSet1.RacesFlown.NewRacesFlownRow
 
 
-                    RaceRow.BandNo = CStr(datarow.Item(0))
-                    RaceRow.RingNo = CStr(datarow.Item(1))
-                    RaceRow.RingLetters = CStr(datarow.Item(2))
-                    RaceRow.RingYear = CStr(datarow.Item(3))
-                    RaceRow.BirdColour = CStr(datarow.Item(4))
-                    RaceRow.Sex = CStr(datarow.Item(5))
-                    RaceRow.RaceName = CStr(datarow.Item(6))
+                    RaceRow.BandNo = datarow.Item(0).ToString
+                    RaceRow.RingNo = datarow.Item(1).ToString
+                    RaceRow.RingLetters = datarow.Item(2).ToString
+                    RaceRow.RingYear = datarow.Item(3).ToString
+                    RaceRow.BirdColour = datarow.Item(4).ToString
+                    RaceRow.Sex = datarow.Item(5).ToString
+                    RaceRow.RaceName = datarow.Item(6).ToString
                     ' DateValue parses the text using the current culture's date format.
                     RaceRow.RaceDate = DateValue(CStr(datarow.Item(7)))
-                    RaceRow.Distance = CDec(Val(datarow.Item(8)))
-                    RaceRow.Velocity = CDec(Val(datarow.Item(9)))
-                    RaceRow.Weather = CStr(datarow.Item(10))
-                    RaceRow.Temperature = (Val(datarow.Item(11)))
-                    RaceRow.loftpos = (Val(datarow.Item(12)))
-                    RaceRow.ClubPos = (Val(datarow.Item(13)))
-                    RaceRow.FedPos = (Val(datarow.Item(14)))
-                    RaceRow.UnionPos = (Val(datarow.Item(15)))
+                    RaceRow.Distance = CDec(Val(datarow.Item(8).ToString))
+                    RaceRow.Velocity = CDec(Val(datarow.Item(9).ToString))
+                    RaceRow.Weather = datarow.Item(10).ToString
+                    RaceRow.Temperature = (Val(datarow.Item(11).ToString))
+                    RaceRow.loftpos = (Val(datarow.Item(12).ToString))
+                    RaceRow.ClubPos = (Val(datarow.Item(13).ToString))
+                    RaceRow.FedPos = (Val(datarow.Item(14).ToString))
+                    RaceRow.UnionPos = (Val(datarow.Item(15).ToString))
                     RaceRow.Nom = CBool(datarow.Item(16))
                     RaceRow.Pool1 = CBool(datarow.Item(17))
                     RaceRow.Pool2 = CBool(datarow.Item(18))
@@ -150,11 +162,11 @@ Partial Public Class Form1
                     RaceRow.Pool4 = CBool(datarow.Item(20))
                     RaceRow.Pool5 = CBool(datarow.Item(21))
                     RaceRow.Pool6 = CBool(datarow.Item(22))
-                    RaceRow.Special = CStr(datarow.Item(23))
-                    RaceRow.Team = CStr(datarow.Item(24))
-                    RaceRow.PrizeMoney = CDec(Val(datarow.Item(25)))
-                    RaceRow.LoftPoints = CDec(Val(datarow.Item(26)))
-                    RaceRow.BirdsCompeting = (Val(datarow.Item(27)))
+                    RaceRow.Special = datarow.Item(23).ToString
+                    RaceRow.Team = datarow.Item(24).ToString
+                    RaceRow.PrizeMoney = CDec(Val(datarow.Item(25).ToString))
+                    RaceRow.LoftPoints = CDec(Val(datarow.Item(26).ToString))
+                    RaceRow.BirdsCompeting = (Val(datarow.Item(27).ToString))
 
                     Try
                         DataSet1.RacesFlown.Rows.Add(RaceRow)
@@ -171,7 +183,7 @@ Partial Public Class Form1
                     MsgBox(ex.Message)
                 End Try
             End If
-            ' Shown whenever a file was chosen, after any error messages above.
+            ' Shown once the chosen files were read, after any error messages of the saves above.
             MsgBox("Import Completed !")
 
         End If
@@ -199,6 +211,10 @@ Partial Public Class Form1
         Dim token As String = Nothing
         Dim LoftID As String = Nothing
 
+        If RaceNameLabel2.Text = "" Then
+            MsgBox("Select a Race first !")
+            Exit Sub
+        End If
         dtFrom = RaceDateLabel2.Text
         ' The request covers three days either side of the race date. The date is sent as
         ' year-month-day with zero padding, so month 3 becomes "03".
@@ -304,7 +320,7 @@ Partial Public Class Form1
             ' A header is never searched for in the last two lines.
             If ct + 2 > items.Length - 1 Then Exit For
             If items(ct).EndsWith(str) Then
-                For i = ct + 1 To 1000
+                For i = ct + 1 To items.Length - 1
                     ' Bird lines start with two spaces. The first line that does not ends the
                     ' block.
                     If Not Mid(items(i), 1, 2) = "  " Then
@@ -381,9 +397,9 @@ Partial Public Class Form1
 
             ' Basketed birds with no matching loft bird are skipped without a message.
             If RingData.Count > 0 Then
+                Dim RacesFlownRow As DataSet1.RacesFlownRow
                 Try
 
-                    Dim RacesFlownRow As DataSet1.RacesFlownRow
                     RacesFlownRow = DataSet1.RacesFlown.NewRacesFlownRow
 
                     ' If several birds match, only the first one is used.
@@ -415,6 +431,8 @@ Partial Public Class Form1
                     End If
 
                     RacesFlownBindingSource.CancelEdit()
+                    ' A row the database refused leaves the table, so that later updates don't retry it.
+                    If RacesFlownRow.RowState = DataRowState.Added Then RacesFlownRow.RejectChanges()
 
                 End Try
 

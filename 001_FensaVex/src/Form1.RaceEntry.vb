@@ -75,6 +75,8 @@ Partial Public Class Form1
         End Try
         SaveEntries()
         RacesRacesFlownBindingSource.Position = RacesRacesFlownBindingSource.Find("BandNo", Entry.BandNo)
+        ' An entry the database refused leaves the table, so that later saves don't retry it.
+        If Entry.RowState = DataRowState.Added Then Entry.RejectChanges()
     End Sub
 
     Private Sub EnterInRaceBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnterInRaceBtn.Click

@@ -4,6 +4,7 @@ Public Class ExportImportTests
 
     Private Form As FensaVex.Form1
     Private Folder As String
+    Private Messages As List(Of String)
 
     Private Sub Open()
         Form = FensaVex.My.MyProject.Forms.Form1
@@ -44,8 +45,9 @@ Public Class ExportImportTests
         TestLoft.NewDataDirectory()
         Open()
         FensaVex.Module1.SWunlocked = True
-        Using New DialogAnswerer(DialogResult.OK, File)
+        Using Answer As New DialogAnswerer(DialogResult.OK, File)
             Form.ImportBirdButton.PerformClick()
+            Messages = Answer.Messages
         End Using
         Dim Saved As New FensaVex.DataSet1
         Saved.EnforceConstraints = False
@@ -120,5 +122,51 @@ Public Class ExportImportTests
         Dim Saved = ImportInto(File)
         Assert.Equal(2, Saved.Birds.Count)
         Assert.Equal(1, Saved.RacesFlown.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FieldsLeftOutOfABirdOrARaceImportEmpty()
+        SeedLoft()
+        Open()
+        Dim File = Export()
+        Dim Birds = IO.File.ReadAllText(File)
+        IO.File.WriteAllText(File, Birds.Remove(Birds.IndexOf("<BirdName />"), "<BirdName />".Length))
+        Dim RacesFile = Path.Combine(Folder, "Loft Races.xml")
+        Dim Races = IO.File.ReadAllText(RacesFile)
+        Dim Race = Races.Substring(Races.IndexOf("<RacesFlown>"), Races.IndexOf("</RacesFlown>") + "</RacesFlown>".Length - Races.IndexOf("<RacesFlown>"))
+        IO.File.WriteAllText(RacesFile, Races.Replace(Race, Race & Race.Replace("ZA 24 1", "ZA 24 2").Replace("<Weather />", "").Replace("<Velocity>1234.5</Velocity>", "")))
+        Dim Saved = ImportInto(File)
+        Assert.Equal("Import Completed !", Messages.Last)
+        Assert.Equal("", Saved.Birds(1).BirdName)
+        Assert.Equal(2, Saved.RacesFlown.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AFileThatCannotBeOpenedOrReadStopsItsPartWithTheMessage()
+        SeedLoft()
+        Open()
+        Dim File = Export()
+        Dim RacesFile = Path.Combine(Folder, "Loft Races.xml")
+        Dim Loft = IO.File.ReadAllText(File)
+        For Each Locked In {File, RacesFile}
+            FensaVex.My.MyProject.Forms.Form1 = Nothing
+            Using New FileStream(Locked, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                Dim Saved = ImportInto(File)
+                Assert.Equal(If(Locked = File, 0, 2), Saved.Birds.Count)
+                Assert.Empty(Saved.RacesFlown)
+            End Using
+            Assert.NotEqual("Import Completed !", Messages.Last)
+        Next
+
+        For Each Broken In {File, RacesFile}
+            FensaVex.My.MyProject.Forms.Form1 = Nothing
+            IO.File.WriteAllText(File, Loft)
+            IO.File.WriteAllText(Broken, "<Loft><Birds>")
+            Dim Saved = ImportInto(File)
+            Assert.Equal(If(Broken = File, 0, 2), Saved.Birds.Count)
+            Assert.NotEqual("Import Completed !", Messages.Last)
+            ' The reader let the file go.
+            Call New FileStream(Broken, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+        Next
     End Sub
 End Class

@@ -136,7 +136,8 @@ Public Class RaceEntryPageTests
         PickBird("SAPRA 24 101")
         Using Answer As New DialogAnswerer(DialogResult.OK)
             Form.EnterInRaceBtn.PerformClick()
-            Assert.Equal({"Select a Race first !"}, Answer.Messages.ToArray)
+            Form.AddFomLiveButton.PerformClick()
+            Assert.Equal({"Select a Race first !", "Select a Race first !"}, Answer.Messages.ToArray)
         End Using
         Assert.Empty(Saved())
     End Sub
@@ -221,15 +222,14 @@ Public Class RaceEntryPageTests
     End Sub
 
     ''' <summary>A basketing file of the loft (id 77, token T1) for the race's week: flights 12 and 1.</summary>
-    Private Shared Function ServeBasketing() As LiveServer.BasketingService
+    Private Shared Function ServeBasketing(Optional ByVal Ending As String = vbCrLf & "END" & vbCrLf) As LiveServer.BasketingService
         Dim Folder = Path.Combine(Path.GetTempPath(), "FensaVexLive" & Guid.NewGuid.ToString("N"), "77")
         Directory.CreateDirectory(Folder)
         File.WriteAllText(Path.Combine(Folder, "token"), "T1")
         Dim Line = Function(Year As String, Letters As String, Band As String) "  01" & Year & Letters.PadRight(4) & Band.PadRight(7) & "C" & Space(24) & "BC"
         File.WriteAllText(Path.Combine(Folder, "2024-05-03 basketing.txt"), String.Join(vbCrLf,
             "FLIGHT NUMBER 12", Line("23", "SA", "103"),
-            "FLIGHT NUMBER 1", Line("24", "SA", "101"), Line("24", "SA", "102"), Line("24", "SA", "999"), Line("24", "SA", "103"), Line("24", "ZA", "101"),
-            "END", ""))
+            "FLIGHT NUMBER 1", Line("24", "SA", "101"), Line("24", "SA", "102"), Line("24", "SA", "999"), Line("24", "SA", "103"), Line("24", "ZA", "101")) & Ending)
         Dim Free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         Free.Start()
         Dim Port = CType(Free.LocalEndpoint, Net.IPEndPoint).Port
@@ -270,5 +270,37 @@ Public Class RaceEntryPageTests
             Assert.Contains("Bradedex Ring Letter Settings", Answer.Messages(3))
         End Using
         Assert.Empty(Saved())
+    End Sub
+
+    <Fact>
+    Public Sub AFlightRunningToTheLastLineOfTheDownloadIsEntered()
+        Using ServeBasketing("")
+            Form.RaceNoNumericUpDown.Value = 1
+            Form.AddFomLiveButton.PerformClick()
+        End Using
+        Assert.Equal(2, Saved().Count)
+    End Sub
+
+    <Fact>
+    Public Sub AnEntryTheDatabaseRefusesIsDroppedAndTheNextOnesAreSaved()
+        ' The same bird entered in the race meanwhile by another copy of the program.
+        Dim Other As New FensaVex.DataSet1
+        Other.EnforceConstraints = False
+        Dim Entry = Other.RacesFlown.NewRacesFlownRow
+        Entry.BandNo = "SAPRA 24 101"
+        Entry.RaceName = "Kroonstad"
+        Entry.RaceDate = #5/4/2024#
+        Other.RacesFlown.AddRacesFlownRow(Entry)
+        Call New RacesFlownTableAdapter().Update(Other.RacesFlown)
+        Using Server = ServeBasketing(), Answer As New DialogAnswerer(DialogResult.OK)
+            Form.RaceNoNumericUpDown.Value = 1
+            Form.AddFomLiveButton.PerformClick()
+            Form.Button17.PerformClick()
+            Form.RacesRacesFlownBindingSource.Position = Form.RacesRacesFlownBindingSource.Find("BandNo", "SAPRA 24 102")
+            Raise.Event(Form.NomCheckBox, "Click")
+            Assert.Equal(2, Answer.Messages.Count)
+        End Using
+        Assert.Equal({"SAPRA 23 103", "SAPRA 24 101", "SAPRA 24 102"}, Saved().Select(Function(r) r.BandNo).OrderBy(Function(b) b).ToArray)
+        Assert.True(Saved().Single(Function(r) r.BandNo = "SAPRA 24 102").Nom)
     End Sub
 End Class
